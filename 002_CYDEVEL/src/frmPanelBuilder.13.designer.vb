@@ -1,0 +1,55 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tile_FaceVv16 As CYDEVEL.TelleRio
+    Friend WithEvents tile_FaceVV8 As CYDEVEL.TelleRio
+    Friend WithEvents TabPage_stackingWindow As System.Windows.Forms.TabPage
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents Sliding_Door70 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Sliding_Door62 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Public WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents tbPrivacyDoorTrans As System.Windows.Forms.TabPage
+    Friend WithEvents tbPrivacyDoorFab As System.Windows.Forms.TabPage
+    Public WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Sliding_DoorF70 As System.Windows.Forms.PictureBox
+    Friend WithEvents Sliding_DoorF62 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page15 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage40 As System.Windows.Forms.TabPage
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents StackingFrame As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStackingFrameNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents tab_Page16 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_Page9 As System.Windows.Forms.TabControl
+    Friend WithEvents TackableFab As System.Windows.Forms.TabPage
+    Friend WithEvents tile_Tackable16 As CYDEVEL.TelleRio
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents TabPage24 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Public WithEvents Label170 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents BareFrame86 As System.Windows.Forms.PictureBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents BareFrame46 As System.Windows.Forms.PictureBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents BareFrame54 As System.Windows.Forms.PictureBox
+    Friend WithEvents BareFrame70 As System.Windows.Forms.PictureBox
+    Friend WithEvents BareFrame30 As System.Windows.Forms.PictureBox
+    Friend WithEvents BareFrame38 As System.Windows.Forms.PictureBox
+    Public WithEvents _lblComm_21 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_20 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_17 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_3 As System.Windows.Forms.Label
+    Friend WithEvents BareFrame62 As System.Windows.Forms.PictureBox
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page1 As System.Windows.Forms.TabControl
+    Friend WithEvents tbFrame As System.Windows.Forms.TabPage
+    Public WithEvents Label191 As System.Windows.Forms.Label
+End Class

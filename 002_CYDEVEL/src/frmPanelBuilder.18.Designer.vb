@@ -1,0 +1,64 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel3 As System.Windows.Forms.Panel
+    Friend WithEvents MarkIn15 As System.Windows.Forms.Label
+    Friend WithEvents MarkIn14 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel1 As System.Windows.Forms.Panel
+    Friend WithEvents Markout11 As System.Windows.Forms.Label
+    Friend WithEvents Markout10 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel3 As System.Windows.Forms.Panel
+    Friend WithEvents Markout15 As System.Windows.Forms.Label
+    Friend WithEvents Markout14 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel1 As System.Windows.Forms.Panel
+    Friend WithEvents MarkIn11 As System.Windows.Forms.Label
+    Friend WithEvents MarkIn10 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel0 As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePictureZero As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlLabel3 As System.Windows.Forms.Panel
+    Friend WithEvents OutsidePictureThree As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut3 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelOut2 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePictureTwo As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlLabel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblPanelOut1 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePictureOne As System.Windows.Forms.PictureBox
+    Friend WithEvents lblInside As System.Windows.Forms.Label
+    Friend WithEvents lblOutside As System.Windows.Forms.Label
+    Friend WithEvents pnlDesign As System.Windows.Forms.Panel
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Friend WithEvents lblNumberOfAddOn As System.Windows.Forms.Label
+    Public WithEvents lblAddOnHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Friend WithEvents ToptrimPropertyGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents lblProperties As System.Windows.Forms.Label
+    Friend WithEvents ElementPropertyGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents PanelPropertyGrid As System.Windows.Forms.PropertyGrid
+    Friend WithEvents c1dtpProperties As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents lstTypesList As System.Windows.Forms.ListBox
+    Friend WithEvents c1dtpPanelTypes As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents C1DockingTab As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents mnuRefreshType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSavePanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuDeleteType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnPreviewPanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnOpenPanelType As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+
+End Class

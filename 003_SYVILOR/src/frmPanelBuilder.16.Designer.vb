@@ -1,0 +1,54 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_Page7 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage33 As System.Windows.Forms.TabPage
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblStackingWindowNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_StackingWindow2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Ex_StackingWindow1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblStackingWindowNumber2 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents lblUpScreenNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_UPScreen1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents lblTopScreenNumber0 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents lblTopScreenNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents lblTopScreenNumber2 As System.Windows.Forms.Label
+    Friend WithEvents Ex_TopScreen0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_TopScreen2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_TopScreen1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page5 As System.Windows.Forms.TabControl
+    Friend WithEvents tbPower As System.Windows.Forms.TabPage
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents picFrameOption As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_6 As System.Windows.Forms.PictureBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_P_2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_P_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_1 As System.Windows.Forms.PictureBox
+    Public WithEvents _lblComm_21 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_20 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_17 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_3 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_P_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage29 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_Painted_L_30 As System.Windows.Forms.PictureBox
+End Class

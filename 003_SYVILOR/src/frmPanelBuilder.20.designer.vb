@@ -1,0 +1,54 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Protected WithEvents mnuPopupPanel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuCPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Panel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCRemoveTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCRemoveAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCClearAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCMatchOutToIn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFrameTopScreen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUpmountScreen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuArchFoot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Protected WithEvents mnuPopupTile As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuTileColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTileToDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDefaultToTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEditColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Tile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPowerOption As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTileProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabG_16 As System.Windows.Forms.RadioButton
+    Friend WithEvents tab_Page16 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_Door68 As PictureBox
+    Friend WithEvents Label216 As Label
+    Friend WithEvents Ex_Door57 As PictureBox
+    Friend WithEvents Label218 As Label
+    Public WithEvents Label209 As Label
+    Public WithEvents Label208 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Ex_DoorF68 As PictureBox
+    Friend WithEvents Ex_DoorF57 As PictureBox
+    Friend WithEvents Ex_Markboard_U_22 As PictureBox
+    Friend WithEvents Label71 As Label
+    Friend WithEvents Label72 As Label
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Ex_Markboard_U_33 As PictureBox
+    Friend WithEvents Ex_Markboard_U_11 As PictureBox
+End Class
