@@ -159,13 +159,13 @@ Partial Public Class frmPanelBuilder
                         Dim IPValue3 = CStr((framewidth) / 2)
                         ' X is half the frame width, so width 18 gives "9,1.54,0".
                         IPValue1 = IPValue3 & ",1.54,0" 'changed from that shown on sheets; now is at 0 insert point.
-                        ' This loops over slots 1 to 9. Inside tiles of the NONE, open and window
+                        ' This loops over slots 1 to 9. Inside tiles of the NA, open and window
                         ' BK types are skipped. Outside tiles are written whatever their type,
                         ' turned 180.
                         For a = 1 To 9  'max 9 tiles
                             If boolFoundInside(a) = True Then
                                 With cTile(intTileInside(a))
-                                    If .Type <> CanvasTile.TileTypes.NONE And .Type <> CanvasTile.TileTypes.Lower_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Window_BK And .Type <> CanvasTile.TileTypes.Upper_Window_Custom_BK Then
+                                    If .Type <> CanvasTile.TileTypes.NA And .Type <> CanvasTile.TileTypes.Lower_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Window_BK And .Type <> CanvasTile.TileTypes.Upper_Window_Custom_BK Then
                                         I = I + 1
                                         WriteSymbol_2D(I, IP, framewidth, "Tile", symbolName2D3D(framewidth, .PartNumber), "Inside_Tile", IPValue1, "0")
                                     End If
@@ -267,7 +267,7 @@ Partial Public Class frmPanelBuilder
                         For a = 1 To 9
                             If boolFoundInside(a) = True Then
                                 With cTile(intTileInside(a))
-                                    If (.Type <> CanvasTile.TileTypes.NONE And .Type <> CanvasTile.TileTypes.Lower_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Window_BK And .Type <> CanvasTile.TileTypes.Upper_Window_Custom_BK) Then
+                                    If (.Type <> CanvasTile.TileTypes.NA And .Type <> CanvasTile.TileTypes.Lower_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Open_BK And .Type <> CanvasTile.TileTypes.Upper_Window_BK And .Type <> CanvasTile.TileTypes.Upper_Window_Custom_BK) Then
                                         J = J + 1
                                         Dim sym3D As String
                                         ' The 3D tile symbol name uses ChangeVeneerSetPartnumber's

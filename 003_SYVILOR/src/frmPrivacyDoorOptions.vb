@@ -11,9 +11,9 @@ Public Class frmPrivacyDoorOptions
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If OptA.Checked Then
-            cPanel.Item(0).pDoorType = cCanvasPanel.PrivacyDoorType.A
+            cPanel(0).pDoorType = cCanvasPanel.PrivacyDoorType.A
         ElseIf OptF.Checked Then
-            cPanel.Item(0).pDoorType = cCanvasPanel.PrivacyDoorType.F
+            cPanel(0).pDoorType = cCanvasPanel.PrivacyDoorType.F
         End If
 
         Ok = True
@@ -28,8 +28,8 @@ Public Class frmPrivacyDoorOptions
     Private Sub frmPrivacyDoorOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A door type of N is shown as Fabric and written back to the panel before the user
         ' accepts.
-        If cPanel.Item(0).pDoorType = cCanvasPanel.PrivacyDoorType.N Then cPanel.Item(0).pDoorType = cCanvasPanel.PrivacyDoorType.F
-        Select Case cPanel.Item(0).pDoorType
+        If cPanel(0).pDoorType = cCanvasPanel.PrivacyDoorType.N Then cPanel(0).pDoorType = cCanvasPanel.PrivacyDoorType.F
+        Select Case cPanel(0).pDoorType
             Case cCanvasPanel.PrivacyDoorType.F
                 OptF.Checked = True
             Case cCanvasPanel.PrivacyDoorType.A

@@ -32,7 +32,7 @@ Public Class frmTopScreen
         mDeclare.Cancel = Not Ok
         If Not mDeclare.Cancel Then
 
-            With cPanel.Item(index)
+            With cPanel(index)
                 ' Save the top screen cap material
                 If optA.Checked Then
                     .TopCapMaterial = cCanvasPanel.FrameTopCapMaterials.A
@@ -64,7 +64,7 @@ Public Class frmTopScreen
         ' Glass type N is shown as TR and stored on the panel even if the dialog is later
         ' cancelled.
         If cPanel(index).TopScreenGlassType = cCanvasPanel.FrameTopScreenGlassTypes.N Then cPanel(index).TopScreenGlassType = cCanvasPanel.FrameTopScreenGlassTypes.TR
-        Select Case cPanel.Item(index).TopScreenGlassType
+        Select Case cPanel(index).TopScreenGlassType
             Case cCanvasPanel.FrameTopScreenGlassTypes.A5
                 opt5A.Checked = True
             Case cCanvasPanel.FrameTopScreenGlassTypes.C3

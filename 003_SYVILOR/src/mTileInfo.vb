@@ -349,11 +349,11 @@ Module mTileInfo
 
     End Function
     ''' <summary>
-    ''' Only the value matching Lower_IN gives "In". Every other location, NA included, gives "Out".
+    ''' Only Inside gives "In". Every other location, NoLocation included, gives "Out".
     ''' </summary>
     Function ConvertTileLocation_Str(tl As DragButton.PBDragButton.PanelLocations) As String
 
-        If tl = CanvasPanel.Locations.Lower_IN Then
+        If tl = DragButton.PBDragButton.PanelLocations.Inside Then
 
             Return "In"
 
@@ -461,13 +461,13 @@ Module mTileInfo
             .Left = 32000
             .Top = 32000
             .Level = -1
-            .PanelLocation = CanvasPanel.Locations.NA
+            .PanelLocation = DragButton.PBDragButton.PanelLocations.NoLocation
             .PartNumber = ""
             .Picture = Nothing
             .PlacedLeft = 32000
             .PlacedTop = 32000
             .PlacedLevel = -1
-            .PlacedLocation = CanvasPanel.Locations.NA
+            .PlacedLocation = DragButton.PBDragButton.PanelLocations.NoLocation
             .Place_Type = CanvasTile.TileTypes.NA
             .Placeable = DragButton.PBDragButton.PlacementConstants.NA
             .GTable_Counter = 0
