@@ -316,6 +316,20 @@ Partial Public Class frmPanelBuilder
         bmpPanelType = cCopy.GetFormImage(pnlType)
         bmpPanelType = cmm.ResizedBitmap("0.85", bmpPanelType)
     End Sub
+
+    ''' <summary>
+    ''' Shows a placed frame, or the top trim of the base frame, in its property grid.
+    ''' </summary>
+    Private Sub UpdateFrameProperty(ByVal index As Integer, ByVal topcap As Boolean)
+        If Not cPanel(index).Visible Then Exit Sub
+        If topcap Then
+            ToptrimPropertyGrid.SelectedObject = cPanel(0)
+            ToptrimPropertyGrid.Refresh()
+        Else
+            ElementPropertyGrid.SelectedObject = cPanel(index)
+            ElementPropertyGrid.Refresh()
+        End If
+    End Sub
 #End Region
 
 #Region "Issue 9: catalog view and property grids"
@@ -328,10 +342,6 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub PropertyWindowUpdtated(ByVal topcap As Boolean, ByVal tile As Boolean)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-
-    Private Sub UpdateFrameProperty(ByVal index As Integer, ByVal topcap As Boolean)
         Throw New NotImplementedException("issue 9: property grids")
     End Sub
 
