@@ -1,0 +1,35 @@
+' Stand-in for the PBComm library's small helper classes (cCursor, cCaptureScreen, cValidation),
+' written from their callers in 002_CYDEVEL and 003_SYVILOR.
+''' <summary>The cursors the panel builders switch between while tiles are dragged.</summary>
+Public Class cCursor
+    ''' <summary>0 = dragging, 1 = over a tile that can be picked up, 6 = cannot drop here.</summary>
+    Public customCursors(6) As Cursor
+
+    Public Sub LoadCustomCursors()
+        For i As Integer = 0 To 6
+            customCursors(i) = Cursors.Default
+        Next
+        customCursors(0) = Cursors.SizeAll
+        customCursors(1) = Cursors.Hand
+        customCursors(6) = Cursors.No
+    End Sub
+End Class
+
+''' <summary>Captures a picture of a window.</summary>
+Public Class cCaptureScreen
+    ''' <summary>The control (and its children) drawn into a bitmap of its size.</summary>
+    Public Function GetFormImage(ByVal Source As Control) As Bitmap
+        Dim b As New Bitmap(Math.Max(1, Source.Width), Math.Max(1, Source.Height))
+        Source.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+        Return b
+    End Function
+End Class
+
+''' <summary>Checks for typed characters that a panel type name (a file name) may not hold.</summary>
+Public Class cValidation
+    ''' <summary>True when the key is a character that cannot stand in a file name; control keys such as Backspace pass.</summary>
+    Public Shared Function InvalidKeyChar(ByVal e As KeyPressEventArgs) As Boolean
+        If Char.IsControl(e.KeyChar) Then Return False
+        Return Array.IndexOf(Path.GetInvalidFileNameChars(), e.KeyChar) >= 0 OrElse "\/:*?""<>|".IndexOf(e.KeyChar) >= 0
+    End Function
+End Class
