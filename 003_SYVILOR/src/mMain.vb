@@ -1,8 +1,8 @@
 ''' <summary>
 ''' The start of the panel builder:
 ''' SYVILOR.exe PROJECTFOLDER [INIFILE] [3DSYMBOLFOLDER] [SIFFOLDER] [CATALOGCODE]
-''' The .pty files live in PROJECTFOLDER; the INI file defaults to SYVILOR.ini there, the symbol and
-''' SIF folders to PROJECTFOLDER itself, and the catalog code to HMSMT.
+''' The .pty files live in PROJECTFOLDER; the INI file defaults to SYVILOR.ini beside the program, the
+''' symbol and SIF folders to PROJECTFOLDER itself, and the catalog code to HMSMT.
 ''' </summary>
 Public Module mMain
 
@@ -22,7 +22,7 @@ Public Module mMain
 
         strTheProjectPath = project
         strTheProjectName = System.IO.Path.GetFileName(project)
-        strPathINI = If(args.Length > 1, args(1), System.IO.Path.Combine(project, iniFileName & ".ini"))
+        strPathINI = If(args.Length > 1, args(1), System.IO.Path.Combine(My.Application.Info.DirectoryPath, iniFileName & ".ini"))
         strThe3DSym_Dir = If(args.Length > 2, args(2), project)
         strTheSIFFiles_Dir = If(args.Length > 3, args(3), project)
         CatalogCode = If(args.Length > 4, args(4), "HMSMT")

@@ -10,7 +10,7 @@ Public Class StartTests
         File.WriteAllText(Path.Combine(dir, "42A.pty"), "")
         File.WriteAllText(Path.Combine(dir, "68B.pty"), "")
         Try
-            Dim frm As Form = SYVILOR.mMain.Start({dir})
+            Dim frm As Form = SYVILOR.mMain.Start({dir, Path.Combine(dir, "SYVILOR.ini")})
             frm.Show()
             Dim until As Date = Now.AddSeconds(10)
             Do While Not frm.Text.Contains(Path.GetFileName(dir)) AndAlso Now < until
