@@ -209,8 +209,6 @@ Partial Public Class frmPanelBuilder
 
         ' The next Load opens this type again.
         cmm.INI_Write(iniFileName, "Current Selected Type", strPanelTypeName, strPathINI)
-        cmm.INI_Write("Print", "MeVisible", "False", strPathINI)
-        cmm.INI_Write("Print", "PrintClosed", "True", strPathINI)
     End Sub
 
     ''' <summary>
