@@ -672,7 +672,7 @@ Partial Public Class frmPanelBuilder
                 Case cMIREBEXPanel.PanelTypes.E1109
                     If Not .isBareFrame Then
                         Select Case .FramePowerOption
-                            Case cMIREBEXPanel.FramePowerOptions.None
+                            Case cMIREBEXPanel.FramePowerOptions.N
                                 clearPowerOptionLable()
                             ' R and J both show the same JG inside and outside panels.
                             Case cMIREBEXPanel.FramePowerOptions.R, cMIREBEXPanel.FramePowerOptions.J
@@ -719,14 +719,14 @@ Partial Public Class frmPanelBuilder
                     End If
 
                     'code for sidecovert here
-                    If .SideCover <> cMIREBEXPanel.SideCoverSelections.None Then
+                    If .SideCover <> cMIREBEXPanel.SideCovers.None Then
                         lblSideCover.Text = SideCoverPartnumber("xx")
                     Else
                         lblSideCover.Text = ""
                     End If
 
                     'code for bare frame power options here
-                    If .BareFramePowerOption <> cMIREBEXPanel.BareFramePower.None Then
+                    If .BareFramePowerOption <> cMIREBEXPanel.BareFramePowerOptions.N Then
                         lblBareFramePower.Text = BareFramePowerPartnumber("xx")
                     Else
                         lblBareFramePower.Text = ""
@@ -755,14 +755,14 @@ Partial Public Class frmPanelBuilder
                     End If
 
                     'code for sidecovert here
-                    If .SideCover <> cMIREBEXPanel.SideCoverSelections.None Then
+                    If .SideCover <> cMIREBEXPanel.SideCovers.None Then
                         lblSideCover.Text = "Side Cover"
                     Else
                         lblSideCover.Text = ""
                     End If
 
                     'code for bare frame power options here
-                    If .BareFramePowerOption <> cMIREBEXPanel.BareFramePower.None Then
+                    If .BareFramePowerOption <> cMIREBEXPanel.BareFramePowerOptions.N Then
                         lblBareFramePower.Text = "Power Option"
                     Else
                         lblBareFramePower.Text = ""

@@ -530,10 +530,10 @@ Partial Public Class frmPanelBuilder
         DoPrint()
     End Sub
     Private Sub TabG_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles TabG_16.CheckedChanged, TabG_15.CheckedChanged, TabG_14.CheckedChanged, TabG_13.CheckedChanged _
-                , TabG_12.CheckedChanged, TabG_11.CheckedChanged, TabG_10.CheckedChanged, TabG_9.CheckedChanged _
-                , TabG_8.CheckedChanged, TabG_7.CheckedChanged, TabG_6.CheckedChanged, TabG_5.CheckedChanged _
-                , TabG_4.CheckedChanged, TabG_3.CheckedChanged, TabG_2.CheckedChanged, TabG_1.CheckedChanged
+        Handles GroupRadio16.CheckedChanged, GroupRadio15.CheckedChanged, TabG_14.CheckedChanged, GroupRadio13.CheckedChanged _
+                , TabG_12.CheckedChanged, TabG_11.CheckedChanged, TabG_10.CheckedChanged, GroupRadio9.CheckedChanged _
+                , TabG_8.CheckedChanged, TabG_7.CheckedChanged, GroupRadio6.CheckedChanged, TabG_5.CheckedChanged _
+                , TabG_4.CheckedChanged, TabG_3.CheckedChanged, GroupRadio2.CheckedChanged, GroupRadio1.CheckedChanged
         ' While Wait is set, page changes are ignored.
         If Wait Then Exit Sub
         Dim idx As Integer

@@ -188,7 +188,7 @@ Module mPanelInfo
     Public Function SideCoverPartnumber(ByVal w As String) As String
         ' The option N gives "". Otherwise the result is the cover name, a dot, the width and then
         ' the receptacle name.
-        If cPanel(0).SideCover <> cMIREBEXPanel.SideCoverOptions.N Then
+        If cPanel(0).SideCover <> cMIREBEXPanel.SideCovers.None Then
             Return cPanel(0).SideCover.ToString & "." & w & cPanel(0).SidecoverReceptacle.ToString
         Else
             Return ""
