@@ -1,8 +1,9 @@
 ''' <summary>
 ''' Entry class of the panel builder: sets the shared paths and runs frmPanelBuilder.
 ''' Command line: CYDEVEL.exe projectFolder [iniFile] [3dSymbolFolder] [sifFolder] [catalogCode]
-''' Only the project folder (where the .pty files live) is required. The INI file defaults to
-''' CYDEVEL.ini in that folder, the symbol and SIF folders to the project folder itself.
+''' The project folder holds the .pty files (default: the current folder). The INI file defaults
+''' to CYDEVEL.ini in it, the symbol and SIF folders to the project folder itself. The start never
+''' registers the program: it runs unregistered (DEMO MODE).
 ''' </summary>
 Public Class cPBHEI
     ''' <summary>Set when the builder closes; tells the caller whether a print preview was open.</summary>
