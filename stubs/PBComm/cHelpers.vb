@@ -17,12 +17,28 @@ End Class
 
 ''' <summary>Captures a picture of a window.</summary>
 Public Class cCaptureScreen
-    ''' <summary>The control (and its children) drawn into a bitmap of its size.</summary>
+    ''' <summary>The control and all its children drawn into a bitmap of its size.</summary>
     Public Function GetFormImage(ByVal Source As Control) As Bitmap
         Dim b As New Bitmap(Math.Max(1, Source.Width), Math.Max(1, Source.Height))
-        Source.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+        Using g As Graphics = Graphics.FromImage(b)
+            DrawControl(g, Source, Point.Empty)
+        End Using
         Return b
     End Function
+
+    ' Mono's DrawToBitmap leaves out the children, so each child is drawn over its parent, back to front.
+    Private Shared Sub DrawControl(ByVal g As Graphics, ByVal c As Control, ByVal at As Point)
+        If c.Width <= 0 OrElse c.Height <= 0 Then Return
+        Using own As New Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(own, New Rectangle(0, 0, c.Width, c.Height))
+            g.DrawImageUnscaled(own, at)
+        End Using
+        Dim border As New Point((c.Width - c.ClientSize.Width) \ 2, (c.Height - c.ClientSize.Height) \ 2)
+        For i As Integer = c.Controls.Count - 1 To 0 Step -1
+            Dim child As Control = c.Controls(i)
+            If child.Visible Then DrawControl(g, child, New Point(at.X + border.X + child.Left, at.Y + border.Y + child.Top))
+        Next
+    End Sub
 End Class
 
 ''' <summary>Checks for typed characters that a panel type name (a file name) may not hold.</summary>

@@ -57,7 +57,21 @@ Public Class cPanelTypePreview
         End If
         Dim f As New Form With {.Text = "Print Preview", .Size = New Size(1000, 750), .StartPosition = FormStartPosition.CenterScreen}
         If WindowIcon IsNot Nothing Then f.Icon = WindowIcon
-        Dim preview As New PrintPreviewControl With {.Name = "Preview", .Dock = DockStyle.Fill, .Document = Document, .AutoZoom = True}
+        ' Without a printer (as under Mono on a bare machine) the preview control cannot lay out the
+        ' pages, so they are drawn into bitmaps through the same PrintPage handler and shown instead.
+        Dim preview As PrintPreviewControl = Nothing
+        Dim pages As List(Of Bitmap) = Nothing
+        Dim pageView As PictureBox = Nothing
+        Dim pageNo As Integer = 0
+        Dim view As Control
+        If Document.PrinterSettings.IsValid Then
+            preview = New PrintPreviewControl With {.Name = "Preview", .Dock = DockStyle.Fill, .Document = Document, .AutoZoom = True}
+            view = preview
+        Else
+            pages = RenderPages()
+            pageView = New PictureBox With {.Name = "Preview", .Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom, .BackColor = Color.Gray, .Image = pages(0)}
+            view = pageView
+        End If
         Dim bar As New ToolStrip With {.Name = "Tools"}
         Dim btnPrint As New ToolStripButton("Print...") With {.Name = "btnPrint"}
         Dim btnPrev As New ToolStripButton("< Page") With {.Name = "btnPrev"}
@@ -65,23 +79,56 @@ Public Class cPanelTypePreview
         Dim btnClose As New ToolStripButton("Close") With {.Name = "btnClose"}
         bar.Items.AddRange(New ToolStripItem() {btnPrint, btnPrev, btnNext, btnClose})
         AddHandler btnPrint.Click, Sub()
+                                       If Not Document.PrinterSettings.IsValid Then
+                                           MsgBox("No printer is installed.", MsgBoxStyle.Exclamation, "Print")
+                                           Return
+                                       End If
                                        Using dlg As New PrintDialog With {.Document = Document, .UseEXDialog = True}
                                            If dlg.ShowDialog(f) = DialogResult.OK Then Document.Print()
                                        End Using
                                    End Sub
-        AddHandler btnPrev.Click, Sub() preview.StartPage = Math.Max(0, preview.StartPage - 1)
-        AddHandler btnNext.Click, Sub() preview.StartPage += 1
+        Dim turn As Action(Of Integer) = Sub(delta As Integer)
+                                              If preview IsNot Nothing Then
+                                                  preview.StartPage = Math.Max(0, preview.StartPage + delta)
+                                              Else
+                                                  pageNo = Math.Max(0, Math.Min(pages.Count - 1, pageNo + delta))
+                                                  pageView.Image = pages(pageNo)
+                                              End If
+                                          End Sub
+        AddHandler btnPrev.Click, Sub() turn(-1)
+        AddHandler btnNext.Click, Sub() turn(1)
         AddHandler btnClose.Click, Sub() f.Close()
         AddHandler f.FormClosed, Sub()
                                      If Not String.IsNullOrEmpty(iniFile) Then
                                          Dim comm As New PBComm.cComm
                                          comm.INI_Write("Print", "PrintClosed", "True", iniFile)
                                      End If
+                                     If pages IsNot Nothing Then pages.ForEach(Sub(p) p.Dispose())
                                  End Sub
-        f.Controls.Add(preview)
+        f.Controls.Add(view)
         f.Controls.Add(bar)
         f.Show()
         Return True
+    End Function
+
+    ''' <summary>The pages drawn into bitmaps of a landscape Letter page (1 pixel = 1/100 inch).</summary>
+    Private Function RenderPages() As List(Of Bitmap)
+        Dim pages As New List(Of Bitmap)
+        Dim pageBounds As New Rectangle(0, 0, 1100, 850)
+        Dim marginBounds As New Rectangle(50, 50, 1000, 750)
+        Document_BeginPrint(Document, New PrintEventArgs())
+        Dim more As Boolean = True
+        Do While more
+            Dim bmp As New Bitmap(pageBounds.Width, pageBounds.Height)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.Clear(Color.White)
+                Dim e As New PrintPageEventArgs(g, marginBounds, pageBounds, Nothing)
+                Document_PrintPage(Document, e)
+                more = e.HasMorePages
+            End Using
+            pages.Add(bmp)
+        Loop
+        Return pages
     End Function
 
     Private Sub Document_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs)
