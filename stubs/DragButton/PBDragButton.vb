@@ -7,9 +7,13 @@
 Public Class PBDragButton
     Inherits UserControl
 
-    ''' <summary>Which side of the panel a tile is on. The two programs name the same values differently.</summary>
+    ''' <summary>
+    ''' Which side of the panel a tile is on. The two programs name the same values differently
+    ''' (003's mTileInfo also spells NA and Lower_IN, as CanvasPanel.Locations).
+    ''' </summary>
     Public Enum PanelLocations
         None = 0
+        NA = 0
         NoLocation = 0
         Not_Assigned = 0
         plNotPlaced = 0
@@ -19,6 +23,7 @@ Public Class PBDragButton
         Inside = 2
         InsidePanel = 2
         PanelRR = 2
+        Lower_IN = 2
     End Enum
 
     ''' <summary>Whether a dragged tile may be dropped where it is.</summary>

@@ -22,6 +22,7 @@ Public Class cComm
 
     ''' <summary>Writes Key=Value into [Section] of an INI file, creating the file, section or key as needed.</summary>
     Public Sub INI_Write(ByVal Section As String, ByVal Key As String, ByVal Value As String, ByVal IniFile As String)
+        If String.IsNullOrEmpty(IniFile) Then Return
         Dim lines As New List(Of String)
         If File.Exists(IniFile) Then lines.AddRange(File.ReadAllLines(IniFile))
         Dim sectionAt As Integer = -1, insertAt As Integer = -1
