@@ -83,6 +83,7 @@ Public Class PBDragButton
             AddHandler c.DoubleClick, AddressOf Child_DoubleClick
         Next
         SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+        Complete = False
     End Sub
 
     Private Shared Function NewLine(ByVal name As String, ByVal at As Point) As Label
