@@ -22,7 +22,7 @@ Public Class cPanelTypePreview
     Private nextRow As Integer
 
     ''' <summary>The print document of the pages last loaded.</summary>
-    Public ReadOnly Document As New PrintDocument
+    Private ReadOnly Document As New PrintDocument
 
     ''' <summary>
     ''' Lays out one page per panel type (0 to TypeCount - 1, more when its option lines run over):
@@ -99,10 +99,8 @@ Public Class cPanelTypePreview
         AddHandler btnNext.Click, Sub() turn(1)
         AddHandler btnClose.Click, Sub() f.Close()
         AddHandler f.FormClosed, Sub()
-                                     If Not String.IsNullOrEmpty(iniFile) Then
-                                         Dim comm As New PBComm.cComm
-                                         comm.INI_Write("Print", "PrintClosed", "True", iniFile)
-                                     End If
+                                     Dim comm As New PBComm.cComm
+                                     comm.INI_Write("Print", "PrintClosed", "True", iniFile)
                                      If pages IsNot Nothing Then pages.ForEach(Sub(p) p.Dispose())
                                  End Sub
         f.Controls.Add(view)
