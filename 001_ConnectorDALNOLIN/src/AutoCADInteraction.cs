@@ -14,7 +14,7 @@ using System.IO;
 
 namespace ConnectorDALNOLIN
 {
-    class AutoCADInteraction
+    public class AutoCADInteraction
     {
         #region Get Settings
 

@@ -1,0 +1,26 @@
+// Stand-in for the CAD host's Autodesk.AutoCAD.Runtime: the command attribute the host scans for.
+using System;
+
+namespace Autodesk.AutoCAD.Runtime
+{
+    [Flags]
+    public enum CommandFlags
+    {
+        Modal = 0,
+        UsePickSet = 1,
+        Redraw = 2
+    }
+
+    [AttributeUsage(AttributeTargets.Method, AllowMultiple = true)]
+    public sealed class CommandMethodAttribute : Attribute
+    {
+        public CommandMethodAttribute(string globalName) : this(globalName, CommandFlags.Modal) { }
+        public CommandMethodAttribute(string globalName, CommandFlags flags)
+        {
+            GlobalName = globalName;
+            Flags = flags;
+        }
+        public string GlobalName { get; private set; }
+        public CommandFlags Flags { get; private set; }
+    }
+}
