@@ -660,6 +660,7 @@ namespace ConnectorDALNOLIN
                 {
                     foreach (SelectedObject selObj in selRes.Value)
                     {
+                        if (selObj.ObjectId.IsErased) continue; // a connector reference already erased with its block
                         Entity ent = tr.GetObject(selObj.ObjectId, OpenMode.ForRead) as Entity;
 
                         BlockReference bref = ent as BlockReference;
