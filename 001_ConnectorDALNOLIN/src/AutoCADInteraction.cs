@@ -427,10 +427,9 @@ namespace ConnectorDALNOLIN
                     using (Transaction tr = doc.TransactionManager.StartTransaction())
                     {
                         BlockTable bt = (BlockTable)tr.GetObject(currentDatabase.BlockTableId, OpenMode.ForRead);
-                        // Returning here exits the using blocks without committing, and the
-                        // renamed block from Insert is not kept.
+                        // A later marker reuses the block that the first one defined.
                         if (bt.Has(blockname))
-                            return;
+                            blkrefId = bt[blockname];
 
                         bt.UpgradeOpen();
 

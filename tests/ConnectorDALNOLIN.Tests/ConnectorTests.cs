@@ -62,7 +62,7 @@ namespace ConnectorDALNOLIN.Tests
         [InlineData("P48 0 100 0 0;P48 50 100 0 0;P48 49 101 0 90", "C3T-F (49, 100, 0) 0;CAP3 (49, 100, 42) 0")]
         [InlineData("P48 100 101 0 90;P48 99.1339746 99.5 0 210;P48 100.8660254 99.5 0 330", "C3Y-F (100, 100, 0) 210;CAP3 (100, 100, 42) 210")]
         [InlineData("P48 0 100 0 0;P48 50 100 0 0;P48 49 101 0 90;P48 49 99 0 270", "C4X-F (49, 100, 0) 180;CAP4 (49, 100, 42) 180")]
-        [InlineData("P48 0 100 0 0;T48 48 100 0 0", "ConnectorError (48, 100, 0) 0")]
+        [InlineData("P48 0 100 0 0;T48 48 100 0 0;P48 96 100 0 0", "ConnectorError (48, 100, 0) 0;ConnectorError (96, 100, 0) 0")]
         public void JunctionRulesPickTheSetItsPointAndRotation(string inserts, string expected)
         {
             string blocks = string.Concat(new[] { "P48", "T48" }.Select(pn => "BLOCK " + pn + "\nATTDEF CONDB1 -1 0 0\nATTDEF CONDB2 1 0 0\n"
