@@ -22,20 +22,18 @@ namespace Autodesk.AutoCAD.ApplicationServices
         {
             Database db = new Database(false, false);
             db.ReadDwgFile(fileName, System.IO.FileShare.Read, true, "");
-            MdiActiveDocument = new Document(fileName, db);
+            MdiActiveDocument = new Document(db);
             return MdiActiveDocument;
         }
     }
 
     public class Document
     {
-        internal Document(string name, Database database)
+        internal Document(Database database)
         {
-            Name = name;
             Database = database;
             Editor = new Editor(this);
         }
-        public string Name { get; private set; }
         public Database Database { get; private set; }
         public Editor Editor { get; private set; }
         public TransactionManager TransactionManager { get { return Database.TransactionManager; } }

@@ -13,7 +13,7 @@ using Autodesk.AutoCAD.Geometry;
 
 namespace Autodesk.AutoCAD.DatabaseServices
 {
-    public enum OpenMode { ForRead, ForWrite, ForNotify }
+    public enum OpenMode { ForRead, ForWrite }
     public enum TextHorizontalMode { TextLeft, TextCenter, TextRight }
     public enum TextVerticalMode { TextBase, TextBottom, TextVerticalMid, TextTop }
 
@@ -50,10 +50,10 @@ namespace Autodesk.AutoCAD.DatabaseServices
 
     public abstract class DBObject : IDisposable
     {
-        public ObjectId ObjectId { get; internal set; }
-        public ObjectId OwnerId { get; internal set; }
-        public Database Database { get { return ObjectId.Database; } }
-        public bool IsErased { get; private set; }
+        internal ObjectId ObjectId { get; set; }
+        internal ObjectId OwnerId { get; set; }
+        internal Database Database { get { return ObjectId.Database; } }
+        internal bool IsErased { get; private set; }
         public void Erase() { IsErased = true; }
         public void UpgradeOpen() { }
         public void DowngradeOpen() { }
@@ -123,7 +123,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
     {
         readonly BlockReference owner;
         internal AttributeCollection(BlockReference owner) { this.owner = owner; }
-        public int Count { get { return owner.attributes.Count; } }
         public ObjectId AppendAttribute(AttributeReference attribute)
         {
             ObjectId id = owner.Database.Add(attribute, owner.ObjectId);
@@ -134,7 +133,7 @@ namespace Autodesk.AutoCAD.DatabaseServices
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
 
-    public class BlockTable : DBObject, IEnumerable<ObjectId>
+    public class BlockTable : DBObject
     {
         internal List<ObjectId> records = new List<ObjectId>();
         public bool Has(string name) { return Find(name) != null; }
@@ -152,8 +151,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
             return records.Select(id => (BlockTableRecord)Database.Find(id.Handle))
                 .FirstOrDefault(r => r != null && !r.IsErased && string.Equals(r.Name, name, StringComparison.OrdinalIgnoreCase));
         }
-        public IEnumerator<ObjectId> GetEnumerator() { return records.Where(id => !id.IsErased).ToList().GetEnumerator(); }
-        IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
 
     public class BlockTableRecord : DBObject, IEnumerable<ObjectId>
@@ -193,9 +190,12 @@ namespace Autodesk.AutoCAD.DatabaseServices
         public DBObject GetObject(ObjectId id, OpenMode mode) { return id.Database.Open(id); }
         public void AddNewlyCreatedDBObject(DBObject obj, bool add) { }
         public void Commit() { ended = true; }
-        public void Abort() { if (!ended) manager.Database.Restore(snapshot); ended = true; }
         /// <summary>A transaction disposed without Commit rolls back all done since it started, nested work included.</summary>
-        public void Dispose() { Abort(); manager.End(this); }
+        public void Dispose()
+        {
+            if (!ended) manager.Database.Restore(snapshot);
+            manager.End(this);
+        }
     }
 
     public class TransactionManager
@@ -203,7 +203,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
         readonly List<Transaction> open = new List<Transaction>();
         internal TransactionManager(Database database) { Database = database; }
         internal Database Database { get; private set; }
-        public Transaction TopTransaction { get { return open.LastOrDefault(); } }
         public Transaction StartTransaction()
         {
             Transaction t = new Transaction(this, Database.Snapshot());

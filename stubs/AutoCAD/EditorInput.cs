@@ -10,7 +10,7 @@ using Autodesk.AutoCAD.DatabaseServices;
 
 namespace Autodesk.AutoCAD.EditorInput
 {
-    public enum PromptStatus { None, OK, Cancel, Error }
+    public enum PromptStatus { OK, Error }
 
     public class PromptResult
     {

@@ -42,11 +42,11 @@ namespace Autodesk.AutoCAD.Geometry
     /// <summary>A rotation about Z followed by a move: all that block references use here.</summary>
     public struct Matrix3d
     {
-        public Matrix3d(double rotation, Vector3d displacement) { Rotation = rotation; Displacement = displacement; }
-        public double Rotation { get; private set; }
-        public Vector3d Displacement { get; private set; }
+        internal Matrix3d(double rotation, Vector3d displacement) { Rotation = rotation; Displacement = displacement; }
+        internal double Rotation { get; private set; }
+        internal Vector3d Displacement { get; private set; }
         public static Matrix3d Identity { get { return new Matrix3d(0, new Vector3d(0, 0, 0)); } }
-        public Point3d Apply(Point3d p)
+        internal Point3d Apply(Point3d p)
         {
             double c = Math.Cos(Rotation), s = Math.Sin(Rotation);
             return new Point3d(p.X * c - p.Y * s + Displacement.X, p.X * s + p.Y * c + Displacement.Y, p.Z + Displacement.Z);

@@ -15,12 +15,7 @@ namespace Autodesk.AutoCAD.Runtime
     public sealed class CommandMethodAttribute : Attribute
     {
         public CommandMethodAttribute(string globalName) : this(globalName, CommandFlags.Modal) { }
-        public CommandMethodAttribute(string globalName, CommandFlags flags)
-        {
-            GlobalName = globalName;
-            Flags = flags;
-        }
+        public CommandMethodAttribute(string globalName, CommandFlags flags) { GlobalName = globalName; }
         public string GlobalName { get; private set; }
-        public CommandFlags Flags { get; private set; }
     }
 }
