@@ -330,6 +330,10 @@ Partial Public Class frmPanelBuilder
                         .TileOptionDescriptions = cTile(idx).TileOptionDescriptions
                         .Complete = cTile(idx).Complete
                         .ForeColor = cTile(idx).ForeColor
+                        .Position = cTile(idx).Position
+                        .SurfaceMaterial = cTile(idx).SurfaceMaterial
+                        .Insert = cTile(idx).Insert
+                        .Marktray = cTile(idx).Marktray
                         .BringToFront()
                         .Visible = True
                     End With
@@ -403,6 +407,7 @@ Partial Public Class frmPanelBuilder
                         .Position = cTile(idx).Position
                         .SurfaceMaterial = cTile(idx).SurfaceMaterial
                         .Insert = cTile(idx).Insert
+                        .Marktray = cTile(idx).Marktray
                         .BringToFront()
                         .Visible = True
                     End With

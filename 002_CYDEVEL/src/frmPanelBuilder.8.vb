@@ -6,7 +6,7 @@ Partial Public Class frmPanelBuilder
     ''' values to newTile_MouseDown. The handlers differ only in those enum values, so a new palette
     ''' item is wired by choosing its combination of type, surface, insert and tray.
     ''' </summary>
-    Private Sub Tile_Rail_TopArm16_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Tile_Rail_TopArm16_MouseDown(sender As Object, e As MouseEventArgs) Handles Tile_Rail_Arm16.MouseDown
         ' Only the left button starts a placement, and none starts while RunCatalog is True.
         If e.Button = Windows.Forms.MouseButtons.Left And Not RunCatalog Then
             ' The cast and Tag.ToString set two rules for every control wired to these handlers.
