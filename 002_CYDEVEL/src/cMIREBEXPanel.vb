@@ -146,7 +146,7 @@ Public Class cMIREBEXPanel
     End Property
     ReadOnly Property pHeightTotalSTR As String
         Get
-            Return ConvertPanelHeight_PH_STR(pHeightTotal)
+            Return CStr(CInt(pHeightTotal) \ 2)
         End Get
     End Property
     ReadOnly Property DoorSwing As String

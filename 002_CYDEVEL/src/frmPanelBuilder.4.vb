@@ -592,11 +592,11 @@ Partial Public Class frmPanelBuilder
                         If cPanel(0).SlidingDoorMaterial = cMIREBEXPanel.SlidingDoorMaterials.F Then
                             Sliding_DoorF62.Image = My.Resources.SlidingDoor62a
                         Else
-                            Sliding_Door62.Image = My.Resources.SlidingDoor70a
+                            Sliding_Door62.Image = My.Resources.SlidingDoor62a
                         End If
                     Case cMIREBEXPanel.PanelHeights.PH_70
                         If cPanel(0).SlidingDoorMaterial = cMIREBEXPanel.SlidingDoorMaterials.A Then
-                            Sliding_Door70.Image = My.Resources.SlidingDoor62a
+                            Sliding_Door70.Image = My.Resources.SlidingDoor70a
                         Else
                             Sliding_DoorF70.Image = My.Resources.SlidingDoor70a
                         End If

@@ -319,7 +319,7 @@ Partial Public Class frmPanelBuilder
         ' The total height is the add-on height plus the base height, and pHeightTotal is set from
         ' that same total.
         lblTotalHeight.Text = CStr(_comm.ConvertStrToInt(lblAddOnHeight.Text) + _comm.ConvertStrToInt(lblBaseHeight.Text))
-        mDeclare.cPanel(0).pHeightTotal = mPanelInfo.ConvertPanelHeight_STR_PH(lblTotalHeight.Text)
+        mDeclare.cPanel(0).pHeightTotal = CType(2 * _comm.ConvertStrToInt(lblTotalHeight.Text), cMIREBEXPanel.PanelHeights)
         cboTypes.Text = lblTotalHeight.Text
         ' panelTop must be updated before SetupPanelLevel, because Tile_Level0 is measured from
         ' it.

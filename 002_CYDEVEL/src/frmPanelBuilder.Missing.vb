@@ -5,21 +5,6 @@
 Partial Public Class frmPanelBuilder
 
 #Region "Labels (reached from Load)"
-    ''' <summary>
-    ''' Shows panel index's part number on its label when part numbers are on, else its type name;
-    ''' topCap does the same for the top cap label of panel 0. The part numbers are set by the
-    ''' callers beforehand.
-    ''' </summary>
-    Private Sub AssignPanelPartnumber(ByVal index As Integer, ByVal topCap As Boolean)
-        If topCap Then
-            lblTopcap.Text = If(boolViewPartNumber, cPanel(0).TopCapPartnumber, "")
-        ElseIf boolViewPartNumber Then
-            lblpanelout(index).Text = cPanel(index).PartNumber
-        Else
-            lblpanelout(index).Text = ConvertPanelTypes_PT_STR(cPanel(index).Type)
-        End If
-    End Sub
-
     ''' <summary>Shows a placed tile's part number as its caption when part numbers are on, else its type name.</summary>
     Private Sub AssignTilePartnumber(ByVal index As Integer)
         With cTile(index)
@@ -39,9 +24,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "issue 6: frames"
-    Private Sub SetPanelFrameHeights(ByVal index As Integer, ByVal height As cMIREBEXPanel.PanelHeights)
-        Throw New NotImplementedException("issue 6: frames")
-    End Sub
 #End Region
 
 #Region "issue 7: tiles"

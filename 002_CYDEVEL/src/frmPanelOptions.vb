@@ -308,12 +308,12 @@ Public Class frmPanelOptions
         SideCoverRecepsOption()
 
 
-        ' Checking either top cap button here unchecks optMonorail set above, since the three
-        ' share GroupBox1.
+        ' optMonorail shares GroupBox1 with the top cap buttons; a monorail frame has no top cap,
+        ' so neither is checked and optMonorail, set above, stays checked.
         If cPanel(0).TopCap <> "N" Then
             optFrameTopcapE1260.Checked = True
             frameTopCapMaterialOption()
-        Else
+        ElseIf Not cPanel(0).Monorail Then
             optFrameTopcapNone.Checked = True
         End If
 
@@ -509,7 +509,7 @@ Public Class frmPanelOptions
 
             'DOOR BEVEL
             If cPanel(0).DoorBevel = CYDEVEL.cMIREBEXPanel.DoorLeverBevel.N Then
-                optDoorLeverLock_N.Checked = True
+                optDoorLeverBevel_R.Checked = False
             ElseIf cPanel(0).DoorBevel = CYDEVEL.cMIREBEXPanel.DoorLeverBevel.R Then
                 optDoorLeverBevel_R.Checked = True
             ElseIf cPanel(0).DoorBevel = CYDEVEL.cMIREBEXPanel.DoorLeverBevel.S Then

@@ -101,11 +101,11 @@ Module mPanelInfo
 
     End Function
     ''' <summary>
-    ''' The label describes cPanel(0). E1109 reads "Bare Frame" or "Frame" depending on isBareFrame.
+    ''' The label describes a frame of type pt. E1109 reads "Bare Frame" or "Frame" depending on isBareFrame.
     ''' </summary>
     Public Function ConvertPanelTypes_PT_STR(ByVal pt As cMIREBEXPanel.PanelTypes) As String
 
-        Select Case cPanel(0).Type
+        Select Case pt
             Case cMIREBEXPanel.PanelTypes.E_NA   '--E_NA
                 Return ""
             Case cMIREBEXPanel.PanelTypes.E1109   '--E1109
