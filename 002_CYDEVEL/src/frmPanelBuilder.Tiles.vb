@@ -243,7 +243,7 @@ Partial Public Class frmPanelBuilder
                            Tile_Level8, Tile_Level9, Tile_Level10, Tile_Level11, Tile_Level12, Tile_Level13, Tile_Level14))
     End Function
 
-    ''' <summary>Tiles of the 22 to 70 series reach the floor: they also cover the raceway below level 0.</summary>
+    ''' <summary>Tiles of the 22 to 70 series reach the floor: they also cover the 6" base below level 0.</summary>
     Private Function IsFloorTile(ByVal Index As Integer) As Boolean
         Select Case cTile(Index).tHeight
             Case TelleRio.TileHeights.TH_22, TelleRio.TileHeights.TH_30, TelleRio.TileHeights.TH_38, TelleRio.TileHeights.TH_46,
@@ -277,7 +277,8 @@ Partial Public Class frmPanelBuilder
         TileFit_Text = "The tile is too tall for the space left at this level."
         If top < Outsidepanel(stackCount).Top + panelTop - TILEDRIFTALLOWANCE Then Return False
         If IsFloorTile(Index) Then
-            If bottom <> Tile_Level0 + OutsidePanel_raceway.Height Then
+            ' The 6" base below level 0: a 22" tile is a 16" one and the base.
+            If bottom <> Tile_Level0 + (TelleRio.TileHeights.TH_22 - TelleRio.TileHeights.TH_16) Then
                 TileFit_Text = "This tile reaches the floor: drop it at the bottom of the panel."
                 Return False
             End If

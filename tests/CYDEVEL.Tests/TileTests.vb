@@ -74,6 +74,15 @@ Public Class TileTests
         Return New Point(CInt(Field(Nothing, If(inside, "insidePanelLeft", "outsidePanelLeft"))), Level(n) + 4)
     End Function
 
+    Private Sub Click(ByVal menu As String, Optional ByVal tile As TelleRio = Nothing)
+        If tile IsNot Nothing Then Raise(tile, "MouseDown", New Point(5, 5), MouseButtons.Right)
+        CType(frm.GetType().GetProperty(menu, Any).GetValue(frm), ToolStripItem).PerformClick()
+    End Sub
+
+    Private Function StatusText() As String
+        Return frm.Controls.OfType(Of StatusStrip)().Single().Items(0).Text
+    End Function
+
     Private Sub PlaceFrame46()
         Raise(Ctl("Frame46"), "MouseDown", New Point(2, 2))
         Application.DoEvents()
@@ -93,5 +102,76 @@ Public Class TileTests
         Assert.Equal({Level(2), Level(3), Level(4)}, t.Select(Function(x) x.Top))
         Assert.True(t.All(Function(x) x.PanelLocation = PanelLocations.Outside And x.Left = AtLevel(1).X))
         Assert.Equal(Color.FromArgb(10, 120, 30), t(0).ButtonColor)
+    End Sub
+
+    <Fact>
+    Public Sub TilesThatDoNotFitAreRefusedWithTheirReason()
+        Drag(Ctl("tile_FaceF16"), AtLevel(2))
+        Assert.Equal("Place a frame first.", StatusText())
+        PlaceFrame46()
+        Drag(Ctl("tile_FaceF48"), AtLevel(5))
+        Assert.Equal("The tile is too tall for the space left at this level.", StatusText())
+        Drag(Ctl("tile_FaceP8"), AtLevel(1))
+        Drag(Ctl("tile_FaceF16"), AtLevel(2))
+        Assert.Equal("The tile is too tall for the space left at this level.", StatusText())
+        Drag(Ctl("tile_Face_Floor_F22"), AtLevel(3, True))
+        Assert.Equal("This tile reaches the floor: drop it at the bottom of the panel.", StatusText())
+        Drag(Ctl("tile_Face_Floor_F38"), AtLevel(4, True))
+        Dim t = Placed()
+        Assert.Equal({"E1420.08xxSteel", "E1420.38xxFabric"}, t.Select(Function(x) x.PartNumber))
+        Assert.Equal(Level(0) + 12, t(1).Bottom)
+    End Sub
+
+    <Fact>
+    Public Sub OpenTilesTakeTheirBackAlongAndDeleteRemovesTheOtherSide()
+        PlaceFrame46()
+        Drag(Ctl("tile_OpenMid16"), AtLevel(2))
+        Dim openTile = Placed().Single(Function(x) x.Type = TelleRio.TileTypes.Open)
+        Drag(openTile, AtLevel(4))
+        Dim back = Placed().Single(Function(x) x.Type = TelleRio.TileTypes.Open_Bk)
+        Assert.Equal({4S, 4S}, {openTile.Level, back.Level})
+        Assert.Equal({Level(4), Level(4)}, {openTile.Top, back.Top})
+        Assert.Equal(PanelLocations.Inside, back.PanelLocation)
+        Click("mnuDeleteTile", openTile)
+        Assert.Empty(Placed())
+        Drag(Ctl("tile_WindowMid16"), AtLevel(2))
+        Drag(Ctl("tile_WindowMid16"), AtLevel(2, True))
+        Drag(Ctl("tile_FaceP8"), AtLevel(3))
+        Click("mnuDeleteTile", Placed().First(Function(x) x.Type = TelleRio.TileTypes.Window))
+        Assert.Equal({"E1420.08xxSteel"}, Placed().Select(Function(x) x.PartNumber))
+    End Sub
+
+    <Fact>
+    Public Sub MatchCopiesTheTilesWithTheirPartsAndClearEmptiesThePanel()
+        PlaceFrame46()
+        Drag(Ctl("tile_FaceP8"), AtLevel(1, True))
+        Drag(Ctl("Tile_Mark_tray16"), AtLevel(3, True))
+        Click("mnuMatchOutToIn")
+        Click("mnuPN")
+        Click("mnuPN")
+        Dim outside = Placed().Where(Function(x) x.PanelLocation = PanelLocations.Outside)
+        Assert.Equal({"E1420.08xxSteel", "E1438.16xxTray"}, outside.Select(Function(x) x.Caption).OrderBy(Function(x) x))
+        Click("mnuMatch")
+        Assert.Equal(4, Placed().Length)
+        Click("mnuClearAll")
+        Assert.Empty(Placed())
+    End Sub
+
+    <Fact>
+    Public Sub PopupItemsChangeTheTilesPartNumberPictureAndColour()
+        PlaceFrame46()
+        Drag(Ctl("Tile_perforated_Dot16"), AtLevel(2))
+        Drag(Ctl("tile_WindowMid16"), AtLevel(4))
+        Dim dots = Placed()(0), window = Placed()(1)
+        Click("mnuInsertTile", dots)
+        Click("mnuPowerOption", window)
+        Assert.Equal({"E1442.16xxPresent", "E1415.16xxBottom"}, {dots.Caption, window.Caption})
+        Field(frm, "boolViewImgOnTile") = False
+        Click("mnuGraphic")
+        Assert.NotNull(window.Picture)
+        Drag(Ctl("tile_FaceF8"), AtLevel(5))
+        frm.Controls.OfType(Of StatusStrip)().Single().Items("picStatusBarColor").BackColor = Color.Gold
+        Click("mnuTileToDefault", Placed()(2))
+        Assert.Equal(Color.Gold, Placed()(2).ButtonColor)
     End Sub
 End Class
