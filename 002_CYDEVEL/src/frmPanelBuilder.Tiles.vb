@@ -192,7 +192,7 @@ Partial Public Class frmPanelBuilder
                     .Position = TelleRio.TilePositions.Top
             End Select
             .Type = tileType
-            If .Tag.ToString = mDeclare.Fabric Then
+            If CStr(.Tag) = mDeclare.Fabric Then
                 .ButtonColor = picStatusBarColor.BackColor
                 .ACADColor = cColor.FindACAD_Color(.ButtonColor)
             End If
@@ -338,6 +338,8 @@ Partial Public Class frmPanelBuilder
         Dragging = False
         Dim t As TelleRio = cTile(Index)
         If t.Placeable = PlacementConstants.CanPlace Then
+            ' A placed tile only clicked stays where it was and changes nothing.
+            If Not TileEvent OrElse t.Left <> t.PlacedLeft OrElse t.Top <> t.PlacedTop Then typeChanged = True
             SnapTileIntoPlace(Index, t.PanelLocation)
             If Not TileEvent Then
                 t.Place_Type = t.Type
@@ -360,7 +362,6 @@ Partial Public Class frmPanelBuilder
                     SnapTileIntoPlace(BackTileIndex, .PanelLocation)
                 End With
             End If
-            typeChanged = True
             Status_Text_Icon("", My.Resources.Button_Default)
         ElseIf Not TileEvent Then
             ClearTile(Index)
@@ -432,7 +433,7 @@ Partial Public Class frmPanelBuilder
                 TileMouseDown(e)
             Else
                 Dragging = False
-                mnuTileColor.Visible = (.Tag.ToString = mDeclare.Fabric)
+                mnuTileColor.Visible = (CStr(.Tag) = mDeclare.Fabric)
                 Select Case .Type
                     Case TelleRio.TileTypes.Open, TelleRio.TileTypes.Open_Squared, TelleRio.TileTypes.Window, TelleRio.TileTypes.Monitor_Arm, TelleRio.TileTypes.Monitor_Arm_Rail
                         mnuPowerOption.Visible = True
