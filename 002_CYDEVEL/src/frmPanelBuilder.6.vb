@@ -227,7 +227,7 @@ Partial Public Class frmPanelBuilder
                     StackOn_Text = "The total frame height cannot exceed 118"
                     Return False
                 ElseIf Not (mDeclare.cPanel(0).StackOnCount < 2) Then
-                    StackOn_Text = "A maximum of 2 stacking frames can attach to a frame''"
+                    StackOn_Text = "A maximum of 2 stacking frames can attach to a frame"
                     Return False
                 Else
                     Return True
