@@ -74,10 +74,7 @@ Partial Public Class frmPanelBuilder
             cPanel(0) = New cMIREBEXPanel With {.Type = frameType, .isBareFrame = bare, .SlidingDoorMaterial = material,
                 .pHeight = ConvertPanelHeight_STR_PH(CStr(DirectCast(sender, Control).Tag))}
             SetBaseFrameInfo(frameType, True)
-            If cPanel(0).Visible Then
-                cboTypes.Text = lblTotalHeight.Text
-                AssignPanelPartnumber(0, True)
-            End If
+            If cPanel(0).Visible Then cboTypes.Text = lblTotalHeight.Text
         Catch ex As Exception
             ' Exceptions are shown here instead of escaping the mouse handler.
             MsgBox(ex.ToString(), MsgBoxStyle.Information, "error")
