@@ -1,2 +1,0 @@
-' The tests drive one WinForms form at a time: Mono's WinForms runs on one UI thread.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
