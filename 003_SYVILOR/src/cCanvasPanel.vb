@@ -161,6 +161,21 @@ Public Class cCanvasPanel
     End Function
 
     ''' <summary>
+    ''' Stacks an add-on of height h and type t on top of the others: the count goes up and
+    ''' cPanel(count) becomes that add-on.
+    ''' </summary>
+    Public Sub Stacking_Add(ByVal h As PanelHeights, ByVal t As PanelTypes)
+        StackOnCount += 1
+        With cPanel(StackOnCount)
+            .Index = StackOnCount
+            .Type = t
+            .TypeDescription = ConvertPanelTypes_PT_STR(t)
+            .pHeight = h
+            .Visible = True
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Inches of this frame and its stack.
     ''' </summary>
     Public ReadOnly Property pHeightTotalSTR() As String

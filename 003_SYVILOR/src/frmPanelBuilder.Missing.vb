@@ -270,6 +270,7 @@ Partial Public Class frmPanelBuilder
         For i As Integer = 0 To 3
             If cPanel(i).Visible Then AssignPanelPartnumber(i, False)
         Next
+        AssignPanelPartnumber(0, True)
     End Sub
 
     Private Sub ViewImg()
@@ -367,29 +368,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "Issue 11: frames, doors, add-ons and screens"
-    Private Sub ShowPanelOption(ByVal isNew As Boolean, ByVal topcap As Boolean, ByVal x As Boolean)
-        Throw New NotImplementedException("issue 11: frames")
-    End Sub
-
-    Private Sub AssignPanelPartnumber(ByVal index As Integer, ByVal topcap As Boolean)
-        Throw New NotImplementedException("issue 11: frames")
-    End Sub
-
-    Private Function AddOnIPZ(ByVal stacking As Boolean, ByVal topScreen As Boolean, ByVal upmountScreen As Boolean) As String
-        Throw New NotImplementedException("issue 11: add-ons")
-    End Function
-
-    Private Sub AddOn_Remove()
-        Throw New NotImplementedException("issue 11: add-ons")
-    End Sub
-
-    Private Sub RemoveAllAddOns()
-        Throw New NotImplementedException("issue 11: add-ons")
-    End Sub
-
-    Private Sub ClearTileLevel()
-        Throw New NotImplementedException("issue 11: frames")
-    End Sub
 #End Region
 
 #Region "Issue 12: tiles"
