@@ -94,7 +94,7 @@ Partial Public Class frmPanelBuilder
         Else
             cPanel(0).PartNumber = FindPartNumber_Panel(frameType, cPanel(0).pHeightSTR, "xx", 0)
             AssignPanelPartnumber(0, False)
-            cPanel(0).TopTrimPartNumber = If(frameType = PanelTypes.FT118, "", FindPartNumber_TopTrim("xx"))
+            cPanel(0).TopTrimPartNumber = TopTrimPartnumber()
             AssignPanelPartnumber(0, True)
         End If
     End Sub
@@ -123,7 +123,7 @@ Partial Public Class frmPanelBuilder
         SetExFrameImage(0)
         cPanel(0).PartNumber = FindPartNumber_Panel(cPanel(0).Type, cPanel(0).pHeightSTR, "xx", 0)
         AssignPanelPartnumber(0, False)
-        cPanel(0).TopTrimPartNumber = If(cPanel(0).Type = PanelTypes.FT118, "", FindPartNumber_TopTrim("xx"))
+        cPanel(0).TopTrimPartNumber = TopTrimPartnumber()
         AssignPanelPartnumber(0, True)
         typeChanged = True
         If Not isNew And boolCatalogView Then CatalogView_Panel(0, True, "36", editOption, topcap)
@@ -178,6 +178,14 @@ Partial Public Class frmPanelBuilder
             Insidepanel(index).BackgroundImage = ResourceImage(inside)
         End With
     End Sub
+
+    ''' <summary>
+    ''' A privacy door has no top trim, and a continuous one is placed by hand in the drawing.
+    ''' </summary>
+    Private Function TopTrimPartnumber() As String
+        If cPanel(0).Type = PanelTypes.FT118 Or cPanel(0).frameTopCap = FrameTopCaps.Continuous Then Return ""
+        Return FindPartNumber_TopTrim("xx")
+    End Function
 
     Private Function ResourceImage(ByVal name As String) As Image
         Return CType(My.Resources.ResourceManager.GetObject(name, My.Resources.Culture), Image)

@@ -87,4 +87,66 @@ Public Class FrameTests
         Assert.False(Panels()(0).Visible)
         Assert.False(frm.Controls.Find("pnlType", True).Single().Visible)
     End Sub
+
+    <Fact>
+    Public Sub PrivacyDoorTakesItsDoorTypeAndNoAddOn()
+        Press("Ex_DoorF68", Choose("btnOK", "OptA"))
+        Assert.Equal("FT118.68xxA", Panels()(0).PartNumber)
+        Press("Ex_StackingFrame_1")
+        Assert.Equal(0, Panels()(0).StackOnCount)
+        Assert.Equal("A privacy door takes no add-on.", CType(Member("StatusBar"), StatusStrip).Items(0).Text)
+    End Sub
+
+    ''' <summary>
+    ''' Each kind of add-on with the part number of its choices; a window or screen tops the stack;
+    ''' closing a screen's dialog or Remove top takes the add-on off.
+    ''' </summary>
+    <Fact>
+    Public Sub AddOnsStackWithTheirPartNumbersAndComeOffAgain()
+        Press("Ex_BaseFrame_P_0", Choose("btnOK", "optA"))
+        Press("Ex_StackingFrame_2")
+        Press("Ex_TopScreen1", Choose("btnOk", "optA", "optC3"))
+        Dim p = Panels()
+        Assert.Equal({"FT111.22xx", "FT114.11xxAC3"}, {p(1).PartNumber, p(2).PartNumber})
+        Assert.Equal("FT114.11xxAC3", Text("lblPanelOut2"))
+        Assert.Equal("1", Text("lblTopScreenNumber1"))
+        Assert.Equal("57", AddOnStartHeight(2))
+
+        Press("Ex_StackingFrame_1")
+        Assert.Equal(2, p(0).StackOnCount)
+        CType(Member("mnuRemoveTop"), ToolStripMenuItem).PerformClick()
+        Assert.Equal(1, p(0).StackOnCount)
+        Assert.False(frm.Controls.Find("OutsidePanel2", True).Single().Visible)
+
+        Press("Ex_UPScreen1", Choose(""))
+        Assert.Equal(1, p(0).StackOnCount)
+        Press("Ex_UPScreen1", Choose("btnOK", "OptW"))
+        Assert.Equal("FT113.1xxGW", p(2).PartNumber)
+
+        CType(Member("mnuRemoveAll"), ToolStripMenuItem).PerformClick()
+        Assert.Equal(0, p(0).StackOnCount)
+        Press("Ex_StackingWindow2")
+        Assert.Equal("FT187.22xx", p(1).PartNumber)
+    End Sub
+
+    ''' <summary>At most three add-ons, and the frame with its add-ons stays within 90".</summary>
+    <Fact>
+    Public Sub StackingStopsAtThreeAddOnsAndNinetyInches()
+        Press("Ex_BaseFrame_P_0", Choose("btnOK", "optA"))
+        For i As Integer = 1 To 4
+            Press("Ex_StackingFrame_1")
+        Next
+        Assert.Equal(3, Panels()(0).StackOnCount)
+
+        Press("Ex_BaseFrame_P_6", Choose("btnOK", "optA"))
+        Assert.Equal(0, Panels()(0).StackOnCount)
+        Press("Ex_StackingFrame_1")
+        Press("Ex_TopScreen0", Choose("btnOk"))
+        Assert.Equal(1, Panels()(0).StackOnCount)
+        Assert.Equal("90", Panels()(0).pHeightTotalSTR)
+    End Sub
+
+    Private Function AddOnStartHeight(level As Integer) As String
+        Return CStr(frm.GetType().GetMethod("AddOnIPZ", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {level = 1, level = 2, level = 3}))
+    End Function
 End Class
