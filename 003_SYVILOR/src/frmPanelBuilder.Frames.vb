@@ -15,8 +15,8 @@ Partial Public Class frmPanelBuilder
     Private ReadOnly AddOnHeights() As PanelHeights = {PanelHeights.PH_0, PanelHeights.PH_11, PanelHeights.PH_22, PanelHeights.PH_11, PanelHeights.PH_22, PanelHeights.PH_7, PanelHeights.PH_11, PanelHeights.PH_15, PanelHeights.PH_11}
     Private ReadOnly AddOnImages() As String = {"", "StackingFrame11", "StackingFrame22", "window11", "window22", "TopScree7", "TopScree11", "TopScree15", "UpScreen11"}
     Private ReadOnly AddOnBackgrounds() As String = {"PanelFrame", "PanelFrame", "PanelFrame", "stackingWindow11", "stackingWindow22", "TopScreen7", "TopScreen11", "TopScreen15", "UpmountScreen11"}
-    ' Inches: the tallest of the PanelHeights.
-    Private Const MaxTotalHeight As Integer = 90
+    ' Inches: the max height line that pnlDesign_Paint draws.
+    Private Const MaxTotalHeight As Integer = 110
 
 #Region "Base frames and privacy doors"
     Private Sub Ex_BaseFrame_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Ex_BaseFrame_P_0.MouseDown, Ex_BaseFrame_P_1.MouseDown, Ex_BaseFrame_P_2.MouseDown, Ex_BaseFrame_P_3.MouseDown, Ex_BaseFrame_P_4.MouseDown, Ex_BaseFrame_P_5.MouseDown, Ex_BaseFrame_P_6.MouseDown
@@ -138,7 +138,9 @@ Partial Public Class frmPanelBuilder
         If topcap Then
             With cPanel(0)
                 lblTopcap.Text = If(boolViewPartNumber, .TopTrimPartNumber, .frameTopCap.ToString)
-                Dim shown As Boolean = .Visible And .TopTrimPartNumber <> ""
+                ' A screen on top of the stack takes the place of the top trim.
+                Dim top As PanelTypes = cPanel(.StackOnCount).Type
+                Dim shown As Boolean = .Visible And .TopTrimPartNumber <> "" And top <> PanelTypes.FT113 And top <> PanelTypes.FT114
                 pnlTopCap.Visible = shown
                 lblTopcap.Visible = shown
                 OutSideTopcap.Visible = shown
@@ -192,19 +194,21 @@ Partial Public Class frmPanelBuilder
     End Function
 
     ''' <summary>
-    ''' Lays the frames out in the design panel, the top add-on first, each as high as its pixel
-    ''' height, below the top trim band and above the raceway; the panel grows upward so that
-    ''' its bottom stays put. The tile levels follow the base frame.
+    ''' Lays the frames out in the design panel at two pixels an inch, the top add-on first, below
+    ''' the top trim band. A base frame's height takes in the 5" raceway below it; a privacy door
+    ''' has none. The floor lies 220 pixels (110") below the max height line that pnlDesign_Paint
+    ''' draws at 86, so the panel grows upward. The height labels and tile levels follow.
     ''' </summary>
     Private Sub SetPanelFrameHeights()
         Const topBand As Integer = 18   ' top cap label and trim
-        Const bottomBand As Integer = 28 ' raceway and the Outside/Inside captions
+        Const floor As Integer = 86 + 2 * MaxTotalHeight
+        Dim raceway As Integer = If(cPanel(0).Type = PanelTypes.FT118, 0, 10)
         Dim total As Integer = 0
         For i As Integer = 0 To cPanel(0).StackOnCount
             total += CInt(cPanel(i).pHeight)
         Next
-        pnlType.Height = topBand + total + bottomBand
-        pnlType.Top = pnlDesign.ClientSize.Height - pnlType.Height - 3
+        pnlType.Height = topBand + total + lblOutside.Height + 4
+        pnlType.Top = floor - topBand - total
 
         Dim y As Integer = topBand
         For i As Integer = 3 To 0 Step -1
@@ -213,20 +217,27 @@ Partial Public Class frmPanelBuilder
             Insidepanel(i).Visible = shown
             pnlLabel(i).Visible = shown
             If shown Then
-                Dim h As Integer = CInt(cPanel(i).pHeight)
+                Dim h As Integer = CInt(cPanel(i).pHeight) - If(i = 0, raceway, 0)
                 Outsidepanel(i).SetBounds(Outsidepanel(i).Left, y, Outsidepanel(i).Width, h)
                 Insidepanel(i).SetBounds(Insidepanel(i).Left, y, Insidepanel(i).Width, h)
                 pnlLabel(i).Top = y + (h - pnlLabel(i).Height) \ 2
                 y += h
             End If
         Next
-        OutsidePanel_raceway.Top = y
-        InsidePanel_raceway.Top = y
-        lblOutside.Top = y + 10
-        lblInside.Top = y + 10
+        OutsidePanel_raceway.Visible = raceway > 0
+        InsidePanel_raceway.Visible = raceway > 0
+        OutsidePanel_raceway.SetBounds(OutsidePanel_raceway.Left, y, OutsidePanel_raceway.Width, raceway)
+        InsidePanel_raceway.SetBounds(InsidePanel_raceway.Left, y, InsidePanel_raceway.Width, raceway)
+        lblOutside.Top = y + raceway + 2
+        lblInside.Top = y + raceway + 2
 
+        lblBaseHeight.Text = cPanel(0).pHeightSTR
+        lblAddOnHeight.Text = CStr(cPanel(0).TotalStackHeight())
+        lblTotalHeight.Text = cPanel(0).pHeightTotalSTR
+        lblNumberOfAddOn.Text = "(" & cPanel(0).StackOnCount & ")"
         panelTop = pnlDesign.Top + pnlGroup.Top + pnlType.Top
         SetupPanelLevel()
+        pnlDesign.Invalidate()
     End Sub
 
     Private Sub ClearTileLevel()
@@ -313,6 +324,7 @@ Partial Public Class frmPanelBuilder
         SetExFrameImage(index)
         SetPanelFrameHeights()
         AssignPanelPartnumber(index, False)
+        AssignPanelPartnumber(0, True)
         SetAddOnNumbers()
     End Sub
 
@@ -343,7 +355,7 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Whether the add-on of palette tag can go on top of the stack; StackOn_Text says why.
-    ''' At most three add-ons; a window or screen tops the stack; the total stays within 90".
+    ''' At most three add-ons; a window or screen tops the stack; the total stays within 110".
     ''' </summary>
     Private Function CheckOkToPlaceAddOn(ByVal tag As Integer) As Boolean
         StackOn_Text = ""
@@ -402,6 +414,7 @@ Partial Public Class frmPanelBuilder
 
         SetAddOnNumbers()
         SetPanelFrameHeights()
+        AssignPanelPartnumber(0, True)
         typeChanged = True
         pnlDesign.Refresh()
     End Sub

@@ -44,16 +44,17 @@ Public Class FrameTests
     ''' Presses the left button on a palette picture; answer gets the dialog the press opens.
     ''' </summary>
     Private Sub Press(name As String, Optional answer As Action(Of Form) = Nothing)
-        Dim handler As EventHandler = Nothing
-        handler = Sub(s, e)
-                      Dim dlg As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot frm AndAlso f.Visible)
-                      If dlg Is Nothing Then Return
-                      RemoveHandler Application.Idle, handler
-                      answer(dlg)
-                  End Sub
-        If answer IsNot Nothing Then AddHandler Application.Idle, handler
         Dim pic As Control = frm.Controls.Find(name, True).Single()
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pic, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+        Answering(answer, Sub() GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pic, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)}))
+    End Sub
+
+    Private Sub Answering(answer As Action(Of Form), act As Action)
+        Dim handler As EventHandler = Sub(s, e)
+                                          Dim dlg As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot frm AndAlso f.Visible)
+                                          If dlg IsNot Nothing AndAlso answer IsNot Nothing Then answer(dlg)
+                                      End Sub
+        AddHandler Application.Idle, handler
+        act()
         RemoveHandler Application.Idle, handler
     End Sub
 
@@ -81,7 +82,9 @@ Public Class FrameTests
         Assert.Equal("FT110.35xxJ", Panels()(0).PartNumber)
         Assert.Equal("FT110.35xxJ", Text("lblPanelOut0"))
         Assert.Equal("FT112.xxAP", Text("lblTopcap"))
-        Assert.Equal(70, frm.Controls.Find("OutsidePanel0", True).Single().Height)
+        Assert.Equal(60, frm.Controls.Find("OutsidePanel0", True).Single().Height)
+        Answering(Choose("btnOK", "optN"), AddressOf CType(Member("mnuPanelOptions"), ToolStripMenuItem).PerformClick)
+        Assert.Equal("FT110.35xxN", Text("lblPanelOut0"))
 
         Press("Ex_BaseFrame_P_5", Choose("btnCancel"))
         Assert.False(Panels()(0).Visible)
@@ -129,7 +132,7 @@ Public Class FrameTests
         Assert.Equal("FT187.22xx", p(1).PartNumber)
     End Sub
 
-    ''' <summary>At most three add-ons, and the frame with its add-ons stays within 90".</summary>
+    ''' <summary>At most three add-ons, and the frame with its add-ons stays within 110".</summary>
     <Fact>
     Public Sub StackingStopsAtThreeAddOnsAndNinetyInches()
         Press("Ex_BaseFrame_P_0", Choose("btnOK", "optA"))
@@ -140,10 +143,10 @@ Public Class FrameTests
 
         Press("Ex_BaseFrame_P_6", Choose("btnOK", "optA"))
         Assert.Equal(0, Panels()(0).StackOnCount)
+        Press("Ex_StackingFrame_2")
         Press("Ex_StackingFrame_1")
-        Press("Ex_TopScreen0", Choose("btnOk"))
         Assert.Equal(1, Panels()(0).StackOnCount)
-        Assert.Equal("90", Panels()(0).pHeightTotalSTR)
+        Assert.Equal("101", Text("lblTotalHeight"))
     End Sub
 
     Private Function AddOnStartHeight(level As Integer) As String
