@@ -185,9 +185,9 @@ Public Class frmBaseFrameOptions
     End Sub
 
     Private Sub lstTopCapType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstTopCapType.SelectedIndexChanged
-        ' This also fires while FillTopCapTypeList sets the type index. Index 1 limits the
-        ' material to Painted.
-        If cPanel(0).frameTopCap = cCanvasPanel.FrameTopCaps.Continuous Or optTopCapC.Checked Then
+        ' This also fires while FillTopCapTypeList sets the type index. In the continuous list,
+        ' index 1 (Architectural) limits the material to Painted.
+        If optTopCapC.Checked Then
             lstTopCapMaterial.Items.Clear()
             If lstTopCapType.SelectedIndex = 1 Then
                 lstTopCapMaterial.Items.Add("Painted")

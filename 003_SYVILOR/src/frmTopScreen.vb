@@ -84,6 +84,8 @@ Public Class frmTopScreen
         ElseIf cPanel(index).TopCapMaterial = cCanvasPanel.FrameTopCapMaterials.A Then
             optA.Checked = True
         End If
+        ' The standard cap's glass limit holds from the start.
+        optP_Click(optP, EventArgs.Empty)
     End Sub
 
     ''' <summary>
