@@ -68,20 +68,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "issue 8: .pty files"
-    ''' <summary>The INI names the last type even when it was never saved, so a missing file only fails.</summary>
-    Private Function Load_PTY(ByVal ptyFilePath As String) As Boolean
-        If Not IO.File.Exists(ptyFilePath) Then Return False
-        Throw New NotImplementedException("issue 8: .pty files")
-    End Function
-    Private Sub SaveFiles()
-        Throw New NotImplementedException("issue 8: .pty files")
-    End Sub
-    Private Function SaveAs() As Boolean
-        Throw New NotImplementedException("issue 8: .pty files")
-    End Function
-    Private Function IsFileOpened(ByVal fileName As String) As Boolean
-        Throw New NotImplementedException("issue 8: .pty files")
-    End Function
 #End Region
 
 #Region "issue 9: catalog view and property grids"
