@@ -157,7 +157,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Function ReadSifData(ByVal read As Func(Of String, String), ByVal head As String, ByVal body As String,
                                  ByVal tag As String, ByVal levels() As Integer) As SifData
-        Dim d As SifData
+        Dim d As New SifData
         d.PD = read(head & tag & "PD")
         d.PL = read(head & tag & "PL")
         d.WT = read(head & tag & "WT")
