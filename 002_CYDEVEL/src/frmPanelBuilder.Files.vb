@@ -1,5 +1,4 @@
 Imports PBComm.cSifDataStructure
-Imports DragButton.PBDragButton
 
 ''' <summary>
 ''' The panel type files (.pty): Load_PTY reads back what Save_PTY (frmPanelBuilder.5.vb) writes,
@@ -32,8 +31,9 @@ Partial Public Class frmPanelBuilder
             If r("Panels", pan & "_Visible") <> "True" Then Continue For
             Dim pType = ConvertPanelType_STR_PT(num("Panels", k & "Type"))
             Dim pHeight = ConvertPanelHeight_STR_PH(r("Panels", pan & "_pHeightSTR"))
-            ' An add-on takes its slot the way the stacking frame's click gives it one.
-            If pan > 0 Then cPanel(0).Stacking_Add(pHeight, pType)
+            ' The base frame starts afresh as a placed one does; an add-on takes its slot the way
+            ' the stacking frame's click gives it one.
+            If pan = 0 Then cPanel(0) = New cMIREBEXPanel Else cPanel(0).Stacking_Add(pHeight, pType)
             With cPanel(pan)
                 .Index = pan
                 .Type = pType
@@ -61,7 +61,6 @@ Partial Public Class frmPanelBuilder
                 cPanel(0).FrameTopCapMaterial = CType(num("Panels", "Top Cap Type"), cMIREBEXPanel.FrameTopCapMaterials)
                 SetBaseFrameInfo(pType)
             Else
-                cPanel(pan).PartNumber = FindPartNumber_Panel(pType, cPanel(pan).pHeightSTR, "xx", pan)
                 Addon_Added(pan)
             End If
             ' The options come after the frame is drawn, so nothing the drawing resets is lost.
@@ -75,10 +74,9 @@ Partial Public Class frmPanelBuilder
             End With
         Next
 
+        AssignPanelPartnumber(0, True)
         With cPanel(0)
             If .Visible AndAlso .TopCap <> "N" Then
-                .TopCapPartnumber = FindPartNumber_TopTrim("xx")
-                AssignPanelPartnumber(0, True)
                 .TopTrimOptionComplete = r("Panels", "0_trON_Complete") = "True"
                 .TopTrimON_Counter = num("Panels", "0_0_trON_Counter")
                 .TopTrim_Gtable_Counter = num("Panels", "0_trGtable_Counter")
@@ -88,7 +86,6 @@ Partial Public Class frmPanelBuilder
                 g = If(.TopTrim_Gtable_Counter > 0, .TopTrim_Gtable_Counter + 1, 0)
                 .TopTrimOption = ReadSifData(Function(key) r("Panels", key), "0_" & g & "_", "0_", "tr", .TopTrimON_Level)
                 picTopTrimOption.Image = If(.TopTrimOptionComplete, My.Resources.Complete, My.Resources.Incomplete)
-                pnlTopCap.Visible = True
             End If
         End With
 
@@ -110,22 +107,12 @@ Partial Public Class frmPanelBuilder
                 .ACADColor = r("Tiles", k & "tColor_ACAD")
                 .StackOnLevel = CShort(num("Tiles", k & "tStackOnLevel"))
                 .Level = CShort(num("Tiles", k & "tLevel"))
-                .PanelLocation = ConvertLocation_STR_PL(r("Tiles", k & "tLocationSTR"))
-                .Left = If(.PanelLocation = PanelLocations.InsidePanel, insidePanelLeft, outsidePanelLeft)
-                .Top = TileLevelTop(.Level)
-                .PlacedLeft = .Left
-                .PlacedTop = .Top
-                .PlacedLevel = .Level
-                .PlacedLocation = .PanelLocation
-                .Placeable = PlacementConstants.CanPlace
-                .Placed = True
+                SnapTileIntoPlace(pan, ConvertLocation_STR_PL(r("Tiles", k & "tLocationSTR")))
                 .TileON_Counter = num("Tiles", k & "tONCounter")
                 .GTable_Counter = num("Tiles", k & "tGtableCounter")
                 .TileON_Level = ReadLevels(.GTable_Counter, Function(i) num("Tiles", k & i & "_tONGtableCounter"))
                 .sifData = ReadSifData(Function(key) r("Tiles", key), k, k, "t", .TileON_Level)
                 .Complete = r("Tiles", k & "tComplete") = "True"
-                .PartNumber = FindPartNumber_Tile(pan, .HeightSTR, "xx")
-                .BringToFront()
                 .Visible = True
             End With
             AssignTilePartnumber(pan)
@@ -178,13 +165,6 @@ Partial Public Class frmPanelBuilder
             Next
         Next
         Return d
-    End Function
-
-    ''' <summary>The screen top of a tile on level (1 is the lowest), as SetupPanelLevel lays them out.</summary>
-    Private Function TileLevelTop(ByVal level As Integer) As Integer
-        Dim tops() As Integer = {Tile_Level0, Tile_Level1, Tile_Level2, Tile_Level3, Tile_Level4, Tile_Level5, Tile_Level6, Tile_Level7,
-                                 Tile_Level8, Tile_Level9, Tile_Level10, Tile_Level11, Tile_Level12, Tile_Level13, Tile_Level14}
-        Return tops(Math.Max(0, Math.Min(14, level)))
     End Function
 
     ''' <summary>The file name of a path written with either slash ("C:\P\46A.pty" gives "46A.pty").</summary>

@@ -1,8 +1,3 @@
-Imports System.Reflection
-
-' The form tests share the program's globals (mDeclare), so they must not run side by side.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>The panel type files and the two toolbars, driven through the form as the program starts it.</summary>
 Public Class FileTests
     Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
@@ -65,6 +60,56 @@ Public Class FileTests
     Private Shared Function List(ByVal frm As Form) As ListBox
         Return CType(Part(frm, "lstTypesList"), ListBox)
     End Function
+
+    ''' <summary>Drags a tile from the palette onto a side (outsidePanelLeft/insidePanelLeft) at a level.</summary>
+    Private Shared Sub Drop(ByVal frm As Form, ByVal palette As String, ByVal side As String, ByVal level As Integer)
+        Dim pal As Control = frm.Controls.Find(palette, True).Single()
+        Dim at As Point = pal.PointToClient(frm.PointToScreen(New Point(CInt(Declared(side).GetValue(Nothing)), CInt(Declared("Tile_Level" & level).GetValue(Nothing)))))
+        Run(pal, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Run(pal, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, at.X, at.Y, 0))
+        Run(pal, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0))
+    End Sub
+
+    ''' <summary>What the panel holds: each frame, and each placed tile with level, side, part number, colour and first option.</summary>
+    Private Shared Function Snapshot() As String()
+        Dim frames = CType(Declared("cPanel").GetValue(Nothing), CYDEVEL.cMIREBEXPanel())
+        Dim tiles = CType(Declared("cTile").GetValue(Nothing), CYDEVEL.TelleRio())
+        Return frames.Where(Function(f) f IsNot Nothing AndAlso f.Visible).Select(Function(f) $"{f.Type} {f.pHeight} {f.PartNumber}").Concat(
+               tiles.Where(Function(t) t IsNot Nothing AndAlso t.Placed).Select(Function(t) $"{t.Index} {t.Level} {t.StackOnLevel} {t.PanelLocation} {t.PartNumber} {t.ButtonColor.ToArgb()} {t.sifData.ONs(1, 1)}")).ToArray()
+    End Function
+
+    ''' <summary>A type with a frame, an add-on and tiles is saved, cleared by New and opened from the list as it was.</summary>
+    <Fact>
+    Public Sub ASavedTypeOpensAsItWasSaved()
+        Dim frm As Form = StartOn(True)
+        Try
+            frm.GetType().GetField("boolCatalogView", Any).SetValue(frm, False)
+            Run(frm.Controls.Find("Frame46", True).Single(), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            ' The add-on through the calls of the stacking frame's click, short of its catalog view.
+            Dim frames = CType(Declared("cPanel").GetValue(Nothing), CYDEVEL.cMIREBEXPanel())
+            frames(0).Stacking_Add(CYDEVEL.cMIREBEXPanel.PanelHeights.PH_16, CYDEVEL.cMIREBEXPanel.PanelTypes.E1112)
+            frames(1).Index = 1
+            Run(frm, "Addon_Added", 1)
+            CType(Part(frm, "picStatusBarColor"), ToolStripItem).BackColor = Color.FromArgb(10, 20, 30)
+            Drop(frm, "tile_FaceF16", "outsidePanelLeft", 2)
+            Drop(frm, "tile_FaceP8", "outsidePanelLeft", 3)
+            Drop(frm, "Tile_Rail8", "insidePanelLeft", 6)
+            Dim saved As String() = Snapshot()
+            Assert.Equal(5, saved.Length)
+            Assert.Contains(saved, Function(t) t.Contains(Color.FromArgb(10, 20, 30).ToArgb().ToString()))
+
+            CType(Part(frm, "cboTypes"), ComboBox).Text = "62A"
+            Press(frm, "btSave")
+            Press(frm, "btNew")
+            Assert.Empty(Snapshot())
+            List(frm).SelectedItem = "62A.pty"
+            Run(List(frm), "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal(saved, Snapshot())
+            Assert.Equal("62A", CType(Part(frm, "cboTypes"), ComboBox).Text)
+        Finally
+            Finish(frm)
+        End Try
+    End Sub
 
     <Fact>
     Public Sub AMissingFileIsRefused()
