@@ -10,6 +10,8 @@ Partial Public Class frmPanelBuilder
     ''' Opens a panel type: clears the panel, places the saved frame, its add-ons and tiles with
     ''' their options and colours, and takes the file's colour table. False when the file is not
     ''' there (the INI names the last type even when it was never saved).
+    ''' The heights in [Panels] follow from the frames; of [PanelBuilder Info] only the description
+    ''' is the type's, the rest tells which program wrote the file, and the type's name is the file's.
     ''' </summary>
     Private Function Load_PTY(ByVal ptyFilePath As String) As Boolean
         If Not IO.File.Exists(ptyFilePath) Then Return False

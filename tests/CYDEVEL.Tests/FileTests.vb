@@ -74,7 +74,7 @@ Public Class FileTests
     Private Shared Function Snapshot() As String()
         Dim frames = CType(Declared("cPanel").GetValue(Nothing), CYDEVEL.cMIREBEXPanel())
         Dim tiles = CType(Declared("cTile").GetValue(Nothing), CYDEVEL.TelleRio())
-        Return frames.Where(Function(f) f IsNot Nothing AndAlso f.Visible).Select(Function(f) $"{f.Type} {f.pHeight} {f.PartNumber}").Concat(
+        Return frames.Where(Function(f) f IsNot Nothing AndAlso f.Visible).Select(Function(f) $"{f.Type} {f.pHeight} {f.PartNumber} {f.TopCapPartnumber} {f.TopTrimOption.PD}").Concat(
                tiles.Where(Function(t) t IsNot Nothing AndAlso t.Placed).Select(Function(t) $"{t.Index} {t.Level} {t.StackOnLevel} {t.PanelLocation} {t.PartNumber} {t.ButtonColor.ToArgb()} {t.sifData.ONs(1, 1)}")).ToArray()
     End Function
 
@@ -90,6 +90,11 @@ Public Class FileTests
             frames(0).Stacking_Add(CYDEVEL.cMIREBEXPanel.PanelHeights.PH_16, CYDEVEL.cMIREBEXPanel.PanelTypes.E1112)
             frames(1).Index = 1
             Run(frm, "Addon_Added", 1)
+            ' A top cap with the options a catalog without any gives it (Save_PTY keys their data oddly).
+            frames(0).TopCap = "E1260"
+            frames(0).FrameTopCapMaterial = CYDEVEL.cMIREBEXPanel.FrameTopCapMaterials.A
+            GetType(CYDEVEL.cPBHEI).Assembly.GetType("CYDEVEL.mTile").GetMethod("IncompleteOptions").Invoke(Nothing, {0, True, True})
+            Run(frm, "AssignPanelPartnumber", 0, True)
             CType(Part(frm, "picStatusBarColor"), ToolStripItem).BackColor = Color.FromArgb(10, 20, 30)
             Drop(frm, "tile_FaceF16", "outsidePanelLeft", 2)
             Drop(frm, "tile_FaceP8", "outsidePanelLeft", 3)
@@ -111,12 +116,19 @@ Public Class FileTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A type whose file is gone opens nothing: neither the one the INI names at the start (saved
+    ''' at close even when never saved) nor one listed and then deleted. The start is unregistered,
+    ''' so Save is off.
+    ''' </summary>
     <Fact>
     Public Sub AMissingFileIsRefused()
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(Path.Combine(dir, "CYDEVEL.ini"), "[CYDEVEL]" & vbLf & "Current Selected Type=Gone" & vbLf)
         Dim frm As Form = StartOn(False, "46A.pty")
         Try
+            Assert.False(CType(Part(frm, "btSave"), ToolStripItem).Enabled)
             File.Delete(Path.Combine(dir, "46A.pty"))
-            Assert.False(CBool(frm.GetType().GetMethod("Load_PTY", Any).Invoke(frm, {Path.Combine(dir, "46A.pty")})))
             CType(Part(frm, "cboTypes"), ComboBox).Text = "46A"
             List(frm).SelectedIndex = 0
             Run(List(frm), "OnDoubleClick", EventArgs.Empty)
