@@ -184,6 +184,8 @@ Partial Public Class frmPanelBuilder
     ''' open type is saved over; Save_PTY asks before replacing any other type.
     ''' </summary>
     Private Sub SaveFiles()
+        ' Saving needs registration, also when the close prompt or Enter asks for it.
+        If Not PMRegistered Then Exit Sub
         If cboTypes.Text = "" Then
             SaveAs()
             Exit Sub
@@ -195,6 +197,7 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>Asks for a file name and saves the type under it; False when cancelled or not saved.</summary>
     Private Function SaveAs() As Boolean
+        If Not PMRegistered Then Return False
         Using dlg As New SaveFileDialog
             dlg.DefaultExt = "pty"
             dlg.Title = "Save PTY File As"
