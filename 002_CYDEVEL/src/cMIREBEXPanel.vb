@@ -131,10 +131,10 @@ Public Class cMIREBEXPanel
     Public TopTrim_Gtable_Counter As Integer
     Public FrameON_Level() As Integer
     Public TopTrimON_Level() As Integer
-    Public FrameOptions As String = ""
-    Public FrameOptionDescriptions As String = ""
-    Public TopTrimOptions As String = ""
-    Public TopTrimOptiondescriptions As String = ""
+    Public Property FrameOptions As String = ""
+    Public Property FrameOptionDescriptions As String = ""
+    Public Property TopTrimOptions As String = ""
+    Public Property TopTrimOptiondescriptions As String = ""
 
     ''' <summary>Number of stacking frames on this (base) frame, 0 to 2.</summary>
     Public Property StackOnCount As Integer

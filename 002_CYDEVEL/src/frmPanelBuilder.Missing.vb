@@ -31,18 +31,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "issue 9: catalog view and property grids"
-    Private Sub UpdateFrameProperty(ByVal index As Integer, ByVal topCap As Boolean)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-    Private Sub ShowPropertyWindow(ByVal topCap As Boolean, ByVal isTile As Boolean)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-    Private Sub PropertyWindowUpdtated(ByVal topCap As Boolean, ByVal isTile As Boolean)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-    Private Sub UpdatePadProperty(ByVal index As Integer)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
 #End Region
 
 #Region "issue 10: print"
