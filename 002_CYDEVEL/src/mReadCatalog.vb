@@ -35,13 +35,14 @@ Module mReadCatalog
     ''' Parses the reply (PN PD PL WT PZ IM CG VO, then per group a header G0=, G1=... and its options
     ''' PO OG ON OD OL) onto the part. Groups and options are 1-based in the arrays. An option "?" or
     ''' "??" is left to answer and makes the part incomplete. An empty reply (part not found) cancels
-    ''' a new selection; when editing, a reply with no options leaves the part as it was.
+    ''' a new selection and clears an edited part; when editing, a found part with no options
+    ''' leaves the part as it was.
     ''' </summary>
     Private Sub ReadCatalogReply(ByVal index As Integer, ByVal lines() As String, ByVal isFrame As Boolean, ByVal edition As Boolean, ByVal topCap As Boolean)
         Dim optionCount As Integer = lines.Count(Function(l) UCase(l).StartsWith("PO="))
         Dim groupCount As Integer = lines.Count(Function(l) l Like "[Gg]#=*")
         If edition Then
-            If optionCount = 0 Then Exit Sub
+            If optionCount = 0 And lines.Length > 0 Then Exit Sub
         ElseIf lines.Length = 0 Then
             If Not isFrame Then IncompleteOptions(index, False, False)
             Cancel = True

@@ -320,36 +320,18 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Sub UpdateFrameProperty(ByVal index As Integer, ByVal topcap As Boolean)
         If Not cPanel(index).Visible Then Exit Sub
+        ShowPropertyWindow(topcap, False)
         If topcap Then
             ToptrimPropertyGrid.SelectedObject = cPanel(0)
             ToptrimPropertyGrid.Refresh()
         Else
-            ElementPropertyGrid.SelectedObject = cPanel(index)
-            ElementPropertyGrid.Refresh()
+            PanelPropertyGrid.SelectedObject = cPanel(index)
+            PanelPropertyGrid.Refresh()
         End If
     End Sub
 #End Region
 
 #Region "Issue 9: catalog view and property grids"
-    Private Sub CatalogView_Panel(ByVal index As Integer, Optional ByVal catalogView As Boolean = True, Optional ByVal panelWidth As String = "36", Optional ByVal editOption As Boolean = False, Optional ByVal topcap As Boolean = False)
-        Throw New NotImplementedException("issue 9: catalog view")
-    End Sub
-
-    Private Sub ShowPropertyWindow(ByVal topcap As Boolean, ByVal tile As Boolean)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-
-    Private Sub PropertyWindowUpdtated(ByVal topcap As Boolean, ByVal tile As Boolean)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-
-    Private Sub UpdatePadProperty(ByVal index As Integer)
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
-
-    Private Sub UpdateToptrimProperty()
-        Throw New NotImplementedException("issue 9: property grids")
-    End Sub
 #End Region
 
 #Region "Issue 10: print"

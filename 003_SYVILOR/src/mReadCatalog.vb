@@ -147,11 +147,14 @@ Module mReadCatalog
                     IncompleteOptions(Index, False, False)
                 End If
                 Cancel = True
+                sr.Close() : System.IO.File.Delete(sTempfilenameX) : System.IO.File.Delete(sTempFileNameY)
                 Exit Sub
             End If
         Else
-            ' When editing, a part with no options leaves the item's stored data unchanged.
-            If iOptions = 0 Then
+            ' When editing, a part with no options leaves the item's stored data unchanged; a part
+            ' not found (empty reply) clears it.
+            If iOptions = 0 And sr.Peek <> -1 Then
+                sr.Close() : System.IO.File.Delete(sTempfilenameX) : System.IO.File.Delete(sTempFileNameY)
                 Exit Sub
             End If
         End If
@@ -266,6 +269,7 @@ Module mReadCatalog
                     ReDim .TopTrimOption.OLs(iGTables, iOptions)
 
                     ' Loops start at 1 to match the 1-based indexing used while parsing.
+                    If iOptions > 0 Then .TopTrimOptionComplete = True
                     For IGTCounter As Integer = 1 To .TopTrim_Gtable_Counter
                         .TopTrimON_Level(IGTCounter) = iONLevel(IGTCounter)
                         For IOptNumber = 1 To .TopTrimON_Level(IGTCounter)
@@ -273,11 +277,7 @@ Module mReadCatalog
                             .TopTrimOption.ONs(IGTCounter, IOptNumber) = sOn(IGTCounter, IOptNumber)
 
                             ' need to see if option is complete or not, this is for the unknown option catalog part number.
-                            If .TopTrimOption.ONs(IGTCounter, IOptNumber) = "??" Or .TopTrimOption.ONs(IGTCounter, IOptNumber) = "?" Then
-                                .TopTrimOptionComplete = False
-                            Else
-                                .TopTrimOptionComplete = True
-                            End If
+                            If .TopTrimOption.ONs(IGTCounter, IOptNumber) = "??" Or .TopTrimOption.ONs(IGTCounter, IOptNumber) = "?" Then .TopTrimOptionComplete = False
                             .TopTrimOption.ODs(IGTCounter, IOptNumber) = sOD(IGTCounter, IOptNumber)
                             .TopTrimOption.OGs(IGTCounter, IOptNumber) = sOG(IGTCounter, IOptNumber)
                             .TopTrimOption.OLs(IGTCounter, IOptNumber) = sOL(IGTCounter, IOptNumber)
@@ -309,6 +309,7 @@ Module mReadCatalog
                     ReDim .sifData.OLs(iGTables, iOptions)
                     ' With no groups, the loops are skipped and the option strings stay empty.
                     If .GTable_Counter > 0 Then
+                        If iOptions > 0 Then .Complete = True
                         For IGTCounter As Integer = 1 To .GTable_Counter
                             .FrameON_Level(IGTCounter) = iONLevel(IGTCounter)
                             For IOptNumber = 1 To .FrameON_Level(IGTCounter)
@@ -316,11 +317,7 @@ Module mReadCatalog
                                 .sifData.ONs(IGTCounter, IOptNumber) = sOn(IGTCounter, IOptNumber)
 
                                 ' need to see if option is complete or not, this is for the unknown option catalog part number.
-                                If .sifData.ONs(IGTCounter, IOptNumber) = "??" Or .sifData.ONs(IGTCounter, IOptNumber) = "?" Then
-                                    .Complete = False
-                                Else
-                                    .Complete = True
-                                End If
+                                If .sifData.ONs(IGTCounter, IOptNumber) = "??" Or .sifData.ONs(IGTCounter, IOptNumber) = "?" Then .Complete = False
                                 .sifData.ODs(IGTCounter, IOptNumber) = sOD(IGTCounter, IOptNumber)
                                 .FrameOptions = .FrameOptions + sOn(IGTCounter, IOptNumber) + " "
                                 .FrameOptionDescriptions = .FrameOptionDescriptions + sOD(IGTCounter, IOptNumber) + " "
@@ -353,17 +350,14 @@ Module mReadCatalog
                 ReDim .sifData.OLs(iGTables, iOptions)
 
                 If .GTable_Counter > 0 Then
+                    If iOptions > 0 Then .Complete = True
                     For IGTCounter As Integer = 1 To .GTable_Counter
                         .TileON_Level(IGTCounter) = iONLevel(IGTCounter)
                         For IOptNumber = 1 To iONLevel(IGTCounter)
                             .sifData.OGs(IGTCounter, IOptNumber) = sOG(IGTCounter, IOptNumber)
                             .sifData.ONs(IGTCounter, IOptNumber) = sOn(IGTCounter, IOptNumber)
                             ' need to see if option is complete or not, this is for the unknown option catalog part number.
-                            If .sifData.ONs(IGTCounter, IOptNumber) = "??" Or .sifData.ONs(IGTCounter, IOptNumber) = "?" Then
-                                .Complete = False
-                            Else
-                                .Complete = True
-                            End If
+                            If .sifData.ONs(IGTCounter, IOptNumber) = "??" Or .sifData.ONs(IGTCounter, IOptNumber) = "?" Then .Complete = False
 
                             .sifData.ODs(IGTCounter, IOptNumber) = sOD(IGTCounter, IOptNumber)
                             .sifData.OLs(IGTCounter, IOptNumber) = sOL(IGTCounter, IOptNumber)
