@@ -1,7 +1,5 @@
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Catalog View and Properties of frames and tiles, through the builder as mMain starts it,
 ''' answered from the stand-in's Catalog.txt.
