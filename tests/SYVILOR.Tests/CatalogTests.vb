@@ -35,30 +35,42 @@ Public Class CatalogTests
         Return g.SelectedObject
     End Function
 
+    ''' <summary>Runs act and answers the dialog it opens with the radio button choice and OK.</summary>
+    Private Shared Sub Answer(frm As Form, choice As String, act As Action)
+        Dim handler As EventHandler = Sub(s, e)
+                                          Dim dlg As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot frm AndAlso f.Visible)
+                                          If dlg Is Nothing Then Exit Sub
+                                          CType(Ctl(dlg, choice), RadioButton).Checked = True
+                                          CType(Ctl(dlg, "btnOK"), Button).PerformClick()
+                                      End Sub
+        AddHandler Application.Idle, handler
+        act()
+        RemoveHandler Application.Idle, handler
+    End Sub
+
     ''' <summary>
-    ''' Catalog View on a base frame shows its description and price from the catalog, Properties the
-    ''' frame and its options; a frame not in the catalog is reported.
+    ''' Catalog View on a placed base frame shows its description and price from the catalog,
+    ''' Properties the frame and its options; options that give a part not in the catalog are reported.
     ''' </summary>
     <Fact>
     Public Sub CatalogViewShowsTheFramesCatalogDataAndReportsAnUnknownOne()
         Dim frm As Form = StartBuilder()
         Try
-            Dim frame As Object = Item(frm, "cPanel", 0)
-            frame.Type = SYVILOR.cCanvasPanel.PanelTypes.FT110
-            frame.pHeight = SYVILOR.cCanvasPanel.PanelHeights.PH_42
-            frame.PartNumber = "FT110.42xxN"
-            frame.Visible = True
+            frm.GetType().GetField("boolCatalogView", Flags).SetValue(frm, True)
+            Answer(frm, "optN", Sub() GetType(Control).GetMethod("OnMouseDown", Flags).Invoke(Ctl(frm, "Ex_BaseFrame_P_0"), {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)}))
             Click(frm, "mnuCatalogView_Panel")
             Dim part As Object = Grid(frm, "PanelPropertyGrid")
-            Assert.Equal("Base frame, 42""h, no base power", part.Description)
-            Assert.Equal("420.00", part.ListPrice)
+            Assert.Equal("Base frame, 35""h, no base power", part.Description)
+            Assert.Equal("395.00", part.ListPrice)
             Click(frm, "mnuProperties")
+            Assert.Equal("FT110.35xxN", Grid(frm, "PanelPropertyGrid").PartNumber)
             Assert.Equal("?? ", Grid(frm, "PanelPropertyGrid").FrameOptions)
 
-            frame.PartNumber = "FT110.90xxN"
+            Answer(frm, "optR", Sub() Click(frm, "mnuPanelOptions"))
             Click(frm, "mnuCatalogView_Panel")
-            Assert.Equal("FT110.90xxN is not in the catalog", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
+            Assert.Equal("FT110.35xxR is not in the catalog", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
         Finally
+            frm.GetType().Assembly.GetType("SYVILOR.mDeclare").GetField("typeChanged").SetValue(Nothing, False)
             frm.Close()
         End Try
     End Sub
