@@ -528,7 +528,7 @@ Partial Public Class frmPanelBuilder
             End Select
 
             Select Case cTile(Tag).Type
-                Case CanvasTile.TileTypes.Lower_Power_Data_Painted, CanvasTile.TileTypes.Lower_Power_Data_FabricR, CanvasTile.TileTypes.Lower_Power_Credenza_Height_Fabric, CanvasTile.TileTypes.Lower_Power_Credenza_Height_FabricR, CanvasTile.TileTypes.Lower_Power_Credenza_Height_Painted,
+                Case CanvasTile.TileTypes.Lower_Power_Data_Painted, CanvasTile.TileTypes.Lower_Power_Data_Fabric, CanvasTile.TileTypes.Lower_Power_Data_FabricR, CanvasTile.TileTypes.Lower_Power_Credenza_Height_Fabric, CanvasTile.TileTypes.Lower_Power_Credenza_Height_FabricR, CanvasTile.TileTypes.Lower_Power_Credenza_Height_Painted,
                                             CanvasTile.TileTypes.Upper_Power_Data_fabric, CanvasTile.TileTypes.Upper_Power_Data_fabricR
                     mnuPowerOption.Visible = True
                 Case Else

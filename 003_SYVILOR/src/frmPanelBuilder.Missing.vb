@@ -371,21 +371,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "Issue 12: tiles"
-    Private Function CheckTileStackOnLevel(ByVal index As Integer) As Short
-        Throw New NotImplementedException("issue 12: tiles")
-    End Function
-
-    Private Sub SnapTileIntoPlace(ByVal index As Integer, ByVal location As PanelLocations)
-        Throw New NotImplementedException("issue 12: tiles")
-    End Sub
-
-    Private Sub AssignTilePartnumber(ByVal index As Integer)
-        Throw New NotImplementedException("issue 12: tiles")
-    End Sub
-
-    Private Sub AssignTileImage(ByVal index As Integer)
-        Throw New NotImplementedException("issue 12: tiles")
-    End Sub
 #End Region
 
 #Region "Issue 13: .pty and .msb files"
