@@ -112,6 +112,39 @@ Public Class FrameTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Add-ons stack on top and raise the total; 86" with two add-ons reaches 118" and a third is
+    ''' refused; Remove takes the top one off and Remove All the rest.
+    ''' </summary>
+    <Fact>
+    Public Sub AddOnsAreAddedAndRemoved()
+        Dim frm As Form = StartBuilder()
+        Try
+            Press(Ctl(frm, "Frame86"))
+            Dim typeTop As Integer = Ctl(frm, "pnlType").Top
+            Press(Ctl(frm, "StackingFrame"))
+            Assert.Equal("E1112.xx", Ctl(frm, "lblPanelOut1").Text)
+            Assert.Equal("102", Ctl(frm, "lblTotalHeight").Text)
+            Assert.Equal(typeTop - 32, Ctl(frm, "pnlType").Top)
+            Assert.Equal(Ctl(frm, "OutsidePanel0").Top - 32, Ctl(frm, "OutsidePanel1").Top)
+            Press(Ctl(frm, "StackingFrame"))
+            Press(Ctl(frm, "StackingFrame"))
+            Assert.Equal(2, Frame(frm, 0).StackOnCount)
+            Assert.Equal("118", Ctl(frm, "lblTotalHeight").Text)
+            Assert.Contains("cannot exceed", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
+
+            CType(frm.GetType().GetProperty("mnuRemoveTop", Flags).GetValue(frm), ToolStripMenuItem).PerformClick()
+            Assert.Equal("102", Ctl(frm, "lblTotalHeight").Text)
+            Assert.Equal("102", Frame(frm, 0).pHeightTotalSTR)
+            Assert.False(Ctl(frm, "OutsidePanel2").Visible)
+            CType(frm.GetType().GetProperty("mnuRemoveAll", Flags).GetValue(frm), ToolStripMenuItem).PerformClick()
+            Assert.Equal(0, Frame(frm, 0).StackOnCount)
+            Assert.Equal(typeTop, Ctl(frm, "pnlType").Top)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>A second frame is refused while one is placed, and a right click places none.</summary>
     <Fact>
     Public Sub AFrameCannotBePlacedOnAPlacedFrame()
