@@ -77,6 +77,7 @@ Public Class CatalogTests
             tile.tHeight = CYDEVEL.TelleRio.TileHeights.TH_16
             tile.SurfaceMaterial = CYDEVEL.TelleRio.TileSurfaceMaterial.Fabric
             tile.PartNumber = "E1420.16xxFabric"
+            frm.GetType().Assembly.GetType("CYDEVEL.mTile").GetField("IntcurrentTile").SetValue(Nothing, 0S)
             Click(frm, "mnuCatalogView_Tile")
             Assert.Equal("Face tile, fabric, 16""h", Grid(frm, "ElementPropertyGrid").Description)
             Assert.False(tile.Complete)

@@ -89,6 +89,7 @@ Public Class CatalogTests
             tile.TileHeight = SYVILOR.CanvasTile.TileHeights.TH_37
             tile.SurfaceMaterial = SYVILOR.CanvasTile.TileSurfaceMaterial.T
             tile.PartNumber = "FT181.37xxT"
+            frm.GetType().Assembly.GetType("SYVILOR.mTileInfo").GetField("IntcurrentTile").SetValue(Nothing, 0S)
             Click(frm, "mnuCatalogView_Tile")
             Assert.Equal("?? T1 ", Grid(frm, "ElementPropertyGrid").Options)
             Assert.False(tile.Complete)
