@@ -487,7 +487,7 @@ Partial Public Class frmPanelBuilder
                     End If
                 End If
             Case "Refresh"
-                lstTypesList.Refresh()
+                RefreshTypesList()
             Case "Select"
 
                 ' All items end up selected only if the list allows multiple selection. In

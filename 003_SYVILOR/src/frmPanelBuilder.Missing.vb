@@ -5,8 +5,6 @@ Partial Public Class frmPanelBuilder
 
 #Region "Start and close"
     Private Sub frmPanelBuilder_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim file As String
-
         Wait = False
         PanelBuilderClosed = False
 
@@ -54,14 +52,7 @@ Partial Public Class frmPanelBuilder
         SetControlArray()
         GetPanelSettings()
 
-        With lstTypesList
-            .Items.Clear()
-            file = Dir(strTheProjectPath & "\" & "*" & ".pty", vbNormal)
-            Do While file <> ""
-                .Items.Add(file)
-                file = Dir()
-            Loop
-        End With
+        RefreshTypesList()
 
         With cColor
             ColorColor(1) = .Color_1
@@ -411,69 +402,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "Issue 13: .pty and .msb files"
-    Private Function IsFileOpened(ByVal filePath As String) As Boolean
-        Throw New NotImplementedException("issue 13: .pty files")
-    End Function
-
-    Private Function Load_PTY(ByVal filePath As String) As Boolean
-        Throw New NotImplementedException("issue 13: .pty files")
-    End Function
-
-    Private Sub SaveFiles()
-        Throw New NotImplementedException("issue 13: .pty files")
-    End Sub
-
-    Private Function SaveAs() As Boolean
-        Throw New NotImplementedException("issue 13: .pty files")
-    End Function
-
-    Private Function Component2D3D() As Short
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Function WidthOK(ByVal width As Integer) As Boolean
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Function symbolName2D3D(ByVal width As Integer, ByVal partNumber As String, Optional ByVal suffix As String = "") As String
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Function symbolNameGlassStack2D(ByVal panelType As cCanvasPanel.PanelTypes, ByVal width As String) As String
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Function symbolNameGlassStack3D(ByVal height As String, ByVal width As String, ByVal stackCount As Integer) As String
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Sub WriteSymbol_2D(ByVal component As Integer, ByVal symbol As Integer, ByVal width As Integer, ByVal description As String, ByVal name As String, ByVal layer As String, ByVal insertionPoint As String, ByVal rotation As String)
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Sub
-
-    Private Sub WriteSymbol_3D(ByVal component As Integer, ByVal symbol As Integer, ByVal width As Integer, ByVal description As String, ByVal rotation As Integer, ByVal insertionPoint As String, ByVal name As String, ByVal layer As String)
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Sub
-
-    Private Function InsertionPoint_3D(ByVal width As Integer, ByVal y As String, ByVal z As String) As String
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Function InsertionPoint_3D_Z(ByVal index As Integer) As Double
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Function FindTileColorLabel(ByVal tileColor As Color, ByVal index As Integer) As String
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Function
-
-    Private Sub FindAttribute(ByVal c As Short, ByRef AT As String, ByRef IP As String, ByRef AP As String, ByRef LC As String, ByVal width As Integer)
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Sub
-
-    Private Sub TextPlacementLocation(ByVal c As Short, ByVal width As Integer, ByVal depth As Double, ByRef TJ As Short, ByRef IF_ As Double, ByRef VI As Short)
-        Throw New NotImplementedException("issue 13: .msb files")
-    End Sub
 #End Region
 
 End Class
