@@ -51,7 +51,7 @@ Partial Public Class frmPanelBuilder
                 ' group, otherwise the count + 1.
                 e = If(.TopTrim_Gtable_Counter > 0, .TopTrim_Gtable_Counter + 1, 0)
                 .TopTrimOption = ReadSifData(P, "0_" & e & "_tr", "0_", "_tr", .TopTrimON_Level)
-                .TopTrimPartNumber = FindPartNumber_TopTrim("xx")
+                picTopTrimOption.Image = If(.TopTrimOptionComplete, My.Resources.Complete, My.Resources.Incomplete)
             End If
         End With
 
@@ -77,8 +77,6 @@ Partial Public Class frmPanelBuilder
                 ShowLoadedFrame(d)
             End If
         Next
-        panelTop = pnlDesign.Top + pnlGroup.Top + pnlType.Top
-        SetupPanelLevel()
 
         For d As Integer = 0 To 18
             If T("Tile_" & d & "_tPlaced") = "True" Then
@@ -168,6 +166,13 @@ Partial Public Class frmPanelBuilder
     ''' Draws a frame read from a file as placing it from the palette does, without its dialogs.
     ''' </summary>
     Private Sub ShowLoadedFrame(ByVal index As Integer)
+        If index = 0 Then
+            SetBaseFrameInfo(cPanel(0).Type, False)
+        Else
+            cPanel(0).Stacking_Add(cPanel(index).pHeight, cPanel(index).Type)
+            Addon_Added(index)
+        End If
+        outsidePic(index).Image = If(cPanel(index).Complete, My.Resources.Complete, My.Resources.Incomplete)
     End Sub
 
     Private Sub SaveFiles()

@@ -1,7 +1,5 @@
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Panel type files through the form as the program starts it, registered (the tests set the flag
 ''' the start never sets): save, open, the symbol file, delete.
