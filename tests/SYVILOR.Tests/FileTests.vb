@@ -32,8 +32,8 @@ Public Class FileTests
         Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
-    Private Sub TypeToolBar(tag As String)
-        Dim bar As ToolStrip = Find(Of ToolStrip)("PanelTypeToolBar")
+    Private Sub TypeToolBar(tag As String, Optional barName As String = "PanelTypeToolBar")
+        Dim bar As ToolStrip = Find(Of ToolStrip)(barName)
         Dim item As ToolStripItem = bar.Items.Cast(Of ToolStripItem).First(Function(i) CStr(i.Tag) = tag)
         If item.Enabled Then Raise(bar, "OnItemClicked", New ToolStripItemClickedEventArgs(item))
     End Sub
@@ -74,9 +74,79 @@ Public Class FileTests
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Saves from the type toolbar; a message the save shows is answered, so that it fails the
+    ''' test rather than hangs it.
+    ''' </summary>
     Private Sub SaveAs(name As String)
         Find(Of ComboBox)("cboTypes").Text = name
-        TypeToolBar("Save")
+        Answering("OK", Sub() TypeToolBar("Save"))
+    End Sub
+
+    Private Sub Open(name As String)
+        Dim list As ListBox = Find(Of ListBox)("lstTypesList")
+        list.ClearSelected()
+        list.SetSelected(list.Items.IndexOf(name), True)
+        Raise(list, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Presses the left button on a palette picture; a dialog it opens gets the named radio
+    ''' buttons checked ("list=n" selects item n of a list), then button pressed.
+    ''' </summary>
+    Private Sub Press(name As String, Optional button As String = "", Optional options() As String = Nothing)
+        Dim handler As EventHandler = Sub(s, e)
+                                          Dim dlg As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot frm AndAlso f.Visible)
+                                          If dlg Is Nothing Then Return
+                                          For Each o In If(options, {})
+                                              Dim c As Control = dlg.Controls.Find(o.Split("="c)(0), True).Single()
+                                              If TypeOf c Is ListBox Then CType(c, ListBox).SelectedIndex = CInt(o.Split("="c)(1)) Else CType(c, RadioButton).Checked = True
+                                          Next
+                                          CType(dlg.Controls.Find(button, True).Single(), Button).PerformClick()
+                                      End Sub
+        If button <> "" Then AddHandler Application.Idle, handler
+        Raise(Find(Of Control)(name), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        RemoveHandler Application.Idle, handler
+    End Sub
+
+    Private Function Pty(name As String) As String
+        Return File.ReadAllText(Path.Combine(dir, name & ".pty"))
+    End Function
+
+    ''' <summary>
+    ''' A frame with its top cap and an add-on (and tiles), saved, opened again after New, and saved
+    ''' again under another name, writes the same file.
+    ''' </summary>
+    <Fact>
+    Public Sub SavedTypeOpensAgainTheSame()
+        Press("Ex_BaseFrame_P_1", "btnOK", {"optJ", "optTopCap", "lstTopCapType=0"})
+        Press("Ex_StackingFrame_1")
+        Find(Of TextBox)("txtPanelTypeDescription").Text = "Reception"
+        SaveAs("42A")
+        TypeToolBar("New", "MnuToolBar")
+        Assert.False(Find(Of Panel)("pnlType").Visible)
+        Assert.Equal("", Find(Of TextBox)("txtPanelTypeDescription").Text)
+
+        Open("42A.pty")
+        Assert.Equal("42A", Find(Of ComboBox)("cboTypes").Text)
+        Assert.Equal("Reception", Find(Of TextBox)("txtPanelTypeDescription").Text)
+        Assert.Equal({84, 22}, {Find(Of Panel)("OutsidePanel0").Height, Find(Of Panel)("OutsidePanel1").Height})
+        Assert.True(Find(Of Panel)("OutsidePanel1").Visible)
+        SaveAs("42B")
+        Assert.Equal(Pty("42A"), Pty("42B").Replace("Panel Type=42B", "Panel Type=42A"))
+    End Sub
+
+    <Fact>
+    Public Sub SymbolFileHoldsEachFrameAddOnAndTile()
+        Press("Ex_BaseFrame_P_1", "btnOK", {"optJ", "optTopCap", "lstTopCapType=0"})
+        Press("Ex_StackingFrame_1")
+        SaveAs("42A")
+        Dim msb As String = File.ReadAllText(Path.Combine(dir, "42A.msb"))
+        Assert.Contains("NumSym=11", msb)
+        For Each part In {"FT110.4224J", "FT111.1124", "FT112.24AP", "FT110.4248J-3", "FT111.1148-3", "FT112.48AP-3"}
+            Assert.Contains("SN=" & part & vbCrLf, msb)
+        Next
+        Assert.Contains("AV=FT111.11xx", msb)
     End Sub
 
     <Fact>
