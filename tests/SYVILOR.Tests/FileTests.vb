@@ -19,6 +19,7 @@ Public Class FileTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        SetGlobal("typeChanged", False)
         frm.Close()
         SetGlobal("PMRegistered", False)
         Directory.Delete(dir, True)
