@@ -145,6 +145,15 @@ Public Class PBDragButton
         End Set
     End Property
 
+    ''' <summary>The four border lines follow the tile's edges when it is resized.</summary>
+    Protected Overrides Sub OnResize(ByVal e As EventArgs)
+        MyBase.OnResize(e)
+        lnLeft.SetBounds(0, 0, 1, Height)
+        lnTop.SetBounds(0, 0, Width, 1)
+        lnRight.SetBounds(Width - 1, 0, 1, Height)
+        lnBottom.SetBounds(0, Height - 1, Width, 1)
+    End Sub
+
     ''' <summary>Moves the tile's top left corner to (X, Y) in its parent.</summary>
     Public Sub TileMove(ByVal X As Integer, ByVal Y As Integer)
         Location = New Point(X, Y)
