@@ -29,6 +29,10 @@ Public Class FileTests
         GetType(SYVILOR.mMain).Assembly.GetType("SYVILOR.mDeclare").GetField(name).SetValue(Nothing, value)
     End Sub
 
+    Private Shared Function Declared(name As String) As Object
+        Return GetType(SYVILOR.mMain).Assembly.GetType("SYVILOR.mDeclare").GetField(name).GetValue(Nothing)
+    End Function
+
     Private Function Find(Of T As Control)(name As String) As T
         Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
@@ -110,6 +114,38 @@ Public Class FileTests
         RemoveHandler Application.Idle, handler
     End Sub
 
+    ''' <summary>
+    ''' Drags a palette tile so that its corner ends at the left of the outside or inside panel on
+    ''' tile level n, and drops it there.
+    ''' </summary>
+    Private Sub Drag(palette As String, inside As Boolean, level As Integer)
+        Dim source As Control = Find(Of Control)(palette)
+        Dim x As Integer = CInt(Declared(If(inside, "insidePanelLeft", "outsidePanelLeft")))
+        Raise(source, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Cursor.Position = frm.PointToScreen(New Drawing.Point(x + 8, CInt(Declared("Tile_Level" & level)) + 7))
+        Application.DoEvents()
+        For i As Integer = 1 To 3
+            Raise(source, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Next
+        Raise(source, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+    End Sub
+
+    Private Sub PlaceType()
+        Press("Ex_BaseFrame_P_2", "btnOK", {"optJ", "optTopCap", "lstTopCapType=0"})
+        Press("Ex_StackingFrame_1")
+        Drag("Ex_Tackable_L_19", False, 1)
+        Drag("Ex_Painted_U_11", False, 3)
+        Drag("Ex_Tackable_L_19", True, 1)
+    End Sub
+
+    Private Function FrameBounds() As String
+        Return String.Join(" ", Enumerable.Range(0, 4).Select(Function(i) Find(Of Panel)("OutsidePanel" & i)).Select(Function(p) p.Visible & p.Bounds.ToString & p.Parent.Bounds.ToString))
+    End Function
+
+    Private Shared Function PlacedTiles() As String()
+        Return CType(Declared("cTile"), SYVILOR.CanvasTile()).Where(Function(t) t.Placed).Select(Function(t) t.PartNumber & "@" & t.Left & "," & t.Top & " " & t.Caption).OrderBy(Function(t) t).ToArray()
+    End Function
+
     Private Function Pty(name As String) As String
         Return File.ReadAllText(Path.Combine(dir, name & ".pty"))
     End Function
@@ -120,10 +156,12 @@ Public Class FileTests
     ''' </summary>
     <Fact>
     Public Sub SavedTypeOpensAgainTheSame()
-        Press("Ex_BaseFrame_P_1", "btnOK", {"optJ", "optTopCap", "lstTopCapType=0"})
-        Press("Ex_StackingFrame_1")
+        PlaceType()
         Find(Of TextBox)("txtPanelTypeDescription").Text = "Reception"
         SaveAs("42A")
+        Dim frames As String = FrameBounds()
+        Dim tiles As String() = PlacedTiles()
+        Assert.Equal(3, tiles.Length)
         TypeToolBar("New", "MnuToolBar")
         Assert.False(Find(Of Panel)("pnlType").Visible)
         Assert.Equal("", Find(Of TextBox)("txtPanelTypeDescription").Text)
@@ -131,23 +169,24 @@ Public Class FileTests
         Open("42A.pty")
         Assert.Equal("42A", Find(Of ComboBox)("cboTypes").Text)
         Assert.Equal("Reception", Find(Of TextBox)("txtPanelTypeDescription").Text)
-        Assert.Equal({84, 22}, {Find(Of Panel)("OutsidePanel0").Height, Find(Of Panel)("OutsidePanel1").Height})
-        Assert.True(Find(Of Panel)("OutsidePanel1").Visible)
+        Assert.Equal(frames, FrameBounds())
+        Assert.Equal(tiles, PlacedTiles())
         SaveAs("42B")
         Assert.Equal(Pty("42A"), Pty("42B").Replace("Panel Type=42B", "Panel Type=42A"))
     End Sub
 
     <Fact>
     Public Sub SymbolFileHoldsEachFrameAddOnAndTile()
-        Press("Ex_BaseFrame_P_1", "btnOK", {"optJ", "optTopCap", "lstTopCapType=0"})
-        Press("Ex_StackingFrame_1")
+        PlaceType()
         SaveAs("42A")
         Dim msb As String = File.ReadAllText(Path.Combine(dir, "42A.msb"))
         Assert.Contains("NumSym=11", msb)
-        For Each part In {"FT110.4224J", "FT111.1124", "FT112.24AP", "FT110.4248J-3", "FT111.1148-3", "FT112.48AP-3"}
+        For Each part In {"FT110.4624J", "FT111.1124", "FT112.24AP", "FT170.1924T", "FT181.1124P", "FT110.4648J-3", "FT111.1148-3", "FT112.48AP-3", "FT170.1948T-3", "FT181.1148P-3"}
             Assert.Contains("SN=" & part & vbCrLf, msb)
         Next
-        Assert.Contains("AV=FT111.11xx", msb)
+        For Each part In {"FT110.46xxJ", "FT111.11xx", "FT112.xxAP", "FT170.19xxT", "FT181.11xxP"}
+            Assert.Contains("AV=" & part & vbCrLf, msb)
+        Next
     End Sub
 
     <Fact>
