@@ -149,7 +149,7 @@ Partial Public Class frmPanelBuilder
         ElseIf boolViewPartNumber Then
             lblpanelout(index).Text = cPanel(index).PartNumber
         Else
-            lblpanelout(index).Text = cPanel(index).TypeDescription & " " & cPanel(index).pHeightSTR
+            lblpanelout(index).Text = ConvertPanelTypes_PT_STR(cPanel(index).Type) & " " & cPanel(index).pHeightSTR
         End If
     End Sub
 
