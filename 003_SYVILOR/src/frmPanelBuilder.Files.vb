@@ -115,8 +115,9 @@ Partial Public Class frmPanelBuilder
         Next
 
         For d As Integer = 1 To 10
-            ColorColor(d) = ColorTranslator.FromOle(CInt(Val(cmm.INI_Read("Color", "Color_" & d & "_Color", filePath, "0"))))
-            ColorText(d) = cmm.INI_Read("Color", "Color_" & d & "_Text", filePath, "")
+            ' A file without the legend keeps the one in use.
+            ColorColor(d) = ColorTranslator.FromOle(CInt(Val(cmm.INI_Read("Color", "Color_" & d & "_Color", filePath, CStr(ColorTranslator.ToOle(ColorColor(d)))))))
+            ColorText(d) = cmm.INI_Read("Color", "Color_" & d & "_Text", filePath, ColorText(d))
         Next
 
         FileOpened = TypeFileName(filePath)
