@@ -16,6 +16,7 @@ Public Class FileTests
         frm = SYVILOR.mMain.Start({dir, Path.Combine(dir, "SYVILOR.ini")})
         frm.Show()
         Application.DoEvents()
+        If CType(Find(Of ToolStrip)("MnuToolBar").Items("btCatalogView"), ToolStripButton).Checked Then TypeToolBar("Catalog", "MnuToolBar")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
