@@ -190,6 +190,29 @@ Public Class FileTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Save refuses a name with a space, asks before replacing another type (Cancel keeps it, Yes
+    ''' replaces it), and saves nothing unregistered.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveChecksTheNameAsksBeforeReplacingAndNeedsTheLicence()
+        Press("Ex_BaseFrame_P_1", "btnOK", {"optA"})
+        SaveAs("42 A")
+        Assert.Empty(Directory.GetFiles(dir, "*.pty"))
+        SaveAs("42A")
+        TypeToolBar("New", "MnuToolBar")
+        Press("Ex_BaseFrame_P_5", "btnOK", {"optA"})
+        Find(Of ComboBox)("cboTypes").Text = "42A"
+        Answering("Cancel", Sub() TypeToolBar("Save"))
+        Assert.Contains("0_pHeightSTR=42", Pty("42A"))
+        Answering("Yes", Sub() TypeToolBar("Save"))
+        Assert.Contains("0_pHeightSTR=68", Pty("42A"))
+
+        SetGlobal("PMRegistered", False)
+        SaveAs("68A")
+        Assert.False(File.Exists(Path.Combine(dir, "68A.pty")))
+    End Sub
+
     <Fact>
     Public Sub DeleteRemovesTheTypeFiles()
         SaveAs("42A")
