@@ -74,6 +74,9 @@ Partial Public Class frmPanelBuilder
             cPanel(0) = New cMIREBEXPanel With {.Type = frameType, .isBareFrame = bare, .SlidingDoorMaterial = material,
                 .pHeight = ConvertPanelHeight_STR_PH(CStr(DirectCast(sender, Control).Tag))}
             SetBaseFrameInfo(frameType, True)
+            ' A part the catalog does not give sets Cancel and leaves the frame with incomplete
+            ' options; Cancel is reset so the next add-on is not undone.
+            Cancel = False
             If cPanel(0).Visible Then cboTypes.Text = lblTotalHeight.Text
         Catch ex As Exception
             ' Exceptions are shown here instead of escaping the mouse handler.
