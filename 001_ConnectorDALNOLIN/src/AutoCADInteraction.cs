@@ -14,7 +14,7 @@ using System.IO;
 
 namespace ConnectorDALNOLIN
 {
-    class AutoCADInteraction
+    public class AutoCADInteraction
     {
         #region Get Settings
 
@@ -427,10 +427,9 @@ namespace ConnectorDALNOLIN
                     using (Transaction tr = doc.TransactionManager.StartTransaction())
                     {
                         BlockTable bt = (BlockTable)tr.GetObject(currentDatabase.BlockTableId, OpenMode.ForRead);
-                        // Returning here exits the using blocks without committing, and the
-                        // renamed block from Insert is not kept.
+                        // A later marker reuses the block that the first one defined.
                         if (bt.Has(blockname))
-                            return;
+                            blkrefId = bt[blockname];
 
                         bt.UpgradeOpen();
 
@@ -660,6 +659,7 @@ namespace ConnectorDALNOLIN
                 {
                     foreach (SelectedObject selObj in selRes.Value)
                     {
+                        if (selObj.ObjectId.IsErased) continue; // a connector reference already erased with its block
                         Entity ent = tr.GetObject(selObj.ObjectId, OpenMode.ForRead) as Entity;
 
                         BlockReference bref = ent as BlockReference;
