@@ -1,5 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
 Imports CYDEVEL
 Imports DragButton.PBDragButton
 
