@@ -39,7 +39,7 @@ Public Class CatalogTests
     ''' <summary>
     ''' A placed frame is read from the catalog: Catalog View shows its description and price; a
     ''' group left to answer keeps it incomplete though a later group has its one option.
-    ''' Properties shows the frame itself. A frame not in the catalog is reported.
+    ''' Properties shows the frame itself. A part number not in the catalog is reported.
     ''' </summary>
     <Fact>
     Public Sub CatalogViewShowsTheFramesCatalogDataAndReportsAnUnknownOne()
@@ -57,8 +57,9 @@ Public Class CatalogTests
 
             Click(frm, "mnuNew")
             GetType(Control).GetMethod("OnMouseDown", Flags).Invoke(Ctl(frm, "Frame30"), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            CType(Globals(frm, "mDeclare", "cPanel"), Object())(0).PartNumber = "E1109.30xxQ"
             Click(frm, "mnuCatalogView_Panel")
-            Assert.Equal("E1109.30xxN is not in the catalog", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
+            Assert.Equal("E1109.30xxQ is not in the catalog", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
         Finally
             frm.Close()
         End Try
