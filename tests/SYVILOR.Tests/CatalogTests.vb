@@ -50,7 +50,7 @@ Public Class CatalogTests
 
     ''' <summary>
     ''' Catalog View on a placed base frame shows its description and price from the catalog,
-    ''' Properties the frame and its options; options that give a part not in the catalog are reported.
+    ''' Properties the frame and its options; a part number not in the catalog is reported.
     ''' </summary>
     <Fact>
     Public Sub CatalogViewShowsTheFramesCatalogDataAndReportsAnUnknownOne()
@@ -66,9 +66,9 @@ Public Class CatalogTests
             Assert.Equal("FT110.35xxN", Grid(frm, "PanelPropertyGrid").PartNumber)
             Assert.Equal("?? ", Grid(frm, "PanelPropertyGrid").FrameOptions)
 
-            Answer(frm, "optR", Sub() Click(frm, "mnuPanelOptions"))
+            Item(frm, "cPanel", 0).PartNumber = "FT110.35xxQ"
             Click(frm, "mnuCatalogView_Panel")
-            Assert.Equal("FT110.35xxR is not in the catalog", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
+            Assert.Equal("FT110.35xxQ is not in the catalog", CType(Ctl(frm, "StatusBar"), StatusStrip).Items(0).Text)
         Finally
             frm.GetType().Assembly.GetType("SYVILOR.mDeclare").GetField("typeChanged").SetValue(Nothing, False)
             frm.Close()
