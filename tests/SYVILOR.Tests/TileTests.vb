@@ -255,22 +255,30 @@ Public Class TileTests
                                                 CType(dlg.Controls.Find("OK", True).Single(), Button).PerformClick()
                                             End Sub
         Dim fabric As ToolStripStatusLabel = Member("picStatusBarColor")
-        WithDialog(Sub() fabric.PerformClick(), swatch(3))
-        Dim colours = CType(Declared("ColorColor").GetValue(Nothing), Drawing.Color())
-        Assert.Equal(colours(3), fabric.BackColor)
-        DragDrop("Ex_Tackable_L_19", OutsideLeft(), LevelTop(1))
-        DragDrop("Ex_Tackable_U_11", OutsideLeft(), LevelTop(3))
-        Dim t = Placed()
-        Assert.All(t, Sub(x) Assert.Equal(colours(3), x.ButtonColor))
+        ' The default fabric colour is a user setting: it is put back afterwards.
+        Dim settings As Object = GetType(CanvasTile).Assembly.GetType("SYVILOR.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        Dim before As Drawing.Color = settings.FabricColor
+        Try
+            WithDialog(Sub() fabric.PerformClick(), swatch(3))
+            Dim colours = CType(Declared("ColorColor").GetValue(Nothing), Drawing.Color())
+            Assert.Equal(colours(3), fabric.BackColor)
+            DragDrop("Ex_Tackable_L_19", OutsideLeft(), LevelTop(1))
+            DragDrop("Ex_Tackable_U_11", OutsideLeft(), LevelTop(3))
+            Dim t = Placed()
+            Assert.All(t, Sub(x) Assert.Equal(colours(3), x.ButtonColor))
 
-        Popup(t(0))
-        Click("mnuEditColor", swatch(5))
-        Assert.All(t, Sub(x) Assert.Equal(colours(5), x.ButtonColor))
-        Click("mnuTileToDefault")
-        Assert.Equal(colours(3), t(0).ButtonColor)
-        Popup(t(1))
-        Click("mnuDefaultToTile")
-        Assert.Equal(colours(5), fabric.BackColor)
+            Popup(t(0))
+            Click("mnuEditColor", swatch(5))
+            Assert.All(t, Sub(x) Assert.Equal(colours(5), x.ButtonColor))
+            Click("mnuTileToDefault")
+            Assert.Equal(colours(3), t(0).ButtonColor)
+            Popup(t(1))
+            Click("mnuDefaultToTile")
+            Assert.Equal(colours(5), fabric.BackColor)
+        Finally
+            settings.FabricColor = before
+            settings.Save()
+        End Try
     End Sub
 
     ''' <summary>
