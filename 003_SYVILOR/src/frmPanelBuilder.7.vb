@@ -519,6 +519,8 @@ Partial Public Class frmPanelBuilder
                                 .TileOptionDescriptions = cTile(i).TileOptionDescriptions
                                 .Complete = cTile(i).Complete
                                 .ForeColor = cTile(i).ForeColor
+                                .Position = cTile(i).Position
+                                .PowerDataCutout = cTile(i).PowerDataCutout
                                 .BringToFront()
                                 .Visible = True
                             End With
@@ -534,7 +536,6 @@ Partial Public Class frmPanelBuilder
     End Sub
     ''' <summary>
     ''' Inside tiles are replaced by copies of the outside tiles, skipping window and open tiles.
-    ''' This direction also copies Position.
     ''' </summary>
     Private Sub MatchInside2Outside()
 
@@ -599,6 +600,7 @@ Partial Public Class frmPanelBuilder
                                 .Complete = cTile(i).Complete
                                 .ForeColor = cTile(i).ForeColor
                                 .Position = cTile(i).Position
+                                .PowerDataCutout = cTile(i).PowerDataCutout
                                 .BringToFront()
                                 .Visible = True
                             End With

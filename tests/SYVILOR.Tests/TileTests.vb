@@ -221,24 +221,27 @@ Public Class TileTests
 
     ''' <summary>
     ''' Match Inside to Outside gives the inside panel copies of the outside tiles, Match Outside to
-    ''' Inside the other way; Clear All Tiles takes them all off.
+    ''' Inside the other way, with the cutout and position their part numbers end in; Clear All
+    ''' Tiles takes them all off.
     ''' </summary>
     <Fact>
     Public Sub MatchCopiesOneSideToTheOtherAndClearTakesAllOff()
-        DragDrop("Ex_Tackable_L_19", OutsideLeft(), LevelTop(1))
+        Dim same = Function(x As CanvasTile) x.PartNumber & x.Level & x.Top & x.PowerDataCutout.ToString & x.Position.ToString
+        DragDrop("Ex_FabricPowerData_L_19", OutsideLeft(), LevelTop(1), Answer("btnOK", "OptD"))
         DragDrop("Ex_Painted_U_11", OutsideLeft(), LevelTop(3))
         DragDrop("Ex_Laminate_L_30", InsideLeft(), LevelTop(2))
         Click("mnuMatch")
         Dim outside = Side(DragButton.PBDragButton.PanelLocations.Outside)
         Dim inside = Side(DragButton.PBDragButton.PanelLocations.Inside)
-        Assert.Equal(outside.Select(Function(x) x.PartNumber & x.Level & x.Top), inside.Select(Function(x) x.PartNumber & x.Level & x.Top))
+        Assert.Equal(outside.Select(same), inside.Select(same))
         Assert.All(inside, Sub(x) Assert.Equal(InsideLeft(), x.Left))
 
         Click("mnuClearAll")
-        DragDrop("Ex_Laminate_L_30", InsideLeft(), LevelTop(2))
+        DragDrop("Ex_Rail_11", InsideLeft(), LevelTop(3))
         DragDrop("Ex_Tackable_L_19", OutsideLeft(), LevelTop(1))
         Click("mnuMatchOutToIn")
-        Assert.Equal({"FT170.30xxL", "FT170.30xxL"}, Placed().Select(Function(x) x.PartNumber))
+        Assert.Equal(Side(DragButton.PBDragButton.PanelLocations.Inside).Select(same), Side(DragButton.PBDragButton.PanelLocations.Outside).Select(same))
+        Assert.Equal("FT175.11xxT", Placed()(0).PartNumber)
         Assert.Equal(OutsideLeft(), Side(DragButton.PBDragButton.PanelLocations.Outside).Single().Left)
         Click("mnuClearAll")
         Assert.Empty(Placed())
