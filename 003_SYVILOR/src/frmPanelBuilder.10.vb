@@ -206,6 +206,8 @@ Partial Public Class frmPanelBuilder
         Dim x As Short
         Dim n As CanvasTile
         x = FindAvailableTileIndex()
+        ' With every slot in use (100) the tile stays without its back.
+        If x = 100 Then Exit Sub
         n = cTile(x)
         cTile(x).Visible = False
         n.Complete = cTile(Index).Complete

@@ -220,6 +220,7 @@ Public Class frmPowerDataOption
             ' Credenza-height tiles switch to the F to M receptacle layouts, and A through E plus
             ' R are turned off.
             ElseIf .Type = TileTypes.Lower_Power_Credenza_Height_Fabric Or .Type = TileTypes.Lower_Power_Credenza_Height_FabricR Or .Type = TileTypes.Lower_Power_Credenza_Height_Painted Then
+                OptA.Enabled = False
                 OptB.Enabled = False
                 OptC.Enabled = False
                 OptD.Enabled = False

@@ -177,6 +177,15 @@ Public Class TileTests
         Assert.True(CType(Member("mnuPowerOption"), ToolStripMenuItem).Available)
         Click("mnuPowerOption", Answer("btnOK", "OptE"))
         Assert.Equal({"FT172.19xxE", "FT172.19xxE"}, {t.PartNumber, t.Caption})
+
+        ' A credenza tile offers only the receptacle layouts F to M.
+        Dim offered As String = ""
+        DragDrop("Ex_PaintedPowerData_Credenza_L_30", InsideLeft(), LevelTop(2), Sub(dlg As Form)
+                                                                                     offered = String.Concat(dlg.Controls.Find("GroupBox1", True).Single().Controls.OfType(Of RadioButton).Where(Function(o) o.Enabled).Select(Function(o) o.Name.Substring(3)).OrderBy(Function(o) o))
+                                                                                     Answer("btnOK", "optH")(dlg)
+                                                                                 End Sub)
+        Assert.Equal("FGHJLM", offered)
+        Assert.Equal("FT371.30xxH", Side(DragButton.PBDragButton.PanelLocations.Inside).Single().PartNumber)
     End Sub
 
     ''' <summary>
