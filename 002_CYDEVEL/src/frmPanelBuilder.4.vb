@@ -205,6 +205,7 @@ Partial Public Class frmPanelBuilder
         btSaveAs.Enabled = False
         btPrint.Enabled = False
         btPrintPreview.Enabled = False
+        btnPreviewPanelType.Enabled = False
 
     End Sub
     Private Sub EnableProjectPanel()
@@ -219,6 +220,7 @@ Partial Public Class frmPanelBuilder
         btSaveAs.Enabled = True
         btPrint.Enabled = True
         btPrintPreview.Enabled = True
+        btnPreviewPanelType.Enabled = True
 
     End Sub
     Private Sub SetControlArray()

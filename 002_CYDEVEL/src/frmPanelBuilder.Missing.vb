@@ -68,12 +68,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "issue 10: print"
-    Private Sub DoPrint()
-        Throw New NotImplementedException("issue 10: print")
-    End Sub
-    Private Sub DoPrintPreview()
-        Throw New NotImplementedException("issue 10: print")
-    End Sub
 #End Region
 
 End Class

@@ -37,6 +37,7 @@ Partial Public Class frmPanelBuilder
                 OpenPanelTypeSelected()
             Case "Save"
                 SaveFiles()
+            Case "Preview" : If MultiselectedIndex() > 0 Then SetPrintVariables(lstTypesList.Items.Count - 1, SelectedTypes)
             Case "Delete"
                 DeleteSelectedTypes()
             Case "Refresh"

@@ -57,7 +57,7 @@ Module mPanelBuilder
             Dim ColorTextTileLabel_HTML As String = ""
             Dim ColorTextTileLabel_HTML_Top As String = ""
             For i = 0 To pnlIndex - 1 Step 1
-                If ColorTextTileLabel_HTML = "" Then
+                If i = 0 Then
                     ColorTextTileLabel_HTML = TileColorTextLabel(i)
                     ColorTextTileLabel_HTML_Top = TileColorTextLabelTop(i)
                 Else

@@ -344,17 +344,6 @@ Partial Public Class frmPanelBuilder
 #End Region
 
 #Region "Issue 10: print"
-    Private Sub DoPrint()
-        Throw New NotImplementedException("issue 10: print")
-    End Sub
-
-    Private Sub DoPrintPreview()
-        Throw New NotImplementedException("issue 10: print")
-    End Sub
-
-    Private Sub SetPrintVariables(ByVal lastIndex As Integer, ByVal types() As String)
-        Throw New NotImplementedException("issue 10: print")
-    End Sub
 #End Region
 
 #Region "Issue 11: frames, doors, add-ons and screens"

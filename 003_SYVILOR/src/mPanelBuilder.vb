@@ -49,7 +49,7 @@ Module mPanelBuilder
             st = ""
             'printing landscape
             For i = 0 To pnlIndex - 1
-                If s = "" Then
+                If i = 0 Then
                     s = TileColorTextLabel(i)
                     st = TileColorTextLabelTop(i)
                 Else
