@@ -1,6 +1,5 @@
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Frames, their options and add-ons, through the builder as cPBHEI starts it, with the catalog
