@@ -64,7 +64,7 @@ Partial Public Class frmPanelBuilder
         PreviewPanelTypeDescription(n) = txtPanelTypeDescription.Text
         Dim labels As New List(Of String), topTile As TelleRio = Nothing
         For Each t As TelleRio In cTile
-            If Not t.Placed Then Continue For
+            If t Is Nothing OrElse Not t.Placed Then Continue For
             If ColorLabel(t.ButtonColor) <> "" AndAlso Not labels.Contains(ColorLabel(t.ButtonColor)) Then labels.Add(ColorLabel(t.ButtonColor))
             If topTile Is Nothing OrElse t.Top < topTile.Top Then topTile = t
         Next
