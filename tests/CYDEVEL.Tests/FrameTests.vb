@@ -1,5 +1,6 @@
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Frames, their options and add-ons, through the builder as cPBHEI starts it, with the catalog
