@@ -17,11 +17,24 @@ End Class
 
 ''' <summary>Captures a picture of a window.</summary>
 Public Class cCaptureScreen
-    ''' <summary>The control and all its children drawn into a bitmap of its size.</summary>
+    ''' <summary>
+    ''' What the screen shows of the control: it and all its children drawn into a bitmap of its
+    ''' size, then the visible controls lying over it (such as tiles placed on the form over a panel).
+    ''' </summary>
     Public Function GetFormImage(ByVal Source As Control) As Bitmap
         Dim b As New Bitmap(Math.Max(1, Source.Width), Math.Max(1, Source.Height))
         Using g As Graphics = Graphics.FromImage(b)
             DrawControl(g, Source, Point.Empty)
+            Dim area As New Rectangle(Source.PointToScreen(Point.Empty), Source.Size)
+            Dim c As Control = Source
+            Do While c.Parent IsNot Nothing
+                For i As Integer = c.Parent.Controls.GetChildIndex(c) - 1 To 0 Step -1
+                    Dim o As Control = c.Parent.Controls(i)
+                    Dim at As Point = c.Parent.PointToScreen(o.Location)
+                    If o.Visible AndAlso area.IntersectsWith(New Rectangle(at, o.Size)) Then DrawControl(g, o, New Point(at.X - area.X, at.Y - area.Y))
+                Next
+                c = c.Parent
+            Loop
         End Using
         Return b
     End Function

@@ -43,8 +43,8 @@ Public Class cPanelTypePreview
         bitmaps = PanelBitmaps : labelsTop = (ColorLabelsTop & "").Split(";"c) : labels = (ColorLabels & "").Split(";"c)
         types = PanelTypes : legend = FabricLegend : maxWidth = ImageWidth : maxHeight = ImageHeight
         fabric = FabricBitmap : notes = TextNotes : fontSize = If(TextFontSize > 0, TextFontSize, 9)
-        typeCount = TypeCount : descriptions = PanelDescriptions : optionLines = OptionPreview
-        iniFile = IniFile
+        Me.typeCount = TypeCount : descriptions = PanelDescriptions : optionLines = OptionPreview
+        Me.iniFile = IniFile
         Document.DocumentName = "Panel Types"
         Document.DefaultPageSettings.Landscape = True
         RemoveHandler Document.BeginPrint, AddressOf Document_BeginPrint
@@ -101,7 +101,10 @@ Public Class cPanelTypePreview
         AddHandler f.FormClosed, Sub()
                                      Dim comm As New PBComm.cComm
                                      comm.INI_Write("Print", "PrintClosed", "True", iniFile)
-                                     If pages IsNot Nothing Then pages.ForEach(Sub(p) p.Dispose())
+                                     If pages IsNot Nothing Then
+                                         pageView.Image = Nothing
+                                         pages.ForEach(Sub(p) p.Dispose())
+                                     End If
                                  End Sub
         f.Controls.Add(view)
         f.Controls.Add(bar)
