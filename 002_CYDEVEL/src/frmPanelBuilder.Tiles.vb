@@ -192,7 +192,7 @@ Partial Public Class frmPanelBuilder
                     .Position = TelleRio.TilePositions.Top
             End Select
             .Type = tileType
-            If .Tag.ToString = mDeclare.Fabric Then
+            If CStr(.Tag) = mDeclare.Fabric Then
                 .ButtonColor = picStatusBarColor.BackColor
                 .ACADColor = cColor.FindACAD_Color(.ButtonColor)
             End If
@@ -243,7 +243,7 @@ Partial Public Class frmPanelBuilder
                            Tile_Level8, Tile_Level9, Tile_Level10, Tile_Level11, Tile_Level12, Tile_Level13, Tile_Level14))
     End Function
 
-    ''' <summary>Tiles of the 22 to 70 series reach the floor: they also cover the raceway below level 0.</summary>
+    ''' <summary>Tiles of the 22 to 70 series reach the floor: they also cover the 6" base below level 0.</summary>
     Private Function IsFloorTile(ByVal Index As Integer) As Boolean
         Select Case cTile(Index).tHeight
             Case TelleRio.TileHeights.TH_22, TelleRio.TileHeights.TH_30, TelleRio.TileHeights.TH_38, TelleRio.TileHeights.TH_46,
@@ -277,7 +277,8 @@ Partial Public Class frmPanelBuilder
         TileFit_Text = "The tile is too tall for the space left at this level."
         If top < Outsidepanel(stackCount).Top + panelTop - TILEDRIFTALLOWANCE Then Return False
         If IsFloorTile(Index) Then
-            If bottom <> Tile_Level0 + OutsidePanel_raceway.Height Then
+            ' The 6" base below level 0: a 22" tile is a 16" one and the base.
+            If bottom <> Tile_Level0 + (TelleRio.TileHeights.TH_22 - TelleRio.TileHeights.TH_16) Then
                 TileFit_Text = "This tile reaches the floor: drop it at the bottom of the panel."
                 Return False
             End If
@@ -337,6 +338,8 @@ Partial Public Class frmPanelBuilder
         Dragging = False
         Dim t As TelleRio = cTile(Index)
         If t.Placeable = PlacementConstants.CanPlace Then
+            ' A placed tile only clicked stays where it was and changes nothing.
+            If Not TileEvent OrElse t.Left <> t.PlacedLeft OrElse t.Top <> t.PlacedTop Then typeChanged = True
             SnapTileIntoPlace(Index, t.PanelLocation)
             If Not TileEvent Then
                 t.Place_Type = t.Type
@@ -359,7 +362,6 @@ Partial Public Class frmPanelBuilder
                     SnapTileIntoPlace(BackTileIndex, .PanelLocation)
                 End With
             End If
-            typeChanged = True
             Status_Text_Icon("", My.Resources.Button_Default)
         ElseIf Not TileEvent Then
             ClearTile(Index)
@@ -431,7 +433,7 @@ Partial Public Class frmPanelBuilder
                 TileMouseDown(e)
             Else
                 Dragging = False
-                mnuTileColor.Visible = (.Tag.ToString = mDeclare.Fabric)
+                mnuTileColor.Visible = (CStr(.Tag) = mDeclare.Fabric)
                 Select Case .Type
                     Case TelleRio.TileTypes.Open, TelleRio.TileTypes.Open_Squared, TelleRio.TileTypes.Window, TelleRio.TileTypes.Monitor_Arm, TelleRio.TileTypes.Monitor_Arm_Rail
                         mnuPowerOption.Visible = True
