@@ -49,4 +49,21 @@ Public Class PrintTests
             Directory.Delete(dir, True)
         End Try
     End Sub
+
+    ''' <summary>Unregistered, as the start leaves it, every way to print or preview is off.</summary>
+    <Fact>
+    Public Sub PrintStaysOffUnregistered()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "Print" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Directory.CreateDirectory(dir)
+        Dim frm As Form = CYDEVEL.cPBHEI.Start({dir})
+        Try
+            frm.Show()
+            For Each name As String In {"mnuPrint", "mnuPrintPreview", "btPrint", "btPrintPreview", "btnPreviewPanelType"}
+                Assert.False(CType(frm.GetType().GetProperty(name, Any).GetValue(frm), ToolStripItem).Enabled, name)
+            Next
+        Finally
+            frm.Close()
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Class
