@@ -10,6 +10,8 @@ Partial Public Class frmPanelBuilder
     ''' Opens a panel type: clears the panel, places the saved frame, its add-ons and tiles with
     ''' their options and colours, and takes the file's colour table. False when the file is not
     ''' there (the INI names the last type even when it was never saved).
+    ''' The heights in [Panels] follow from the frames; of [PanelBuilder Info] only the description
+    ''' is the type's, the rest tells which program wrote the file, and the type's name is the file's.
     ''' </summary>
     Private Function Load_PTY(ByVal ptyFilePath As String) As Boolean
         If Not IO.File.Exists(ptyFilePath) Then Return False
@@ -182,6 +184,8 @@ Partial Public Class frmPanelBuilder
     ''' open type is saved over; Save_PTY asks before replacing any other type.
     ''' </summary>
     Private Sub SaveFiles()
+        ' Saving needs registration, also when the close prompt or Enter asks for it.
+        If Not PMRegistered Then Exit Sub
         If cboTypes.Text = "" Then
             SaveAs()
             Exit Sub
@@ -193,6 +197,7 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>Asks for a file name and saves the type under it; False when cancelled or not saved.</summary>
     Private Function SaveAs() As Boolean
+        If Not PMRegistered Then Return False
         Using dlg As New SaveFileDialog
             dlg.DefaultExt = "pty"
             dlg.Title = "Save PTY File As"
