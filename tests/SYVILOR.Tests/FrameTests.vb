@@ -1,6 +1,7 @@
 Imports System.Reflection
 Imports SYVILOR
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' The frame palette through the form as the program starts it: a press on a palette picture,
