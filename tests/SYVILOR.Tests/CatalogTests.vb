@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' Catalog View and Properties of frames and tiles, through the builder as mMain starts it,

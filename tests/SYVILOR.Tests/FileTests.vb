@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' Panel type files through the form as the program starts it, registered (the tests set the flag

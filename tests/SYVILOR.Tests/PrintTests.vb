@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>Print preview through the builder as the program starts it, registered (the test sets the flag the start never sets).</summary>
 Public Class PrintTests

@@ -323,19 +323,4 @@ Partial Public Class frmPanelBuilder
     End Sub
 #End Region
 
-#Region "Issue 9: catalog view and property grids"
-#End Region
-
-#Region "Issue 10: print"
-#End Region
-
-#Region "Issue 11: frames, doors, add-ons and screens"
-#End Region
-
-#Region "Issue 12: tiles"
-#End Region
-
-#Region "Issue 13: .pty and .msb files"
-#End Region
-
 End Class
