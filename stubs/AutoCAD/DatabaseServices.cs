@@ -14,8 +14,8 @@ using Autodesk.AutoCAD.Geometry;
 namespace Autodesk.AutoCAD.DatabaseServices
 {
     public enum OpenMode { ForRead, ForWrite }
-    public enum TextHorizontalMode { TextLeft, TextCenter, TextRight }
-    public enum TextVerticalMode { TextBase, TextBottom, TextVerticalMid, TextTop }
+    public enum TextHorizontalMode { }
+    public enum TextVerticalMode { }
 
     public struct ObjectId : IEquatable<ObjectId>
     {
@@ -32,8 +32,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
         public bool Equals(ObjectId other) { return db == other.db && handle == other.handle; }
         public override bool Equals(object obj) { return obj is ObjectId && Equals((ObjectId)obj); }
         public override int GetHashCode() { return handle.GetHashCode(); }
-        public static bool operator ==(ObjectId a, ObjectId b) { return a.Equals(b); }
-        public static bool operator !=(ObjectId a, ObjectId b) { return !a.Equals(b); }
         public override string ToString() { return handle.ToString(CultureInfo.InvariantCulture); }
     }
 
@@ -107,7 +105,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
         {
             Position = position;
             BlockTableRecord = blockTableRecord;
-            ScaleFactors = new Scale3d(1, 1, 1);
         }
         public Point3d Position { get; set; }
         public double Rotation { get; set; }
@@ -168,7 +165,7 @@ namespace Autodesk.AutoCAD.DatabaseServices
         public ObjectIdCollection GetBlockReferenceIds(bool directOnly, bool forceValidity)
         {
             return new ObjectIdCollection(Database.objects.Values.OfType<BlockReference>()
-                .Where(r => !r.IsErased && !r.OwnerId.IsNull && r.BlockTableRecord == ObjectId)
+                .Where(r => !r.IsErased && !r.OwnerId.IsNull && r.BlockTableRecord.Equals(ObjectId))
                 .Select(r => r.ObjectId).ToArray());
         }
         /// <summary>Enumerates the entities, skipping those erased, also while the loop erases some.</summary>
@@ -269,7 +266,7 @@ namespace Autodesk.AutoCAD.DatabaseServices
         /// Reads a drawing in this stand-in's text format, one item a line ('#' starts a comment):
         /// BLOCK name / ATTDEF tag x y z [default text] ... / END defines a block; an ATTDEF outside a block goes
         /// to model space; INSERT name x y z [rotation in degrees] places a reference in model space with the
-        /// block's attributes; ATTRIB tag text after it sets an attribute's text.
+        /// block's attributes.
         /// </summary>
         public void ReadDwgFile(string fileName, FileShare fileSharing, bool allowCPConversion, string password)
         {
@@ -277,7 +274,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
                 fileName = fileName.Replace('\\', '/');
             BlockTableRecord space = (BlockTableRecord)Find(CurrentSpaceId.Handle);
             BlockTableRecord current = space;
-            BlockReference last = null;
             foreach (string raw in File.ReadAllLines(fileName))
             {
                 string line = raw.Trim();
@@ -298,7 +294,7 @@ namespace Autodesk.AutoCAD.DatabaseServices
                         break;
                     case "INSERT":
                         BlockTableRecord block = GetOrAddBlock(t[1]);
-                        last = new BlockReference(new Point3d(num(2), num(3), num(4)), block.ObjectId) { Rotation = num(5) * Math.PI / 180 };
+                        BlockReference last = new BlockReference(new Point3d(num(2), num(3), num(4)), block.ObjectId) { Rotation = num(5) * Math.PI / 180 };
                         space.AppendEntity(last);
                         foreach (AttributeDefinition ad in block.Select(id => Find(id.Handle)).OfType<AttributeDefinition>())
                         {
@@ -306,12 +302,6 @@ namespace Autodesk.AutoCAD.DatabaseServices
                             ar.SetAttributeFromBlock(ad, last.BlockTransform);
                             last.AttributeCollection.AppendAttribute(ar);
                         }
-                        break;
-                    case "ATTRIB":
-                        AttributeReference att = last.attributes.Select(id => (AttributeReference)Find(id.Handle)).FirstOrDefault(a => a.Tag == t[1]);
-                        if (att == null)
-                            last.AttributeCollection.AppendAttribute(att = new AttributeReference { Tag = t[1], Position = last.Position });
-                        att.TextString = rest(2);
                         break;
                     default:
                         throw new InvalidDataException(fileName + ": unknown line: " + line);

@@ -14,8 +14,7 @@ namespace Autodesk.AutoCAD.EditorInput
 
     public class PromptResult
     {
-        internal PromptResult(PromptStatus status, string value) { Status = status; StringResult = value; }
-        public PromptStatus Status { get; private set; }
+        internal PromptResult(string value) { StringResult = value; }
         public string StringResult { get; private set; }
     }
 
@@ -81,7 +80,7 @@ namespace Autodesk.AutoCAD.EditorInput
             return answer;
         }
 
-        public PromptResult GetString(PromptStringOptions options) { return new PromptResult(PromptStatus.OK, Answer(options.Message)); }
+        public PromptResult GetString(PromptStringOptions options) { return new PromptResult(Answer(options.Message)); }
 
         public PromptSelectionResult GetSelection() { return GetSelection(new PromptSelectionOptions()); }
 

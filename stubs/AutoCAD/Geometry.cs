@@ -33,10 +33,7 @@ namespace Autodesk.AutoCAD.Geometry
 
     public struct Scale3d
     {
-        public Scale3d(double x, double y, double z) { X = x; Y = y; Z = z; }
-        public double X { get; private set; }
-        public double Y { get; private set; }
-        public double Z { get; private set; }
+        public Scale3d(double x, double y, double z) { }
     }
 
     /// <summary>A rotation about Z followed by a move: all that block references use here.</summary>
