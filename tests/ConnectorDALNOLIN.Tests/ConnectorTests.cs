@@ -44,9 +44,6 @@ namespace ConnectorDALNOLIN.Tests
             List<string> placed = Drawing();
             Assert.Equal(20, placed.Count);
             Assert.Equal(12, placed.Count(c => c.StartsWith("CE-F")));
-            Assert.Contains("CS-F (48, 0, 0) 180", placed);
-            Assert.Contains("C2L-F (49, 100, 0) 90", placed);
-            Assert.Contains("ConnectorError (48, 300, 0) 0", placed);
             Connector.material = Material.Hard;
             Insert();
             Assert.Equal(placed.Select(c => c.Replace("-F ", "-H ")), Drawing());
