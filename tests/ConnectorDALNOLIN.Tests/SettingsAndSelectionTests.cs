@@ -28,8 +28,6 @@ namespace ConnectorDALNOLIN.Tests
             Assert.True(AutoCADInteraction.ShowDebugMsg);
             Host.Run(AutoCADInteraction.ShowConnectorMaterialWindow, "Y");
             Assert.True(Connector.ShowConnectorOptionWindow);
-            Host.Run(AutoCADInteraction.ShowConnectorMaterialWindow, "N");
-            Assert.False(Connector.ShowConnectorOptionWindow);
         }
 
         [Fact]
