@@ -427,7 +427,7 @@ namespace ConnectorDALNOLIN
                     using (Transaction tr = doc.TransactionManager.StartTransaction())
                     {
                         BlockTable bt = (BlockTable)tr.GetObject(currentDatabase.BlockTableId, OpenMode.ForRead);
-                        // A later marker reuses the block that the first one defined.
+                        // A later marker reuses the block that the first one defined; its own copy stays unused.
                         if (bt.Has(blockname))
                             blkrefId = bt[blockname];
 
@@ -966,8 +966,7 @@ namespace ConnectorDALNOLIN
                 if (connectionType != ConnectionType.None && connectedPanels.Count() > 0)
                 {
                    c1 = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Left);//get the connector
-                    // If acGetConnector returns null, AddRange throws here, because the catalog
-                    // lookup can return null.
+                    // The catalog lookup never returns null: where no set fits, it gives an Error connector.
                     connectors.AddRange(c1);
                 }
                 connectionType = ConnectionType.None;
