@@ -569,7 +569,12 @@ Partial Public Class frmPanelBuilder
         pnlType.Visible = False
         pnlDesign.Refresh()
         lblFrameType.Text = ""
+        lblTotalHeight.Text = ""
+        lblBaseHeight.Text = ""
+        lblAddOnHeight.Text = ""
         pnlFrameOptions.Visible = False
+        ' The cleared panel is a new, unchanged type: closing does not ask to save it.
+        typeChanged = False
         C1DockingTab.SelectedTab = c1dtpPanelTypes
         clearPowerOptionLable()
     End Sub

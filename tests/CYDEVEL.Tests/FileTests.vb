@@ -107,6 +107,7 @@ Public Class FileTests
             Press(frm, "btSave")
             Press(frm, "btNew")
             Assert.Empty(Snapshot())
+            Assert.Equal("", frm.Controls.Find("lblTotalHeight", True).Single().Text)
             List(frm).SelectedItem = "62A.pty"
             Run(List(frm), "OnDoubleClick", EventArgs.Empty)
             Assert.Equal(saved, Snapshot())
