@@ -163,8 +163,8 @@ Partial Public Class frmPanelBuilder
     Private Sub Panel_MouseHover(sender As Object, e As EventArgs) Handles OutsidePanel0.MouseHover, OutsidePanel1.MouseHover, OutsidePanel2.MouseHover, OutsidePanel3.MouseHover,
             InsidePanel0.MouseHover, InsidePanel1.MouseHover, InsidePanel2.MouseHover, InsidePanel3.MouseHover,
             lblPanelOut0.MouseHover, lblPanelOut1.MouseHover, lblPanelOut2.MouseHover, lblPanelOut3.MouseHover
-        ' Every control of one frame carries the frame's index in Tag; the panel menus act on it.
-        selectedPanelIndex = _comm.ConvertStrToInt(CStr(DirectCast(sender, Control).Tag))
+        ' The frame's index is the control's place in its control array (not every one has a Tag); the panel menus act on it.
+        selectedPanelIndex = Math.Max(Array.IndexOf(Outsidepanel, sender), Math.Max(Array.IndexOf(Insidepanel, sender), Array.IndexOf(lblpanelout, sender)))
         TopcapOption = False
         If cPanel(selectedPanelIndex) Is Nothing Then Exit Sub
         With cPanel(selectedPanelIndex)

@@ -126,6 +126,10 @@ Public Class FrameTests
             Assert.Equal("102", Ctl(frm, "lblTotalHeight").Text)
             Assert.Equal(typeTop - 32, Ctl(frm, "pnlType").Top)
             Assert.Equal(Ctl(frm, "OutsidePanel0").Top - 32, Ctl(frm, "OutsidePanel1").Top)
+            ' Hovering the add-on points the panel menus at it.
+            GetType(Control).GetMethod("OnMouseHover", Flags).Invoke(Ctl(frm, "InsidePanel1"), {EventArgs.Empty})
+            CType(frm.GetType().GetProperty("mnuCProperties", Flags).GetValue(frm), ToolStripMenuItem).PerformClick()
+            Assert.Same(Frame(frm, 1), CType(Ctl(frm, "PanelPropertyGrid"), PropertyGrid).SelectedObject)
             Press(Ctl(frm, "StackingFrame"))
             Press(Ctl(frm, "StackingFrame"))
             Assert.Equal(2, Frame(frm, 0).StackOnCount)
