@@ -262,7 +262,7 @@ Partial Public Class frmPanelBuilder
 #Region "Design panel"
     Private Sub pnlDesign_MouseDown(sender As Object, e As MouseEventArgs) Handles pnlDesign.MouseDown
         ' The popup is offered once a frame is shown; set on the right press, it opens on the same click.
-        If Outsidepanel(0).Visible And e.Button = MouseButtons.Right Then pnlDesign.ContextMenuStrip = mnuPopupPanel
+        If e.Button = MouseButtons.Right Then pnlDesign.ContextMenuStrip = If(Outsidepanel(0).Visible, mnuPopupPanel, Nothing)
     End Sub
 
     Private Sub pnlDesign_MouseMove(sender As Object, e As MouseEventArgs) Handles pnlDesign.MouseMove, OutsidePanel_raceway.MouseMove, InsidePanel_raceway.MouseMove
