@@ -163,8 +163,8 @@ Partial Public Class frmPanelBuilder
     Private Sub Panel_MouseHover(sender As Object, e As EventArgs) Handles OutsidePanel0.MouseHover, OutsidePanel1.MouseHover, OutsidePanel2.MouseHover, OutsidePanel3.MouseHover,
             InsidePanel0.MouseHover, InsidePanel1.MouseHover, InsidePanel2.MouseHover, InsidePanel3.MouseHover,
             lblPanelOut0.MouseHover, lblPanelOut1.MouseHover, lblPanelOut2.MouseHover, lblPanelOut3.MouseHover
-        ' Every control of one frame carries the frame's index in Tag; the panel menus act on it.
-        selectedPanelIndex = _comm.ConvertStrToInt(CStr(DirectCast(sender, Control).Tag))
+        ' The frame's index is the control's place in its control array (not every one has a Tag); the panel menus act on it.
+        selectedPanelIndex = Math.Max(Array.IndexOf(Outsidepanel, sender), Math.Max(Array.IndexOf(Insidepanel, sender), Array.IndexOf(lblpanelout, sender)))
         TopcapOption = False
         If cPanel(selectedPanelIndex) Is Nothing Then Exit Sub
         With cPanel(selectedPanelIndex)
@@ -262,7 +262,7 @@ Partial Public Class frmPanelBuilder
 #Region "Design panel"
     Private Sub pnlDesign_MouseDown(sender As Object, e As MouseEventArgs) Handles pnlDesign.MouseDown
         ' The popup is offered once a frame is shown; set on the right press, it opens on the same click.
-        If Outsidepanel(0).Visible And e.Button = MouseButtons.Right Then pnlDesign.ContextMenuStrip = mnuPopupPanel
+        If e.Button = MouseButtons.Right Then pnlDesign.ContextMenuStrip = If(Outsidepanel(0).Visible, mnuPopupPanel, Nothing)
     End Sub
 
     Private Sub pnlDesign_MouseMove(sender As Object, e As MouseEventArgs) Handles pnlDesign.MouseMove, OutsidePanel_raceway.MouseMove, InsidePanel_raceway.MouseMove
