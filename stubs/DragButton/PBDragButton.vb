@@ -7,13 +7,9 @@
 Public Class PBDragButton
     Inherits UserControl
 
-    ''' <summary>
-    ''' Which side of the panel a tile is on. The two programs name the same values differently
-    ''' (003's mTileInfo also spells NA and Lower_IN, as CanvasPanel.Locations).
-    ''' </summary>
+    ''' <summary>Which side of the panel a tile is on. The two programs name the same values differently.</summary>
     Public Enum PanelLocations
         None = 0
-        NA = 0
         NoLocation = 0
         Not_Assigned = 0
         plNotPlaced = 0
@@ -23,7 +19,6 @@ Public Class PBDragButton
         Inside = 2
         InsidePanel = 2
         PanelRR = 2
-        Lower_IN = 2
     End Enum
 
     ''' <summary>Whether a dragged tile may be dropped where it is.</summary>
@@ -70,10 +65,10 @@ Public Class PBDragButton
 
     Public Sub New()
         picOption = New PictureBox With {.Name = "picOption", .Size = New Size(11, 11), .Location = New Point(0, 0), .BackColor = Color.Transparent, .SizeMode = PictureBoxSizeMode.StretchImage, .Visible = False}
-        lnLeft = NewLine("lnLeft", New Point(0, 0))
-        lnTop = NewLine("lnTop", New Point(0, 0))
-        lnRight = NewLine("lnRight", New Point(0, 0))
-        lnBottom = NewLine("lnBottom", New Point(0, 0))
+        lnLeft = NewLine("lnLeft")
+        lnTop = NewLine("lnTop")
+        lnRight = NewLine("lnRight")
+        lnBottom = NewLine("lnBottom")
         Controls.AddRange(New Control() {picOption, lnLeft, lnTop, lnRight, lnBottom})
         For Each c As Control In Controls
             AddHandler c.MouseDown, AddressOf Child_MouseDown
@@ -86,8 +81,8 @@ Public Class PBDragButton
         Complete = False
     End Sub
 
-    Private Shared Function NewLine(ByVal name As String, ByVal at As Point) As Label
-        Return New Label With {.Name = name, .AutoSize = False, .BackColor = Color.Black, .Location = at, .Size = New Size(1, 1), .Text = ""}
+    Private Shared Function NewLine(ByVal name As String) As Label
+        Return New Label With {.Name = name, .AutoSize = False, .BackColor = Color.Black, .Size = New Size(1, 1)}
     End Function
 
     ''' <summary>The tile's colour (its background).</summary>
