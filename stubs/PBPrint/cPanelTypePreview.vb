@@ -16,7 +16,6 @@ Public Class cPanelTypePreview
     Private typeCount As Integer
     Private descriptions() As String
     Private optionLines() As PBComm.cPanelBuilder.PanelOptionPreviewType
-    Private iniFile As String
     ' Where printing goes on: the panel type, and its next option line (0 = the page with the picture).
     Private nextType As Integer
     Private nextRow As Integer
@@ -44,7 +43,6 @@ Public Class cPanelTypePreview
         types = PanelTypes : legend = FabricLegend : maxWidth = ImageWidth : maxHeight = ImageHeight
         fabric = FabricBitmap : notes = TextNotes : fontSize = If(TextFontSize > 0, TextFontSize, 9)
         Me.typeCount = TypeCount : descriptions = PanelDescriptions : optionLines = OptionPreview
-        Me.iniFile = IniFile
         Document.DocumentName = "Panel Types"
         Document.DefaultPageSettings.Landscape = True
         RemoveHandler Document.BeginPrint, AddressOf Document_BeginPrint
@@ -57,21 +55,11 @@ Public Class cPanelTypePreview
         End If
         Dim f As New Form With {.Text = "Print Preview", .Size = New Size(1000, 750), .StartPosition = FormStartPosition.CenterScreen}
         If WindowIcon IsNot Nothing Then f.Icon = WindowIcon
-        ' Without a printer (as under Mono on a bare machine) the preview control cannot lay out the
-        ' pages, so they are drawn into bitmaps through the same PrintPage handler and shown instead.
-        Dim preview As PrintPreviewControl = Nothing
-        Dim pages As List(Of Bitmap) = Nothing
-        Dim pageView As PictureBox = Nothing
+        ' The pages are drawn into bitmaps by the PrintPage handler that prints them, so that the
+        ' preview works without a printer.
+        Dim pages As List(Of Bitmap) = RenderPages()
         Dim pageNo As Integer = 0
-        Dim view As Control
-        If Document.PrinterSettings.IsValid Then
-            preview = New PrintPreviewControl With {.Name = "Preview", .Dock = DockStyle.Fill, .Document = Document, .AutoZoom = True}
-            view = preview
-        Else
-            pages = RenderPages()
-            pageView = New PictureBox With {.Name = "Preview", .Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom, .BackColor = Color.Gray, .Image = pages(0)}
-            view = pageView
-        End If
+        Dim pageView As New PictureBox With {.Name = "Preview", .Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom, .BackColor = Color.Gray, .Image = pages(0)}
         Dim bar As New ToolStrip With {.Name = "Tools"}
         Dim btnPrint As New ToolStripButton("Print...") With {.Name = "btnPrint"}
         Dim btnPrev As New ToolStripButton("< Page") With {.Name = "btnPrev"}
@@ -88,25 +76,19 @@ Public Class cPanelTypePreview
                                        End Using
                                    End Sub
         Dim turn As Action(Of Integer) = Sub(delta As Integer)
-                                              If preview IsNot Nothing Then
-                                                  preview.StartPage = Math.Max(0, preview.StartPage + delta)
-                                              Else
-                                                  pageNo = Math.Max(0, Math.Min(pages.Count - 1, pageNo + delta))
-                                                  pageView.Image = pages(pageNo)
-                                              End If
+                                              pageNo = Math.Max(0, Math.Min(pages.Count - 1, pageNo + delta))
+                                              pageView.Image = pages(pageNo)
                                           End Sub
         AddHandler btnPrev.Click, Sub() turn(-1)
         AddHandler btnNext.Click, Sub() turn(1)
         AddHandler btnClose.Click, Sub() f.Close()
         AddHandler f.FormClosed, Sub()
                                      Dim comm As New PBComm.cComm
-                                     comm.INI_Write("Print", "PrintClosed", "True", iniFile)
-                                     If pages IsNot Nothing Then
-                                         pageView.Image = Nothing
-                                         pages.ForEach(Sub(p) p.Dispose())
-                                     End If
+                                     comm.INI_Write("Print", "PrintClosed", "True", IniFile)
+                                     pageView.Image = Nothing
+                                     pages.ForEach(Sub(p) p.Dispose())
                                  End Sub
-        f.Controls.Add(view)
+        f.Controls.Add(pageView)
         f.Controls.Add(bar)
         f.Show()
         Return True
