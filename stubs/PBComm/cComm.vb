@@ -114,8 +114,8 @@ Public Class cComm
         End Select
     End Function
 
-    ''' <summary>Shows the splash or About window: the picture with the version and copyright under it.
-    ''' AsAbout shows it modally until clicked; otherwise it shows for two seconds.</summary>
+    ''' <summary>Shows the About window (both callers pass AsAbout True): the picture with the version
+    ''' and copyright under it, until it is clicked.</summary>
     Public Sub ShowSplash(ByVal AsAbout As Boolean, ByVal Picture As Image, ByVal Version As String, ByVal Copyright As String)
         Dim f As New Form With {.FormBorderStyle = FormBorderStyle.None, .StartPosition = FormStartPosition.CenterScreen, .ShowInTaskbar = False, .BackColor = Color.White}
         Dim pic As New PictureBox With {.Dock = DockStyle.Fill, .Image = Picture, .SizeMode = PictureBoxSizeMode.Zoom}
@@ -125,19 +125,8 @@ Public Class cComm
         If Picture IsNot Nothing Then f.ClientSize = New Size(Math.Max(300, Picture.Width), Picture.Height + lbl.Height) Else f.ClientSize = New Size(300, 120)
         AddHandler pic.Click, Sub() f.Close()
         AddHandler lbl.Click, Sub() f.Close()
-        If AsAbout Then
-            f.ShowDialog()
-            f.Dispose()
-        Else
-            Dim t As New Timer With {.Interval = 2000}
-            AddHandler t.Tick, Sub()
-                                   t.Stop()
-                                   f.Close()
-                               End Sub
-            AddHandler f.FormClosed, Sub() t.Dispose()
-            f.Show()
-            t.Start()
-        End If
+        f.ShowDialog()
+        f.Dispose()
     End Sub
 
     ''' <summary>Tells the user where the project's files are.</summary>
@@ -152,9 +141,7 @@ Public Class cComm
 
     ''' <summary>A copy of the bitmap scaled by the factor in Scale (Val text, e.g. "0.85").</summary>
     Public Function ResizedBitmap(ByVal Scale As String, ByVal Source As Bitmap) As Bitmap
-        If Source Is Nothing Then Return Nothing
         Dim f As Double = Val(Scale)
-        If f <= 0 Then Return Source
         Dim b As New Bitmap(Math.Max(1, CInt(Source.Width * f)), Math.Max(1, CInt(Source.Height * f)))
         Using g As Graphics = Graphics.FromImage(b)
             g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
