@@ -1,9 +1,9 @@
 ' Stand-in for the PBComm library's catalog reader (cCatalogReader), written from its callers
-' (003_SYVILOR/src/mReadCatalog.vb). It answers from Catalog.txt, which ships beside PBComm.dll.
+' (mReadCatalog.vb of 002_CYDEVEL and 003_SYVILOR). It answers from Catalog.txt, which ships beside PBComm.dll.
 ''' <summary>Looks a part up in the catalog data and writes the reply file the panel builders read.</summary>
 Public Class cCatalogReader
     ''' <summary>The catalog data file: Catalog.txt beside this assembly (or the program).</summary>
-    Public Shared Function CatalogFile() As String
+    Private Shared Function CatalogFile() As String
         Dim f As String = Path.Combine(Path.GetDirectoryName(GetType(cCatalogReader).Assembly.Location), "Catalog.txt")
         If File.Exists(f) Then Return f
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Catalog.txt")
