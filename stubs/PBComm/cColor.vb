@@ -134,10 +134,9 @@ Friend Class frmColorPicker
         ClientSize = New Size(300, 330)
         SelectedColor = c.ColorToChangeTo
         For i As Integer = 1 To 10
-            Dim b As New Button With {.Name = "Swatch" & i, .BackColor = c.ColorPal_Color(i), .Location = New Point(10, 10 + (i - 1) * 26), .Size = New Size(60, 22), .Tag = i}
+            Dim b As New Button With {.Name = "Swatch" & i, .BackColor = c.ColorPal_Color(i), .Location = New Point(10, 10 + (i - 1) * 26), .Size = New Size(60, 22)}
             Dim t As New TextBox With {.Name = "Label" & i, .Text = c.ColorPal_Label(i), .Location = New Point(80, 10 + (i - 1) * 26), .Size = New Size(100, 22)}
             AddHandler b.Click, AddressOf Swatch_Click
-            AddHandler b.DoubleClick, AddressOf Swatch_DoubleClick
             swatches(i) = b
             labels(i) = t
             Controls.Add(b)
@@ -163,10 +162,6 @@ Friend Class frmColorPicker
     Private Sub Swatch_Click(ByVal sender As Object, ByVal e As EventArgs)
         SelectedColor = DirectCast(sender, Button).BackColor
         chosen.BackColor = SelectedColor
-    End Sub
-
-    Private Sub Swatch_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
-        EditSlot(CInt(DirectCast(sender, Button).Tag))
     End Sub
 
     ''' <summary>Lets the user change the colour of one palette slot; it becomes the chosen colour.</summary>
