@@ -1,5 +1,6 @@
 ' Stand-in for the PBPrint library's cPanelTypePreview (print and print preview of panel types),
-' written from its callers (ShowPrintPreview in 002_CYDEVEL and 003_SYVILOR mPanelBuilder.vb).
+' written from its callers in 002_CYDEVEL and 003_SYVILOR (ShowPrintPreview in mPanelBuilder.vb,
+' DoPrint in frmPanelBuilder.Print.vb).
 
 ''' <summary>Prints the panel types, one or more pages each, and shows them in a preview window.</summary>
 Public Class cPanelTypePreview
