@@ -128,6 +128,9 @@ Partial Public Class frmPanelBuilder
 
         ' Clearing FileOpened makes the next open treat no file as loaded.
         FileOpened = Nothing
+        ' With no type open there is nothing to save, and none to open at the next start.
+        strPanelTypeName = ""
+        typeChanged = False
 
         For i As Integer = 0 To 3 Step 1
 
@@ -136,12 +139,16 @@ Partial Public Class frmPanelBuilder
                 .pArchitecturalFoot = ""
                 .StackOnCount = 0
                 .TopScreenGlassType = cCanvasPanel.FrameTopScreenGlassTypes.N
+                .pHeight = cCanvasPanel.PanelHeights.PH_0
+                .TypeDescription = ""
                 Outsidepanel(i).BackgroundImage = My.Resources.PanelFrame
                 ' The inside panel shares the outside panel's background image object.
                 Insidepanel(i).BackgroundImage = Outsidepanel(i).BackgroundImage
             End With
 
         Next
+        ' The height labels and tile levels follow the empty frame.
+        SetPanelFrameHeights()
 
         bmpPanelType = Nothing
         strsifTag3 = ""

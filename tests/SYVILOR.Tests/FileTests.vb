@@ -165,6 +165,7 @@ Public Class FileTests
         TypeToolBar("New", "MnuToolBar")
         Assert.False(Find(Of Panel)("pnlType").Visible)
         Assert.Equal("", Find(Of TextBox)("txtPanelTypeDescription").Text)
+        Assert.Equal({"0", "0", "False"}, {Find(Of Label)("lblTotalHeight").Text, Find(Of Label)("lblBaseHeight").Text, CStr(Declared("typeChanged"))})
 
         Open("42A.pty")
         Assert.Equal("42A", Find(Of ComboBox)("cboTypes").Text)
