@@ -74,7 +74,6 @@ Partial Public Class frmPanelBuilder
         With cPanel(0)
             .Index = 0
             .Type = frameType
-            .TypeDescription = ConvertPanelTypes_PT_STR(frameType)
             .Visible = True
         End With
         Stack_Ok = frameType <> PanelTypes.FT118
