@@ -1,5 +1,3 @@
-Imports DragButton.PBDragButton
-
 Partial Public Class frmPanelBuilder
     Inherits System.Windows.Forms.Form
 
@@ -72,12 +70,8 @@ Partial Public Class frmPanelBuilder
 
         cCursors.LoadCustomCursors()
 
-        ' Unregistered, the program designs but neither saves, prints nor opens types.
-        If PMRegistered = False Then
-            DisableProjectPanel()
-        Else
-            EnableProjectPanel()
-        End If
+        ' Unregistered, the program designs and opens types but neither names, saves nor prints them.
+        SetProjectPanelEnabled(PMRegistered)
         TabG_5.Checked = True
 
         ' The type open at the last close is opened again.
@@ -86,14 +80,6 @@ Partial Public Class frmPanelBuilder
             CurrentSelectedType = ""
         End If
         Timer.Enabled = True
-    End Sub
-
-    Private Sub DisableProjectPanel()
-        SetProjectPanelEnabled(False)
-    End Sub
-
-    Private Sub EnableProjectPanel()
-        SetProjectPanelEnabled(True)
     End Sub
 
     Private Sub SetProjectPanelEnabled(ByVal b As Boolean)
