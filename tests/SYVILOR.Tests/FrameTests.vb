@@ -133,7 +133,7 @@ Public Class FrameTests
 
     ''' <summary>At most three add-ons, and the frame with its add-ons stays within 110".</summary>
     <Fact>
-    Public Sub StackingStopsAtThreeAddOnsAndNinetyInches()
+    Public Sub StackingStopsAtThreeAddOnsAndTheMaxHeight()
         Press("Ex_BaseFrame_P_0", Choose("btnOK", "optA"))
         For i As Integer = 1 To 4
             Press("Ex_StackingFrame_1")
