@@ -151,14 +151,22 @@ Public Class FileTests
     End Function
 
     ''' <summary>
-    ''' A frame with its top cap and an add-on (and tiles), saved, opened again after New, and saved
-    ''' again under another name, writes the same file.
+    ''' A frame with its top cap and an add-on (and tiles), saved, writes a symbol for each of them to
+    ''' the .msb; opened again after New, and saved again under another name, it writes the same file.
     ''' </summary>
     <Fact>
     Public Sub SavedTypeOpensAgainTheSame()
         PlaceType()
         Find(Of TextBox)("txtPanelTypeDescription").Text = "Reception"
         SaveAs("42A")
+        Dim msb As String = File.ReadAllText(Path.Combine(dir, "42A.msb"))
+        Assert.Contains("NumSym=11", msb)
+        For Each part In {"FT110.4624J", "FT111.1124", "FT112.24AP", "FT170.1924T", "FT181.1124P", "FT110.4648J-3", "FT111.1148-3", "FT112.48AP-3", "FT170.1948T-3", "FT181.1148P-3"}
+            Assert.Contains("SN=" & part & vbCrLf, msb)
+        Next
+        For Each part In {"FT110.46xxJ", "FT111.11xx", "FT112.xxAP", "FT170.19xxT", "FT181.11xxP"}
+            Assert.Contains("AV=" & part & vbCrLf, msb)
+        Next
         Dim frames As String = FrameBounds()
         Dim tiles As String() = PlacedTiles()
         Assert.Equal(3, tiles.Length)
@@ -174,20 +182,6 @@ Public Class FileTests
         Assert.Equal(tiles, PlacedTiles())
         SaveAs("42B")
         Assert.Equal(Pty("42A"), Pty("42B").Replace("Panel Type=42B", "Panel Type=42A"))
-    End Sub
-
-    <Fact>
-    Public Sub SymbolFileHoldsEachFrameAddOnAndTile()
-        PlaceType()
-        SaveAs("42A")
-        Dim msb As String = File.ReadAllText(Path.Combine(dir, "42A.msb"))
-        Assert.Contains("NumSym=11", msb)
-        For Each part In {"FT110.4624J", "FT111.1124", "FT112.24AP", "FT170.1924T", "FT181.1124P", "FT110.4648J-3", "FT111.1148-3", "FT112.48AP-3", "FT170.1948T-3", "FT181.1148P-3"}
-            Assert.Contains("SN=" & part & vbCrLf, msb)
-        Next
-        For Each part In {"FT110.46xxJ", "FT111.11xx", "FT112.xxAP", "FT170.19xxT", "FT181.11xxP"}
-            Assert.Contains("AV=" & part & vbCrLf, msb)
-        Next
     End Sub
 
     ''' <summary>
