@@ -91,10 +91,7 @@ Partial Public Class frmPanelBuilder
             CatalogView_Frame(0)
             typeChanged = True
         Else
-            cPanel(0).PartNumber = FindPartNumber_Panel(frameType, cPanel(0).pHeightSTR, "xx", 0)
-            AssignPanelPartnumber(0, False)
-            cPanel(0).TopTrimPartNumber = TopTrimPartnumber()
-            AssignPanelPartnumber(0, True)
+            SetBaseFramePartnumbers()
         End If
     End Sub
 
@@ -120,10 +117,7 @@ Partial Public Class frmPanelBuilder
 
         ClearExFrameImage()
         SetExFrameImage(0)
-        cPanel(0).PartNumber = FindPartNumber_Panel(cPanel(0).Type, cPanel(0).pHeightSTR, "xx", 0)
-        AssignPanelPartnumber(0, False)
-        cPanel(0).TopTrimPartNumber = TopTrimPartnumber()
-        AssignPanelPartnumber(0, True)
+        SetBaseFramePartnumbers()
         typeChanged = True
         If Not isNew And boolCatalogView Then CatalogView_Panel(0, True, "36", editOption, topcap)
     End Sub
@@ -178,6 +172,17 @@ Partial Public Class frmPanelBuilder
             Outsidepanel(index).BackgroundImage = ResourceImage(outside)
             Insidepanel(index).BackgroundImage = ResourceImage(inside)
         End With
+    End Sub
+
+    ''' <summary>
+    ''' The part numbers of the base frame and its top trim, from its kind, height and options, on
+    ''' their labels.
+    ''' </summary>
+    Private Sub SetBaseFramePartnumbers()
+        cPanel(0).PartNumber = FindPartNumber_Panel(cPanel(0).Type, cPanel(0).pHeightSTR, "xx", 0)
+        AssignPanelPartnumber(0, False)
+        cPanel(0).TopTrimPartNumber = TopTrimPartnumber()
+        AssignPanelPartnumber(0, True)
     End Sub
 
     ''' <summary>
