@@ -181,9 +181,11 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Asks for a name and saves the type under it. False when cancelled or not saved.
+    ''' Asks for a name and saves the type under it. False when cancelled or not saved (unregistered,
+    ''' as when the close asks to save, it doesn't ask).
     ''' </summary>
     Private Function SaveAs() As Boolean
+        If Not PMRegistered Then Return False
         Dim dlg As New SaveFileDialog With {.DefaultExt = "pty", .Title = "Save PTY File As", .FileName = Trim(cboTypes.Text),
             .Filter = "pty files (*.pty)|*.pty", .InitialDirectory = strTheProjectPath, .OverwritePrompt = False}
         If dlg.ShowDialog() <> DialogResult.OK Then Return False
