@@ -151,33 +151,13 @@ Public Class FileTests
     End Function
 
     ''' <summary>
-    ''' A frame with its top cap and an add-on (and tiles), saved, opened again after New, and saved
-    ''' again under another name, writes the same file.
+    ''' A frame with its top cap and an add-on (and tiles), saved, writes a symbol for each of them to
+    ''' the .msb; opened again after New, and saved again under another name, it writes the same file.
     ''' </summary>
     <Fact>
     Public Sub SavedTypeOpensAgainTheSame()
         PlaceType()
         Find(Of TextBox)("txtPanelTypeDescription").Text = "Reception"
-        SaveAs("42A")
-        Dim frames As String = FrameBounds()
-        Dim tiles As String() = PlacedTiles()
-        Assert.Equal(3, tiles.Length)
-        TypeToolBar("New", "MnuToolBar")
-        Assert.False(Find(Of Panel)("pnlType").Visible)
-        Assert.Equal("", Find(Of TextBox)("txtPanelTypeDescription").Text)
-
-        Open("42A.pty")
-        Assert.Equal("42A", Find(Of ComboBox)("cboTypes").Text)
-        Assert.Equal("Reception", Find(Of TextBox)("txtPanelTypeDescription").Text)
-        Assert.Equal(frames, FrameBounds())
-        Assert.Equal(tiles, PlacedTiles())
-        SaveAs("42B")
-        Assert.Equal(Pty("42A"), Pty("42B").Replace("Panel Type=42B", "Panel Type=42A"))
-    End Sub
-
-    <Fact>
-    Public Sub SymbolFileHoldsEachFrameAddOnAndTile()
-        PlaceType()
         SaveAs("42A")
         Dim msb As String = File.ReadAllText(Path.Combine(dir, "42A.msb"))
         Assert.Contains("NumSym=11", msb)
@@ -187,6 +167,21 @@ Public Class FileTests
         For Each part In {"FT110.46xxJ", "FT111.11xx", "FT112.xxAP", "FT170.19xxT", "FT181.11xxP"}
             Assert.Contains("AV=" & part & vbCrLf, msb)
         Next
+        Dim frames As String = FrameBounds()
+        Dim tiles As String() = PlacedTiles()
+        Assert.Equal(3, tiles.Length)
+        TypeToolBar("New", "MnuToolBar")
+        Assert.False(Find(Of Panel)("pnlType").Visible)
+        Assert.Equal("", Find(Of TextBox)("txtPanelTypeDescription").Text)
+        Assert.Equal({"0", "0", "False"}, {Find(Of Label)("lblTotalHeight").Text, Find(Of Label)("lblBaseHeight").Text, CStr(Declared("typeChanged"))})
+
+        Open("42A.pty")
+        Assert.Equal("42A", Find(Of ComboBox)("cboTypes").Text)
+        Assert.Equal("Reception", Find(Of TextBox)("txtPanelTypeDescription").Text)
+        Assert.Equal(frames, FrameBounds())
+        Assert.Equal(tiles, PlacedTiles())
+        SaveAs("42B")
+        Assert.Equal(Pty("42A"), Pty("42B").Replace("Panel Type=42B", "Panel Type=42A"))
     End Sub
 
     ''' <summary>
