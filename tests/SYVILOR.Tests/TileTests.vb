@@ -6,137 +6,30 @@ Imports SYVILOR
 ''' moved, and changed through the tile menu.
 ''' </summary>
 Public Class TileTests
-    Implements IDisposable
-
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "Tiles" & Guid.NewGuid().ToString("N").Substring(0, 6))
-    Private ReadOnly frm As Form
+    Inherits BuilderTest
 
     Public Sub New()
-        Directory.CreateDirectory(dir)
-        frm = SYVILOR.mMain.Start({dir, Path.Combine(dir, "SYVILOR.ini")})
-        frm.Show()
-        Application.DoEvents()
-        Dim pn As ToolStripMenuItem = Member("mnuPN")
-        If Not pn.Checked Then pn.PerformClick()
-        Dim catalog As ToolStripButton = Member("btCatalogView")
-        If catalog.Checked Then Raise(Member("MnuToolBar"), "OnItemClicked", New ToolStripItemClickedEventArgs(catalog))
-        Press("Ex_BaseFrame_P_2", Answer("btnOK", "optA"))
+        Start()
+        PartNumbersOn()
+        CatalogOff()
+        Press("Ex_BaseFrame_P_2", Choose("btnOK", "optA"))
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Declared("typeChanged").SetValue(Nothing, False)
-        frm.Close()
-        Directory.Delete(dir, True)
-    End Sub
-
-    Private Shared Function Declared(name As String) As FieldInfo
-        Return GetType(cCanvasPanel).Assembly.GetType("SYVILOR.mDeclare").GetField(name)
-    End Function
 
     Private Shared Function Tiles() As CanvasTile()
-        Return CType(Declared("cTile").GetValue(Nothing), CanvasTile())
+        Return Declared("cTile")
     End Function
 
     Private Shared Function Placed() As CanvasTile()
         Return Tiles().Where(Function(t) t.Placed).OrderBy(Function(t) t.Top).ToArray()
     End Function
 
-    Private Shared Function LevelTop(level As Integer) As Integer
-        Return CInt(Declared("Tile_Level" & level).GetValue(Nothing))
-    End Function
-
-    Private Function Member(name As String) As Object
-        Dim p As PropertyInfo = frm.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance)
-        If p IsNot Nothing Then Return p.GetValue(frm)
-        Return frm.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
-    End Function
-
-    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
-    End Sub
-
-    Private Shared Function Mouse(Optional button As MouseButtons = MouseButtons.Left) As MouseEventArgs
-        Return New MouseEventArgs(button, 1, 10, 10, 0)
-    End Function
-
-    ''' <summary>Runs act; answer gets the first dialog it opens.</summary>
-    Private Sub WithDialog(act As Action, answer As Action(Of Form))
-        Dim handler As EventHandler = Nothing
-        handler = Sub(s, e)
-                      Dim dlg As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot frm AndAlso f.Visible)
-                      If dlg Is Nothing Then Return
-                      RemoveHandler Application.Idle, handler
-                      answer(dlg)
-                  End Sub
-        If answer IsNot Nothing Then AddHandler Application.Idle, handler
-        Try
-            act()
-        Finally
-            RemoveHandler Application.Idle, handler
-        End Try
-    End Sub
-
-    Private Shared Function Answer(button As String, ParamArray options() As String) As Action(Of Form)
-        Return Sub(dlg)
-                   For Each o In options
-                       CType(dlg.Controls.Find(o, True).Single(), RadioButton).Checked = True
-                   Next
-                   CType(dlg.Controls.Find(button, True).Single(), Button).PerformClick()
-               End Sub
-    End Function
-
-    Private Sub Press(name As String, Optional answer As Action(Of Form) = Nothing)
-        WithDialog(Sub() Raise(frm.Controls.Find(name, True).Single(), "OnMouseDown", Mouse()), answer)
-    End Sub
-
-    ''' <summary>
-    ''' Presses the left button on source (a palette picture or a placed tile) and moves the
-    ''' pointer so that the tile's corner comes to (x, y) in the form.
-    ''' </summary>
-    Private Sub Drag(source As Control, x As Integer, y As Integer)
-        Raise(source, "OnMouseDown", Mouse())
-        Cursor.Position = frm.PointToScreen(New Drawing.Point(x + 8, y + 8))
-        Application.DoEvents()
-        ' The first move brings the tile under the pointer; the fit is checked where it was.
-        For i As Integer = 1 To 3
-            Raise(source, "OnMouseMove", Mouse())
-        Next
-    End Sub
-
-    Private Sub Drop(source As Control, Optional answer As Action(Of Form) = Nothing)
-        WithDialog(Sub() Raise(source, "OnMouseUp", Mouse()), answer)
-    End Sub
-
-    ''' <summary>Drags a tile from the palette picture and drops it with its corner at (x, y).</summary>
-    Private Sub DragDrop(palette As String, x As Integer, y As Integer, Optional answer As Action(Of Form) = Nothing)
-        Dim pic As Control = frm.Controls.Find(palette, True).Single()
-        Drag(pic, x, y)
-        Drop(pic, answer)
-    End Sub
-
-    Private Sub Click(menu As String, Optional answer As Action(Of Form) = Nothing)
-        WithDialog(Sub() CType(Member(menu), ToolStripMenuItem).PerformClick(), answer)
-    End Sub
-
     ''' <summary>Right-clicks a placed tile: it becomes the tile the popup acts on.</summary>
     Private Sub Popup(t As CanvasTile)
         Raise(t, "OnMouseDown", Mouse(MouseButtons.Right))
     End Sub
 
-    Private Function Status() As String
-        Return CType(Member("StatusBar"), StatusStrip).Items(0).Text
-    End Function
-
     Private Shared Function Side(location As DragButton.PBDragButton.PanelLocations) As CanvasTile()
         Return Placed().Where(Function(t) t.PanelLocation = location).ToArray()
-    End Function
-
-    Private Function OutsideLeft() As Integer
-        Return CInt(Declared("outsidePanelLeft").GetValue(Nothing))
-    End Function
-
-    Private Function InsideLeft() As Integer
-        Return CInt(Declared("insidePanelLeft").GetValue(Nothing))
     End Function
 
     ''' <summary>
@@ -169,19 +62,19 @@ Public Class TileTests
     ''' </summary>
     <Fact>
     Public Sub PowerDataTileTakesTheCutoutChosenInItsDialog()
-        DragDrop("Ex_FabricPowerData_L_19", OutsideLeft(), LevelTop(1), Answer("btnOK", "OptD"))
+        DragDrop("Ex_FabricPowerData_L_19", OutsideLeft(), LevelTop(1), Choose("btnOK", "OptD"))
         Dim t As CanvasTile = Placed().Single()
         Assert.Equal("FT172.19xxD", t.Caption)
         Popup(t)
         Assert.True(CType(Member("mnuPowerOption"), ToolStripMenuItem).Available)
-        Click("mnuPowerOption", Answer("btnOK", "OptE"))
+        Click("mnuPowerOption", Choose("btnOK", "OptE"))
         Assert.Equal({"FT172.19xxE", "FT172.19xxE"}, {t.PartNumber, t.Caption})
 
         ' A credenza tile offers only the receptacle layouts F to M.
         Dim offered As String = ""
         DragDrop("Ex_PaintedPowerData_Credenza_L_30", InsideLeft(), LevelTop(2), Sub(dlg As Form)
                                                                                      offered = String.Concat(dlg.Controls.Find("GroupBox1", True).Single().Controls.OfType(Of RadioButton).Where(Function(o) o.Enabled).Select(Function(o) o.Name.Substring(3)).OrderBy(Function(o) o))
-                                                                                     Answer("btnOK", "optH")(dlg)
+                                                                                     Choose("btnOK", "optH")(dlg)
                                                                                  End Sub)
         Assert.Equal("FGHJLM", offered)
         Assert.Equal("FT371.30xxH", Side(DragButton.PBDragButton.PanelLocations.Inside).Single().PartNumber)
@@ -193,7 +86,7 @@ Public Class TileTests
     ''' </summary>
     <Fact>
     Public Sub TileThatDoesNotFitIsRefused()
-        Dim pic As Control = frm.Controls.Find("Ex_Tackable_L_30", True).Single()
+        Dim pic As Control = Ctl("Ex_Tackable_L_30")
         Drag(pic, OutsideLeft(), LevelTop(3))
         Assert.Equal("The Lower tile is used in the bottom portion of a base frame. The.", Status())
         Drop(pic)
@@ -235,7 +128,7 @@ Public Class TileTests
     <Fact>
     Public Sub MatchCopiesOneSideToTheOtherAndClearTakesAllOff()
         Dim same = Function(x As CanvasTile) x.PartNumber & x.Level & x.Top & x.PowerDataCutout.ToString & x.Position.ToString
-        DragDrop("Ex_FabricPowerData_L_19", OutsideLeft(), LevelTop(1), Answer("btnOK", "OptD"))
+        DragDrop("Ex_FabricPowerData_L_19", OutsideLeft(), LevelTop(1), Choose("btnOK", "OptD"))
         DragDrop("Ex_Painted_U_11", OutsideLeft(), LevelTop(3))
         DragDrop("Ex_Laminate_L_30", InsideLeft(), LevelTop(2))
         Click("mnuMatch")
@@ -271,7 +164,7 @@ Public Class TileTests
         Dim before As Drawing.Color = settings.FabricColor
         Try
             WithDialog(Sub() fabric.PerformClick(), swatch(3))
-            Dim colours = CType(Declared("ColorColor").GetValue(Nothing), Drawing.Color())
+            Dim colours = CType(Declared("ColorColor"), Drawing.Color())
             Assert.Equal(colours(3), fabric.BackColor)
             DragDrop("Ex_Tackable_L_19", OutsideLeft(), LevelTop(1))
             DragDrop("Ex_Tackable_U_11", OutsideLeft(), LevelTop(3))
