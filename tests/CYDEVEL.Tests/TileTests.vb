@@ -6,37 +6,13 @@ Imports DragButton.PBDragButton
 ''' catalog view off and part numbers on; the drag is raised on the controls as a mouse would.
 ''' </summary>
 Public Class TileTests
-    Implements IDisposable
-
-    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "Tiles" & Guid.NewGuid().ToString("N").Substring(0, 6))
-    Private ReadOnly frm As frmPanelBuilder
-    Private ReadOnly decl As Type = GetType(frmPanelBuilder).Assembly.GetType("CYDEVEL.mDeclare")
+    Inherits BuilderTest
 
     Public Sub New()
-        Directory.CreateDirectory(dir)
-        frm = cPBHEI.Start({dir})
-        frm.Show()
-        Application.DoEvents()
+        StartOn(False)
         Field(frm, "boolCatalogView") = False
         Field(frm, "boolViewPartNumber") = True
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Field(Nothing, "typeChanged") = False
-        frm.Close()
-        Directory.Delete(dir, True)
-    End Sub
-
-    Private Property Field(ByVal owner As Object, ByVal name As String) As Object
-        Get
-            Return If(owner Is Nothing, decl, owner.GetType()).GetField(name, Any).GetValue(owner)
-        End Get
-        Set(ByVal value As Object)
-            Dim t As Type = If(owner Is Nothing, decl, owner.GetType())
-            t.GetField(name, Any).SetValue(owner, value)
-        End Set
-    End Property
 
     Private Function Tiles() As TelleRio()
         Return CType(Field(Nothing, "cTile"), TelleRio()).Take(28).ToArray()
@@ -46,12 +22,8 @@ Public Class TileTests
         Return Tiles().Where(Function(t) t.Placed).ToArray()
     End Function
 
-    Private Function Ctl(ByVal name As String) As Control
-        Return frm.Controls.Find(name, True).Single()
-    End Function
-
-    Private Sub Raise(ByVal c As Control, ByVal ev As String, ByVal at As Point, Optional ByVal button As MouseButtons = MouseButtons.Left)
-        c.GetType().GetMethod("On" & ev, Any).Invoke(c, {New MouseEventArgs(button, 1, at.X, at.Y, 0)})
+    Private Shared Sub Raise(ByVal c As Control, ByVal ev As String, ByVal at As Point)
+        Run(c, "On" & ev, New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0))
     End Sub
 
     ''' <summary>Presses c at (5, 5), moves so that the grabbed tile's corner is at the form point to, releases.</summary>
@@ -72,25 +44,10 @@ Public Class TileTests
         Return New Point(CInt(Field(Nothing, If(inside, "insidePanelLeft", "outsidePanelLeft"))), Level(n) + 4)
     End Function
 
-    Private Sub Click(ByVal menu As String, Optional ByVal tile As TelleRio = Nothing)
-        If tile IsNot Nothing Then Raise(tile, "MouseDown", New Point(5, 5), MouseButtons.Right)
-        CType(frm.GetType().GetProperty(menu, Any).GetValue(frm), ToolStripItem).PerformClick()
-    End Sub
-
-    Private Function StatusText() As String
-        Return frm.Controls.OfType(Of StatusStrip)().Single().Items(0).Text
-    End Function
-
-    Private Sub PlaceFrame46()
-        Raise(Ctl("Frame46"), "MouseDown", New Point(2, 2))
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub TilesDroppedOnTheFrameTakeTheirLevelPositionPartNumberAndColour()
-        PlaceFrame46()
-        Dim status As ToolStripItem = frm.Controls.OfType(Of StatusStrip)().Single().Items("picStatusBarColor")
-        status.BackColor = Color.FromArgb(10, 120, 30)
+        Press(Ctl("Frame46"))
+        Part("picStatusBarColor").BackColor = Color.FromArgb(10, 120, 30)
         Drag(Ctl("tile_FaceF16"), AtLevel(2))
         Drag(Ctl("tile_FaceP8"), AtLevel(3))
         Drag(Ctl("Tile_Rail8"), AtLevel(4))
@@ -106,7 +63,7 @@ Public Class TileTests
     Public Sub TilesThatDoNotFitAreRefusedWithTheirReason()
         Drag(Ctl("tile_FaceF16"), AtLevel(2))
         Assert.Equal("Place a frame first.", StatusText())
-        PlaceFrame46()
+        Press(Ctl("Frame46"))
         Drag(Ctl("tile_FaceF48"), AtLevel(5))
         Assert.Equal("The tile is too tall for the space left at this level.", StatusText())
         Drag(Ctl("tile_FaceP8"), AtLevel(1))
@@ -122,7 +79,7 @@ Public Class TileTests
 
     <Fact>
     Public Sub OpenTilesTakeTheirBackAlongAndDeleteRemovesTheOtherSide()
-        PlaceFrame46()
+        Press(Ctl("Frame46"))
         Drag(Ctl("tile_OpenMid16"), AtLevel(2))
         Dim openTile = Placed().Single(Function(x) x.Type = TelleRio.TileTypes.Open)
         Drag(openTile, AtLevel(4))
@@ -141,7 +98,7 @@ Public Class TileTests
 
     <Fact>
     Public Sub MatchCopiesTheTilesWithTheirPartsAndClearEmptiesThePanel()
-        PlaceFrame46()
+        Press(Ctl("Frame46"))
         Drag(Ctl("tile_FaceP8"), AtLevel(1, True))
         Drag(Ctl("Tile_Mark_tray16"), AtLevel(3, True))
         Click("mnuMatchOutToIn")
@@ -157,7 +114,7 @@ Public Class TileTests
 
     <Fact>
     Public Sub PopupItemsChangeTheTilesPartNumberPictureAndColour()
-        PlaceFrame46()
+        Press(Ctl("Frame46"))
         Drag(Ctl("Tile_perforated_Dot16"), AtLevel(2))
         Drag(Ctl("tile_WindowMid16"), AtLevel(4))
         Dim dots = Placed()(0), window = Placed()(1)
@@ -168,7 +125,7 @@ Public Class TileTests
         Click("mnuGraphic")
         Assert.NotNull(window.Picture)
         Drag(Ctl("tile_FaceF8"), AtLevel(5))
-        frm.Controls.OfType(Of StatusStrip)().Single().Items("picStatusBarColor").BackColor = Color.Gold
+        Part("picStatusBarColor").BackColor = Color.Gold
         Click("mnuTileToDefault", Placed()(2))
         Assert.Equal(Color.Gold, Placed()(2).ButtonColor)
     End Sub
