@@ -125,6 +125,10 @@ Partial Public Class frmPanelBuilder
                 pnlLabel(i).Top = y + (Outsidepanel(i).Height - pnlLabel(i).Height) \ 2
             End If
         Next
+        ' The base frame's option labels stand in its bottom band, as designed (Mono doesn't move the
+        ' hidden panel by its anchor), and the frame's label above them.
+        pnlFrameOptions.Top = typeHeight - pnlFrameOptions.Height - 2
+        pnlLabel(0).Top = Math.Min(pnlLabel(0).Top, pnlFrameOptions.Top - pnlLabel(0).Height)
         pnlType.Visible = True
 
         lblFrameType.Text = ConvertPanelTypes_PT_STR(cPanel(0).Type)

@@ -42,7 +42,7 @@ Public Class PBDragButton
     Public TileON_Counter As Integer
     ''' <summary>Number of options in each option group (1-based).</summary>
     Public TileON_Level() As Integer
-    Public TileOptions As String
+    Public TileOptions As String = ""
     Public TileOptionDescriptions As String
 
     Public Property PartNumber As String

@@ -20,9 +20,10 @@ Public Class cComm
         Return Def
     End Function
 
-    ''' <summary>Writes Key=Value into [Section] of an INI file, creating the file, section or key as needed.</summary>
+    ''' <summary>Writes Key=Value into [Section] of an INI file, creating the file, section or key as needed;
+    ''' writes nothing, quietly, where the file's folder is missing.</summary>
     Public Sub INI_Write(ByVal Section As String, ByVal Key As String, ByVal Value As String, ByVal IniFile As String)
-        If String.IsNullOrEmpty(IniFile) Then Return
+        If String.IsNullOrEmpty(IniFile) OrElse Not Directory.Exists(Path.GetDirectoryName(Path.GetFullPath(IniFile))) Then Return
         Dim lines As New List(Of String)
         If File.Exists(IniFile) Then lines.AddRange(File.ReadAllLines(IniFile))
         Dim sectionAt As Integer = -1, insertAt As Integer = -1

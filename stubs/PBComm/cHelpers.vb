@@ -56,9 +56,9 @@ End Class
 
 ''' <summary>Checks for typed characters that a panel type name (a file name) may not hold.</summary>
 Public Class cValidation
-    ''' <summary>True when the key is a character that cannot stand in a file name; control keys such as Backspace pass.</summary>
+    ''' <summary>True when the key is a space or a character that cannot stand in a file name; control keys such as Backspace pass.</summary>
     Public Shared Function InvalidKeyChar(ByVal e As KeyPressEventArgs) As Boolean
         If Char.IsControl(e.KeyChar) Then Return False
-        Return Array.IndexOf(Path.GetInvalidFileNameChars(), e.KeyChar) >= 0 OrElse "\/:*?""<>|".IndexOf(e.KeyChar) >= 0
+        Return Array.IndexOf(Path.GetInvalidFileNameChars(), e.KeyChar) >= 0 OrElse "\/:*?""<>| ".IndexOf(e.KeyChar) >= 0
     End Function
 End Class

@@ -107,6 +107,18 @@ Public Class FrameTests
         Assert.Equal(typeTop, Ctl("pnlType").Top)
     End Sub
 
+    ''' <summary>The frame option labels stand inside the type, below the frames, also with an add-on.</summary>
+    <Fact>
+    Public Sub FrameOptionLabelsStayInTheBottomBand()
+        Press(Ctl("BareFrame38"))
+        Press(Ctl("StackingFrame"))
+        ChooseOptions("mnuPanelOptions", "optDrawRod", "optFlatSideCover")
+        Dim options As Control = Ctl("pnlFrameOptions")
+        Assert.Equal("E1120.38", Ctl("lblDrawRoad").Text)
+        Assert.InRange(options.Bottom, Ctl("OutsidePanel0").Bottom, Ctl("pnlType").Height)
+        Assert.True(options.Top >= Ctl("pnlLabel0").Bottom)
+    End Sub
+
     ''' <summary>A second frame is refused while one is placed, and a right click places none.</summary>
     <Fact>
     Public Sub AFrameCannotBePlacedOnAPlacedFrame()

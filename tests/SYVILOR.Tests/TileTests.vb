@@ -56,6 +56,15 @@ Public Class TileTests
         Assert.False(back.Enabled)
     End Sub
 
+    ''' <summary>A tile placed with the catalog view off shows its catalog data from its Catalog View.</summary>
+    <Fact>
+    Public Sub CatalogViewOfATilePlacedWithTheViewOffShowsItsData()
+        DragDrop("Ex_Debossed_L_11", OutsideLeft(), LevelTop(2))
+        Popup(Placed().Single())
+        Click("mnuCatalogView_Tile")
+        Assert.Equal("Lower tile, debossed, 11""h", CType(Ctl("ElementPropertyGrid"), PropertyGrid).SelectedObject.Description)
+    End Sub
+
     ''' <summary>
     ''' A power/data tile asks for its cutout when dropped and again from Cutout Location; the
     ''' choice ends its part number.
