@@ -17,14 +17,22 @@ Public Class CatalogTests
         Return g.SelectedObject
     End Function
 
+    ''' <summary>Presses Cancel in the catalog's option window once it opens.</summary>
+    Private Shared Sub CancelOptions()
+        WhenShown(Function(f) f.Name = "CatalogReader", Sub(f) f.DialogResult = DialogResult.Cancel)
+    End Sub
+
     ''' <summary>
     ''' A placed frame is read from the catalog: Catalog View shows its description and price; a
-    ''' group left to answer keeps it incomplete though a later group has its one option.
+    ''' group left to answer (Cancel in the catalog's window) keeps it incomplete though a later group
+    ''' has its one option.
     ''' Properties shows the frame itself. A part number not in the catalog is reported.
     ''' </summary>
     <Fact>
     Public Sub CatalogViewShowsTheFramesCatalogDataAndReportsAnUnknownOne()
+        CancelOptions()
         Press(Ctl("Frame46"))
+        CancelOptions()
         Click("mnuCatalogView_Panel")
         Dim part As Object = Grid("PanelPropertyGrid")
         Assert.Equal("Frame, 46""h, no power", part.Description)
@@ -35,6 +43,7 @@ Public Class CatalogTests
         Assert.Equal("E1109.46xxN", Grid("PanelPropertyGrid").PartNumber)
 
         Click("mnuNew")
+        CancelOptions()
         Press(Ctl("Frame30"))
         CType(Field(Nothing, "cPanel"), Object())(0).PartNumber = "E1109.30xxQ"
         Click("mnuCatalogView_Panel")
@@ -53,6 +62,7 @@ Public Class CatalogTests
         tile.SurfaceMaterial = CYDEVEL.TelleRio.TileSurfaceMaterial.Fabric
         tile.PartNumber = "E1420.16xxFabric"
         frm.GetType().Assembly.GetType("CYDEVEL.mTile").GetField("IntcurrentTile").SetValue(Nothing, 0S)
+        CancelOptions()
         Click("mnuCatalogView_Tile")
         Assert.Equal("Face tile, fabric, 16""h", Grid("ElementPropertyGrid").Description)
         Assert.False(tile.Complete)

@@ -17,13 +17,14 @@ Public Class CatalogTests
 
     ''' <summary>
     ''' Catalog View on a placed base frame shows its description and price from the catalog,
-    ''' Properties the frame and its options; a part number not in the catalog is reported.
+    ''' Properties the frame and its options (its leveler left unanswered in the catalog's window);
+    ''' a part number not in the catalog is reported.
     ''' </summary>
     <Fact>
     Public Sub CatalogViewShowsTheFramesCatalogDataAndReportsAnUnknownOne()
         frm.GetType().GetField("boolCatalogView", Flags).SetValue(frm, True)
-        Press("Ex_BaseFrame_P_0", Choose("btnOK", "optN"))
-        Click("mnuCatalogView_Panel")
+        Press("Ex_BaseFrame_P_0", Sub(dlg) If dlg.Name = "CatalogReader" Then Choose("btnCancel")(dlg) Else Choose("btnOK", "optN")(dlg))
+        Click("mnuCatalogView_Panel", Choose("btnCancel"))
         Dim part As Object = Grid("PanelPropertyGrid")
         Assert.Equal("Base frame, 35""h, no base power", part.Description)
         Assert.Equal("395.00", part.ListPrice)
@@ -37,8 +38,9 @@ Public Class CatalogTests
     End Sub
 
     ''' <summary>
-    ''' A tile with a group left to answer stays incomplete though a later group has its one option;
-    ''' the option chosen for it completes the tile, stays in its SIF data and shows in Properties.
+    ''' A tile with a group left to answer (Cancel in the catalog's window) stays incomplete though a
+    ''' later group has its one option; the option chosen for it completes the tile, stays in its SIF
+    ''' data and shows in Properties.
     ''' </summary>
     <Fact>
     Public Sub AChosenOptionCompletesTheTileAndIsKept()
@@ -49,7 +51,7 @@ Public Class CatalogTests
         tile.SurfaceMaterial = SYVILOR.CanvasTile.TileSurfaceMaterial.T
         tile.PartNumber = "FT181.37xxT"
         frm.GetType().Assembly.GetType("SYVILOR.mTileInfo").GetField("IntcurrentTile").SetValue(Nothing, 0S)
-        Click("mnuCatalogView_Tile")
+        Click("mnuCatalogView_Tile", Choose("btnCancel"))
         Assert.Equal("?? T1 ", Grid("ElementPropertyGrid").Options)
         Assert.False(tile.Complete)
 
