@@ -72,6 +72,8 @@ Partial Public Class frmPanelBuilder
                 .GTable_Counter = num("Panels", k & "GtableCounter")
                 .FrameON_Level = ReadLevels(.GTable_Counter, Function(i) num("Panels", pan & "_" & i & "_pONGtableCounter"))
                 .sifData = ReadSifData(Function(key) r("Panels", key), pan & "_", pan & "_", "p", .FrameON_Level)
+                .FrameOptions = Joined(.sifData.ONs, .FrameON_Level)
+                .FrameOptionDescriptions = Joined(.sifData.ODs, .FrameON_Level)
                 outsidePic(pan).Image = If(.Complete, My.Resources.Complete, My.Resources.Incomplete)
             End With
         Next
@@ -87,6 +89,8 @@ Partial Public Class frmPanelBuilder
                 ' tables, else the table count plus one.
                 g = If(.TopTrim_Gtable_Counter > 0, .TopTrim_Gtable_Counter + 1, 0)
                 .TopTrimOption = ReadSifData(Function(key) r("Panels", key), "0_" & g & "_", "0_", "tr", .TopTrimON_Level)
+                .TopTrimOptions = Joined(.TopTrimOption.ONs, .TopTrimON_Level)
+                .TopTrimOptiondescriptions = Joined(.TopTrimOption.ODs, .TopTrimON_Level)
                 picTopTrimOption.Image = If(.TopTrimOptionComplete, My.Resources.Complete, My.Resources.Incomplete)
             End If
         End With
@@ -114,6 +118,8 @@ Partial Public Class frmPanelBuilder
                 .GTable_Counter = num("Tiles", k & "tGtableCounter")
                 .TileON_Level = ReadLevels(.GTable_Counter, Function(i) num("Tiles", k & i & "_tONGtableCounter"))
                 .sifData = ReadSifData(Function(key) r("Tiles", key), k, k, "t", .TileON_Level)
+                .TileOptions = Joined(.sifData.ONs, .TileON_Level)
+                .TileOptionDescriptions = Joined(.sifData.ODs, .TileON_Level)
                 .Complete = r("Tiles", k & "tComplete") = "True"
                 .Visible = True
             End With
@@ -167,6 +173,21 @@ Partial Public Class frmPanelBuilder
             Next
         Next
         Return d
+    End Function
+
+    ''' <summary>
+    ''' The options string the catalog reply gives (and Catalog View hands back): the values of
+    ''' tables 1 to count, each followed by a space.
+    ''' </summary>
+    Private Shared Function Joined(ByVal values(,) As String, ByVal levels() As Integer) As String
+        Dim s As String = ""
+        If levels Is Nothing Then Return s
+        For g As Integer = 1 To levels.Length - 1
+            For m As Integer = 1 To levels(g)
+                s &= values(g, m) & " "
+            Next
+        Next
+        Return s
     End Function
 
     ''' <summary>The file name of a path written with either slash ("C:\P\46A.pty" gives "46A.pty").</summary>

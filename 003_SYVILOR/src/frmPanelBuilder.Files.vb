@@ -51,6 +51,8 @@ Partial Public Class frmPanelBuilder
                 ' group, otherwise the count + 1.
                 e = If(.TopTrim_Gtable_Counter > 0, .TopTrim_Gtable_Counter + 1, 0)
                 .TopTrimOption = ReadSifData(P, "0_" & e & "_tr", "0_", "_tr", .TopTrimON_Level)
+                .TopTrimOptions = Joined(.TopTrimOption.ONs, .TopTrimON_Level)
+                .TopTrimOptiondescriptions = Joined(.TopTrimOption.ODs, .TopTrimON_Level)
                 picTopTrimOption.Image = If(.TopTrimOptionComplete, My.Resources.Complete, My.Resources.Incomplete)
             End If
         End With
@@ -73,6 +75,8 @@ Partial Public Class frmPanelBuilder
                     .GTable_Counter = CInt(Val(P(d & "_pGtableCounter")))
                     .FrameON_Level = ReadLevels(P, d & "_", "_pONGtableCounter", .GTable_Counter)
                     .sifData = ReadSifData(P, d & "_p", d & "_", "_p", .FrameON_Level)
+                    .FrameOptions = Joined(.sifData.ONs, .FrameON_Level)
+                    .FrameOptionDescriptions = Joined(.sifData.ODs, .FrameON_Level)
                 End With
                 ShowLoadedFrame(d)
             End If
@@ -99,6 +103,8 @@ Partial Public Class frmPanelBuilder
                     .GTable_Counter = CInt(Val(T(k & "GtableCounter")))
                     .TileON_Level = ReadLevels(T, "Tile_" & d & "_", "_tONGtableCounter", .GTable_Counter)
                     .sifData = ReadSifData(T, k, "Tile_" & d & "_", "_t", .TileON_Level)
+                    .TileOptions = Joined(.sifData.ONs, .TileON_Level)
+                    .TileOptionDescriptions = Joined(.sifData.ODs, .TileON_Level)
                     .Complete = CBool(T(k & "Complete"))
                     .Index = CShort(d)
                     .Placed = True
@@ -158,6 +164,20 @@ Partial Public Class frmPanelBuilder
                 Dim k As String = options & g & "_" & o & kind
                 s.ONs(g, o) = read(k & "ON") : s.ODs(g, o) = read(k & "OD")
                 s.OGs(g, o) = read(k & "OG") : s.OLs(g, o) = read(k & "OL")
+            Next
+        Next
+        Return s
+    End Function
+
+    ''' <summary>
+    ''' The options string the catalog reply gives (and Catalog View hands back): the values of
+    ''' groups 1 to the last, each followed by a space.
+    ''' </summary>
+    Private Function Joined(ByVal values(,) As String, ByVal levels() As Integer) As String
+        Dim s As String = ""
+        For g As Integer = 1 To levels.Length - 1
+            For o As Integer = 1 To levels(g)
+                s &= values(g, o) & " "
             Next
         Next
         Return s

@@ -59,6 +59,32 @@ Public Class FileTests
     End Sub
 
     ''' <summary>
+    ''' A frame placed with the catalog view on asks for its open finish; the finish chosen in the
+    ''' catalog's window completes the frame, and the type saved and opened again keeps it.
+    ''' </summary>
+    <Fact>
+    Public Sub TheFinishChosenInTheCatalogWindowCompletesTheFrameAndIsKept()
+        StartOn(True)
+        Field(frm, "boolCatalogView") = True
+        WhenShown(Function(f) f.Name = "CatalogReader", Sub(f)
+                                                            CType(f.Controls("Frame finish"), ListBox).SelectedIndex = 1
+                                                            f.DialogResult = DialogResult.OK
+                                                        End Sub)
+        Press(Ctl("Frame62"))
+        Dim finish = Function()
+                         Dim f As CYDEVEL.cMIREBEXPanel = CType(Field(Nothing, "cPanel"), CYDEVEL.cMIREBEXPanel())(0)
+                         Return f.FrameOptions & f.Complete
+                     End Function
+        Assert.Equal("P2 GL True", finish())
+        CType(Part("cboTypes"), ComboBox).Text = "62B"
+        Press("btSave")
+        Press("btNew")
+        List().SelectedItem = "62B.pty"
+        Run(List(), "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("P2 GL True", finish())
+    End Sub
+
+    ''' <summary>
     ''' A type whose file is gone opens nothing: neither the one the INI names at the start (saved
     ''' at close even when never saved) nor one listed and then deleted. The start is unregistered,
     ''' so Save is off.

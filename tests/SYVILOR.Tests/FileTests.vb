@@ -115,6 +115,23 @@ Public Class FileTests
     End Sub
 
     ''' <summary>
+    ''' A fabric tile dropped with the catalog view on asks for its grade; the grade chosen in the
+    ''' catalog's window completes the tile, and the type saved and opened again keeps it.
+    ''' </summary>
+    <Fact>
+    Public Sub TheGradeChosenInTheCatalogWindowCompletesTheTileAndIsKept()
+        Press("Ex_BaseFrame_P_2", Choose("btnOK", "optA"))
+        frm.GetType().GetField("boolCatalogView", Flags).SetValue(frm, True)
+        DragDrop("Ex_Tackable_L_19", OutsideLeft(), LevelTop(1), Choose("btnOK", "Fabric grade=1"))
+        Dim grade = Function() CType(Declared("cTile"), SYVILOR.CanvasTile()).Where(Function(t) t.Placed).Select(Function(t) t.TileOptions & t.Complete).Single()
+        Assert.Equal("B True", grade())
+        SaveAs("46B")
+        ToolBar("New", "MnuToolBar")
+        Open("46B.pty")
+        Assert.Equal("B True", grade())
+    End Sub
+
+    ''' <summary>
     ''' Save refuses a name with a space, asks before replacing another type (Cancel keeps it, Yes
     ''' replaces it), and saves nothing unregistered.
     ''' </summary>
