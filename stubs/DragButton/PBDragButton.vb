@@ -140,9 +140,10 @@ Public Class PBDragButton
         End Set
     End Property
 
-    ''' <summary>The four border lines follow the tile's edges when it is resized.</summary>
+    ''' <summary>The four border lines follow the tile's edges when it is resized, and the option marker its right edge.</summary>
     Protected Overrides Sub OnResize(ByVal e As EventArgs)
         MyBase.OnResize(e)
+        picOption.Location = New Point(Width - picOption.Width - 6, (Height - picOption.Height) \ 2)
         lnLeft.SetBounds(0, 0, 1, Height)
         lnTop.SetBounds(0, 0, Width, 1)
         lnRight.SetBounds(Width - 1, 0, 1, Height)
