@@ -46,6 +46,7 @@ Public Class cPanelTypePreview
         Me.typeCount = TypeCount : descriptions = PanelDescriptions : optionLines = OptionPreview
         Document.DocumentName = "Panel Types"
         Document.DefaultPageSettings.Landscape = True
+        Document.DefaultPageSettings.Margins = New Margins(50, 50, 50, 50)
         RemoveHandler Document.BeginPrint, AddressOf Document_BeginPrint
         RemoveHandler Document.PrintPage, AddressOf Document_PrintPage
         AddHandler Document.BeginPrint, AddressOf Document_BeginPrint
@@ -140,10 +141,14 @@ Public Class cPanelTypePreview
         Dim m As Rectangle = e.MarginBounds
         Dim y As Single = m.Top
         Dim i As Integer = nextType
+        ' On Mono's printer Graphics text is placed in points whatever the page unit, and sized as on the
+        ' preview's bitmaps (96 dpi). So a printer (the bitmaps come without PageSettings) draws in points
+        ' scaled to 1/100 inch, and lines are spaced by the fonts' screen heights: it prints the preview's page.
+        If e.PageSettings IsNot Nothing Then g.PageUnit = GraphicsUnit.Point : g.ResetTransform() : g.ScaleTransform(0.72F, 0.72F)
         Using titleFont As New Font("Arial", fontSize + 5, FontStyle.Bold), textFont As New Font("Arial", fontSize), boldFont As New Font("Arial", fontSize, FontStyle.Bold)
-            Dim lineH As Single = textFont.GetHeight(g)
+            Dim lineH As Single = textFont.GetHeight()
             g.DrawString(Item(types, i) & If(nextRow > 0, " (continued)", ""), titleFont, Brushes.Black, m.Left, y)
-            y += titleFont.GetHeight(g) + 4
+            y += titleFont.GetHeight() + 4
             If nextRow = 0 Then
                 Dim desc As String = Item(descriptions, i)
                 If desc <> "" Then g.DrawString(desc, textFont, Brushes.Black, m.Left, y) : y += lineH + 4
