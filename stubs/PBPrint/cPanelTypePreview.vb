@@ -45,6 +45,10 @@ Public Class cPanelTypePreview
         fabric = FabricBitmap : notes = TextNotes : fontSize = If(TextFontSize > 0, TextFontSize, 9)
         Me.typeCount = TypeCount : descriptions = PanelDescriptions : optionLines = OptionPreview
         Document.DocumentName = "Panel Types"
+        ' Mono's printer and page settings keep the printer that was the default when they were made:
+        ' each call takes the current default.
+        Document.PrinterSettings = New PrinterSettings
+        Document.DefaultPageSettings = New PageSettings(Document.PrinterSettings)
         Document.DefaultPageSettings.Landscape = True
         Document.DefaultPageSettings.Margins = New Margins(50, 50, 50, 50)
         RemoveHandler Document.BeginPrint, AddressOf Document_BeginPrint
