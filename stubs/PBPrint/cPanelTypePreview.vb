@@ -49,7 +49,9 @@ Public Class cPanelTypePreview
         ' each call takes the current default.
         Document.PrinterSettings = New PrinterSettings
         Document.DefaultPageSettings = New PageSettings(Document.PrinterSettings)
-        Document.DefaultPageSettings.Landscape = True
+        ' The preview's landscape Letter page, given as its size: Mono sends Landscape on to the queue,
+        ' which turns the pages after the first.
+        Document.DefaultPageSettings.PaperSize = New PaperSize("Letter, landscape", 1100, 850)
         Document.DefaultPageSettings.Margins = New Margins(50, 50, 50, 50)
         RemoveHandler Document.BeginPrint, AddressOf Document_BeginPrint
         RemoveHandler Document.PrintPage, AddressOf Document_PrintPage
