@@ -39,13 +39,21 @@ Public Class cCaptureScreen
         Return b
     End Function
 
-    ' Mono's DrawToBitmap leaves out the children, so each child is drawn over its parent, back to front.
+    ' Mono's DrawToBitmap leaves out the children and the border, so the border is drawn as the
+    ' screen draws it, and each child over its parent, back to front.
     Private Shared Sub DrawControl(ByVal g As Graphics, ByVal c As Control, ByVal at As Point)
         If c.Width <= 0 OrElse c.Height <= 0 Then Return
         Using own As New Bitmap(c.Width, c.Height)
             c.DrawToBitmap(own, New Rectangle(0, 0, c.Width, c.Height))
             g.DrawImageUnscaled(own, at)
         End Using
+        Dim style As Reflection.PropertyInfo = c.GetType().GetProperty("BorderStyle", GetType(BorderStyle))
+        If style IsNot Nothing Then
+            Select Case CType(style.GetValue(c, Nothing), BorderStyle)
+                Case BorderStyle.FixedSingle : ControlPaint.DrawBorder(g, New Rectangle(at, c.Size), SystemColors.WindowFrame, ButtonBorderStyle.Solid)
+                Case BorderStyle.Fixed3D : ControlPaint.DrawBorder3D(g, New Rectangle(at, c.Size), Border3DStyle.Sunken)
+            End Select
+        End If
         Dim border As New Point((c.Width - c.ClientSize.Width) \ 2, (c.Height - c.ClientSize.Height) \ 2)
         For i As Integer = c.Controls.Count - 1 To 0 Step -1
             Dim child As Control = c.Controls(i)
