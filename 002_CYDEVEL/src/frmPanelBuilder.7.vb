@@ -599,7 +599,7 @@ Partial Public Class frmPanelBuilder
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         Dim myStream As System.IO.Stream
                         ' make sure filename is a pty file.
-                        Dim pos2 As Integer = InStrRev(.FileName, ".pty")
+                        Dim pos2 As Integer = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         ' A path with no ".pty" in it is ignored without a message.
                         If pos2 <= 0 Then
                             Exit Sub ' selected file is not a .pty file
