@@ -929,7 +929,7 @@ Partial Class frmPanelOptions
         Me.E1354N.AutoSize = True
         Me.E1354N.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1354N.ForeColor = System.Drawing.Color.Black
-        Me.E1354N.Location = New System.Drawing.Point(5, 66)
+        Me.E1354N.Location = New System.Drawing.Point(100, 20)
         Me.E1354N.Name = "E1354N"
         Me.E1354N.Size = New System.Drawing.Size(50, 18)
         Me.E1354N.TabIndex = 8
@@ -941,7 +941,7 @@ Partial Class frmPanelOptions
         Me.E1311None.AutoSize = True
         Me.E1311None.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1311None.ForeColor = System.Drawing.Color.Black
-        Me.E1311None.Location = New System.Drawing.Point(97, 88)
+        Me.E1311None.Location = New System.Drawing.Point(263, 19)
         Me.E1311None.Name = "E1311None"
         Me.E1311None.Size = New System.Drawing.Size(50, 18)
         Me.E1311None.TabIndex = 13
