@@ -347,9 +347,6 @@ Public Class CanvasTile : Inherits DragButton.PBDragButton
                 Case TileTypes.Upper_Painted
                     Me.ButtonColor = cColor.tileColorSteel
                     Me.TileTypeCode = TileTypeCodes.FT181
-                    Me.ButtonColor = cColor.tileColorFabric
-                    Me.TileTypeCode = TileTypeCodes.FT181
-                    Me.Tag = "Fabric"
                     Me.SurfaceMaterial = TileSurfaceMaterial.P
 
                 Case TileTypes.Upper_Markboard
