@@ -206,6 +206,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuFrameTopScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFrameTopScreen.Click
         Dim newForm As frmTopScreen = New frmTopScreen(selectedPanelIndex, False)
         newForm.ShowDialog()
+        newForm.Dispose()
         ' Cancel is a shared flag set by the dialog. It is reset here, or the next dialog would
         ' look cancelled too.
         If Cancel = True Then
@@ -226,6 +227,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuUpmountScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUpmountScreen.Click
         Dim newForm As frmUpmountScreen = New frmUpmountScreen(selectedPanelIndex, False)
         newForm.ShowDialog()
+        newForm.Dispose()
         If Cancel = True Then
             Cancel = False
             Exit Sub
