@@ -39,7 +39,7 @@ Partial Class frmPanelBuilder
         Me.mnuClose.Text = "&Close"
         Me.mnuView.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuPN, Me.ToolStripSeparator18, Me.mnuGraphic, Me.mnuStatusbar, Me.mnuOnTop, Me.mnuPath, Me.mnuShowTip})
         Me.mnuView.Name = "mnuView"
-        Me.mnuView.ShortcutKeys = System.Windows.Forms.Keys.F6
+        Me.mnuView.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.mnuView.Size = New System.Drawing.Size(44, 20)
         Me.mnuView.Text = "&View"
         Me.mnuPN.Image = CType(resources.GetObject("mnuPN.Image"), System.Drawing.Image)
