@@ -190,9 +190,9 @@ Partial Public Class frmPanelBuilder
                         Select Case cPanel(0).StackOnCount
                             Case 1
                                 J = J + 1
-                                ' The FT187 test looks at the top stacked frame, not frame a.
+                                ' The FT187 test looks at the stacked frame being written.
                                 ' Glass names use the top frame's height and the stack count.
-                                If cPanel(1).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(1).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(cPanel(0).StackOnCount).Type = cCanvasPanel.PanelTypes.FT187 Then
+                                If cPanel(1).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(1).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(1).Type = cCanvasPanel.PanelTypes.FT187 Then
                                     WriteSymbol_3D(J, IP, framewidth, "stacking", 0, "0,0," & AddOnIPZ(True, False, False) _
                                         , symbolNameGlassStack3D(cPanel(cPanel(0).StackOnCount).pHeightSTR, CStr(framewidth), cPanel(0).StackOnCount) _
                                                 , "Panel_201-001")
@@ -205,7 +205,7 @@ Partial Public Class frmPanelBuilder
                                 For a = 1 To 2
                                     J = J + 1
                                     If a = 1 Then
-                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(cPanel(0).StackOnCount).Type = cCanvasPanel.PanelTypes.FT187 Then
+                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT187 Then
                                             WriteSymbol_3D(J, IP, framewidth, "stacking", 0, "0,0," & AddOnIPZ(True, False, False) _
                                        , symbolNameGlassStack3D(cPanel(cPanel(0).StackOnCount).pHeightSTR, CStr(framewidth), cPanel(0).StackOnCount) _
                                         , "Panel_201-001")
@@ -215,7 +215,7 @@ Partial Public Class frmPanelBuilder
                                                 , "Panel_201-001")
                                         End If
                                     Else
-                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(cPanel(0).StackOnCount).Type = cCanvasPanel.PanelTypes.FT187 Then
+                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT187 Then
                                             WriteSymbol_3D(J, IP, framewidth, "stacking", 0, "0,0," & AddOnIPZ(False, True, False) _
                                     , symbolNameGlassStack3D(cPanel(cPanel(0).StackOnCount).pHeightSTR, CStr(framewidth), cPanel(0).StackOnCount) _
                                                 , "Panel_201-001")
@@ -230,7 +230,7 @@ Partial Public Class frmPanelBuilder
                                 For a = 1 To 3
                                     J = J + 1
                                     If a = 1 Then
-                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(cPanel(0).StackOnCount).Type = cCanvasPanel.PanelTypes.FT187 Then
+                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT187 Then
                                             WriteSymbol_3D(J, IP, framewidth, "stacking", 0, "0,0," & AddOnIPZ(True, False, False) _
                                        , symbolNameGlassStack3D(cPanel(cPanel(0).StackOnCount).pHeightSTR, CStr(framewidth), cPanel(0).StackOnCount) _
                                         , "Panel_201-001")
@@ -240,7 +240,7 @@ Partial Public Class frmPanelBuilder
                                                 , "Panel_201-001")
                                         End If
                                     ElseIf a = 2 Then
-                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(cPanel(0).StackOnCount).Type = cCanvasPanel.PanelTypes.FT187 Then
+                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT187 Then
                                             WriteSymbol_3D(J, IP, framewidth, "stacking", 0, "0,0," & AddOnIPZ(False, True, False) _
                                     , symbolNameGlassStack3D(cPanel(cPanel(0).StackOnCount).pHeightSTR, CStr(framewidth), cPanel(0).StackOnCount) _
                                                 , "Panel_201-001")
@@ -250,7 +250,7 @@ Partial Public Class frmPanelBuilder
                                                 , "Panel_201-001")
                                         End If
                                     Else
-                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(cPanel(0).StackOnCount).Type = cCanvasPanel.PanelTypes.FT187 Then
+                                        If cPanel(a).Type = cCanvasPanel.PanelTypes.FT113 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT114 Or cPanel(a).Type = cCanvasPanel.PanelTypes.FT187 Then
                                             WriteSymbol_3D(J, IP, framewidth, "stacking", 0, "0,0," & AddOnIPZ(False, False, True) _
                                        , symbolNameGlassStack3D(cPanel(cPanel(0).StackOnCount).pHeightSTR, CStr(framewidth), cPanel(0).StackOnCount) _
                                                 , "Panel_201-001")
@@ -310,12 +310,13 @@ Partial Public Class frmPanelBuilder
                         End If
 
                         'an experiment................................................. slowly converging on actual change needed
-                        If framewidth < 60 Then
+                        Do While framewidth < 60
                             ' The width moves on only after the 3D symbol, so each 2D and 3D pair
                             ' shares one width. 54 is mapped to 60, so the width after 48 is 60.
                             framewidth = framewidth + 6
                             If framewidth = 54 Then framewidth = 60
-                        End If
+                            If WidthOK(framewidth) Then Exit Do
+                        Loop
 
                     End If
 
