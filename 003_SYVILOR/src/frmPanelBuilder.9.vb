@@ -534,6 +534,9 @@ Partial Public Class frmPanelBuilder
                             'Right of moving tile is an intersection
                             'Moving placed tile are overlapping
                             Return True
+                        ElseIf mFL <= oFL And mFR >= oFR Then
+                            'moving tile spans the placed tile
+                            Return True
                         End If
                         'end of overlapping section for 1st intersection
                     ElseIf mFB >= oFT + 3 And mFB <= oFB Then
@@ -546,6 +549,9 @@ Partial Public Class frmPanelBuilder
                             'Right of moving tile is an intersection
                             'Moving placed tile are overlapping
                             Return True
+                        ElseIf mFL <= oFL And mFR >= oFR Then
+                            'moving tile spans the placed tile
+                            Return True
                         End If
                     ElseIf mFT <= oFT And mFB >= oFB Then
                         'moving tile is over the placed Tile
@@ -556,6 +562,9 @@ Partial Public Class frmPanelBuilder
                         ElseIf mFR <= oFR And mFR >= oFL Then
                             'Right of moving tile is an intersection
                             'Moving placed tile are overlapping
+                            Return True
+                        ElseIf mFL <= oFL And mFR >= oFR Then
+                            'moving tile spans the placed tile
                             Return True
                         End If
                     End If
@@ -696,10 +705,10 @@ Partial Public Class frmPanelBuilder
                         ' unstacked, with the top at or above Tile_Level4 - 3.
                         If cPanel(1).Visible = False Then
                             If dblp.Top <= Tile_Level4 - 3 Then
-                                Status_Text_Icon("The Upper open/window tile is used at the top of a base frame or used in a stacking frame.", Nothing)
 
                                 Return True
                             Else
+                                Status_Text_Icon("The Upper open/window tile is used at the top of a base frame or used in a stacking frame.", Nothing)
 
                                 Return False
                             End If
