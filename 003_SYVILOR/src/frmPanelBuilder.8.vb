@@ -26,7 +26,7 @@ Partial Public Class frmPanelBuilder
                         Dim intIndex2 As Integer
                         ' InStrRev returns a 1-based position, or 0 when ".pty" is absent. Other
                         ' file types picked through "All files" are dropped here.
-                        intIndex = InStrRev(.FileName, ".pty")
+                        intIndex = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         If intIndex <= 0 Then Exit Sub
                         ' A file that is already open is not loaded a second time.
                         If IsFileOpened(.FileName) = True Then Exit Sub
