@@ -306,6 +306,7 @@ Partial Public Class frmPanelBuilder
         If dlg IsNot Nothing Then
             TopMost = False
             dlg.ShowDialog()
+            dlg.Dispose()
             TopMost = boolAlwaysOnTop
         End If
         If Not Cancel Then
