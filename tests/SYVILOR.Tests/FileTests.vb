@@ -63,6 +63,7 @@ Public Class FileTests
     Private Sub PlaceType()
         Press("Ex_BaseFrame_P_2", Choose("btnOK", "optJ", "optTopCap", "lstTopCapType=0"))
         Press("Ex_StackingFrame_1")
+        Press("Ex_StackingWindow1")
         PlaceTile("Ex_Tackable_L_19", False, 1)
         PlaceTile("Ex_Painted_U_11", False, 3)
         PlaceTile("Ex_Tackable_L_19", True, 1)
@@ -81,7 +82,7 @@ Public Class FileTests
     End Function
 
     ''' <summary>
-    ''' A frame with its top cap and an add-on (and tiles), saved, writes a symbol for each of them to
+    ''' A frame with its top cap and add-ons (and tiles), saved, writes a symbol for each of them to
     ''' the .msb; opened again after New, and saved again under another name, it writes the same file.
     ''' </summary>
     <Fact>
@@ -91,7 +92,7 @@ Public Class FileTests
         SaveAs("42A")
         Dim msb As String = File.ReadAllText(Path.Combine(dir, "42A.msb"))
         Assert.Contains("NumSym=11", msb)
-        For Each part In {"FT110.4624J", "FT111.1124", "FT112.24AP", "FT170.1924T", "FT181.1124P", "FT110.4648J-3", "FT111.1148-3", "FT112.48AP-3", "FT170.1948T-3", "FT181.1148P-3"}
+        For Each part In {"FT110.4624J", "FT111.1124", "FT187.24G", "FT112.24AP", "FT170.1924T", "FT181.1124P", "FT110.4648J-3", "FT111.1148-3", "GS.1148.2-3", "FT112.48AP-3", "FT170.1948T-3", "FT181.1148P-3"}
             Assert.Contains("SN=" & part & vbCrLf, msb)
         Next
         For Each part In {"FT110.46xxJ", "FT111.11xx", "FT112.xxAP", "FT170.19xxT", "FT181.11xxP"}

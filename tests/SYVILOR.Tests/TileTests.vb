@@ -158,8 +158,9 @@ Public Class TileTests
     End Sub
 
     ''' <summary>
-    ''' The fabric colour picked on the status bar goes to new fabric tiles; Edit Color recolours
-    ''' every tile of the tile's colour; the default and a tile's colour swap both ways.
+    ''' The fabric colour picked on the status bar goes to new fabric tiles, not to a painted one;
+    ''' Edit Color recolours every tile of the tile's colour; the default and a tile's colour swap
+    ''' both ways.
     ''' </summary>
     <Fact>
     Public Sub FabricColoursGoToTheTiles()
@@ -188,6 +189,8 @@ Public Class TileTests
             Popup(t(1))
             Click("mnuDefaultToTile")
             Assert.Equal(colours(5), fabric.BackColor)
+            DragDrop("Ex_Painted_U_11", InsideLeft(), LevelTop(3))
+            Assert.NotEqual(fabric.BackColor, Side(DragButton.PBDragButton.PanelLocations.Inside).Single().ButtonColor)
         Finally
             settings.FabricColor = before
             settings.Save()
