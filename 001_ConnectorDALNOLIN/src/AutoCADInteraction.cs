@@ -39,13 +39,13 @@ namespace ConnectorDALNOLIN
                 if (!changeMaterial)
                     break;
                 Document doc = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument;
-                Autodesk.AutoCAD.EditorInput.PromptStringOptions stop =
+                Autodesk.AutoCAD.EditorInput.PromptStringOptions options =
                     new Autodesk.AutoCAD.EditorInput.PromptStringOptions("");
 
-                stop.Message = "\nEnter Connector Material. F for Fabric or H for Hard";
-                stop.AllowSpaces = false;
+                options.Message = "\nEnter Connector Material. F for Fabric or H for Hard";
+                options.AllowSpaces = false;
                 Autodesk.AutoCAD.EditorInput.PromptResult material =
-                    doc.Editor.GetString(stop);
+                    doc.Editor.GetString(options);
 
                 // Input is compared case-insensitively by listing both letter cases.
                 if (material.StringResult == "F" || material.StringResult == "f")
@@ -307,18 +307,18 @@ namespace ConnectorDALNOLIN
             do
             {
                 Document doc = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument;
-                Autodesk.AutoCAD.EditorInput.PromptStringOptions stop =
+                Autodesk.AutoCAD.EditorInput.PromptStringOptions options =
                     new Autodesk.AutoCAD.EditorInput.PromptStringOptions("");
 
-                stop.Message = prompt;
-                stop.AllowSpaces = false;
-                Autodesk.AutoCAD.EditorInput.PromptResult material =
-                    doc.Editor.GetString(stop);
+                options.Message = prompt;
+                options.AllowSpaces = false;
+                Autodesk.AutoCAD.EditorInput.PromptResult answer =
+                    doc.Editor.GetString(options);
 
-                if (material.StringResult == "Y" || material.StringResult == "y")
+                if (answer.StringResult == "Y" || answer.StringResult == "y")
                     return true;
                 
-                else if (material.StringResult == "N" || material.StringResult == "n")
+                else if (answer.StringResult == "N" || answer.StringResult == "n")
                     return false;
                 
                 else
