@@ -245,13 +245,13 @@ namespace ConnectorDALNOLIN
                   tr.GetObject(db.BlockTableId, OpenMode.ForRead)
                   as BlockTable;
 
-                foreach (ObjectId btrId in
+                foreach (ObjectId entId in
                   (BlockTableRecord)
                     tr.GetObject(bt[BlockTableRecord.ModelSpace],
                       OpenMode.ForRead))
                 {
                     BlockReference bref =
-                      tr.GetObject(btrId, OpenMode.ForRead) as Entity
+                      tr.GetObject(entId, OpenMode.ForRead) as Entity
                       as BlockReference;
                     if (bref != null)
                     {
