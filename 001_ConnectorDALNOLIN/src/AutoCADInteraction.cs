@@ -413,7 +413,7 @@ namespace ConnectorDALNOLIN
             // from modal dialog flow.
             using (DocumentLock docloc = doc.LockDocument())
             {
-                ObjectId blkrefId = ObjectId.Null;
+                ObjectId blkDefId = ObjectId.Null;
                 // A side database is used so that the drawing file can be read without opening it
                 // in the editor.
                 using (Database tmpDb = new Database(false, true))
@@ -422,18 +422,18 @@ namespace ConnectorDALNOLIN
 
                     // Insert brings the DWG in as a new block definition named after the path. It
                     // is renamed below.
-                    blkrefId = currentDatabase.Insert(path, tmpDb, true);
+                    blkDefId = currentDatabase.Insert(path, tmpDb, true);
 
                     using (Transaction tr = doc.TransactionManager.StartTransaction())
                     {
                         BlockTable bt = (BlockTable)tr.GetObject(currentDatabase.BlockTableId, OpenMode.ForRead);
                         // A later marker reuses the block that the first one defined; its own copy stays unused.
                         if (bt.Has(blockname))
-                            blkrefId = bt[blockname];
+                            blkDefId = bt[blockname];
 
                         bt.UpgradeOpen();
 
-                        BlockTableRecord btr = (BlockTableRecord)blkrefId.GetObject(OpenMode.ForRead);
+                        BlockTableRecord btr = (BlockTableRecord)blkDefId.GetObject(OpenMode.ForRead);
                         btr.UpgradeOpen();
                         // The block is renamed so that later checks can find it by blockname.
                         btr.Name = blockname;
@@ -459,7 +459,7 @@ namespace ConnectorDALNOLIN
                         {
                             //insert the updated block reference
                             using (BlockReference br =
-                              new BlockReference(ipt, blkrefId))
+                              new BlockReference(ipt, blkDefId))
                             {
                                 Matrix3d mcs2wcs = Matrix3d.Identity;
                                 br.TransformBy(mcs2wcs);
