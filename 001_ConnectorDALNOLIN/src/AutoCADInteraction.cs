@@ -360,7 +360,7 @@ namespace ConnectorDALNOLIN
         public static bool EraseBlk(ObjectId blkId)
         {
             //Erase the Named Block Table Record
-            bool blkEraseed = false;
+            bool blkErased = false;
             if (blkId.IsNull)
                 return false;
             Database localDb = blkId.Database;
@@ -378,11 +378,11 @@ namespace ConnectorDALNOLIN
                     // here.
                     btr.UpgradeOpen();
                     btr.Erase(); //then erase block
-                    blkEraseed = true;
+                    blkErased = true;
                 }
                 tr.Commit();
             }
-            return blkEraseed;
+            return blkErased;
         }
 
 
