@@ -959,15 +959,15 @@ namespace ConnectorDALNOLIN
             // Link all non linked  panels
             for (int i = 0; i < panels.Count(); ++i)
             {
-                List<Connector> c1 = null;
+                List<Connector> endConnectors = null;
                 ConnectionType connectionType = ConnectionType.None;
                 List<Panel> connectedPanels = new List<Panel>();
                 getLeftConnection(ref panels, i, ref connectedPanels, ref connectionType);
                 if (connectionType != ConnectionType.None && connectedPanels.Count() > 0)
                 {
-                   c1 = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Left);//get the connector
+                   endConnectors = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Left);//get the connector
                     // The catalog lookup never returns null: where no set fits, it gives an Error connector.
-                    connectors.AddRange(c1);
+                    connectors.AddRange(endConnectors);
                 }
                 connectionType = ConnectionType.None;
                 connectedPanels = new List<Panel>();
@@ -975,8 +975,8 @@ namespace ConnectorDALNOLIN
                 getRightConnection(ref panels, i, ref connectedPanels, ref connectionType);
                 if (connectionType != ConnectionType.None && connectedPanels.Count() > 0)
                 {
-                    c1 = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Right);//get the connector
-                     connectors.AddRange(c1);
+                    endConnectors = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Right);//get the connector
+                     connectors.AddRange(endConnectors);
                 }
                
             }
