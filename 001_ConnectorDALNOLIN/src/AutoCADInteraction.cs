@@ -251,8 +251,7 @@ namespace ConnectorDALNOLIN
                       OpenMode.ForRead))
                 {
                     BlockReference bref =
-                      tr.GetObject(entId, OpenMode.ForRead) as Entity
-                      as BlockReference;
+                      tr.GetObject(entId, OpenMode.ForRead) as BlockReference;
                     if (bref != null)
                     {
                         foreach (Autodesk.AutoCAD.DatabaseServices.ObjectId arId in bref.AttributeCollection)
