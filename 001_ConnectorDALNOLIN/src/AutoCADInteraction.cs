@@ -548,8 +548,7 @@ namespace ConnectorDALNOLIN
             opt.AllowSubSelections = true;
             opt.RejectObjectsFromNonCurrentSpace = true;
             opt.RejectObjectsOnLockedLayers = false;
-            PromptSelectionResult res = editor.GetSelection(opt);
-            return res;
+            return editor.GetSelection(opt);
         }
         #endregion
 
