@@ -39,13 +39,13 @@ namespace ConnectorDALNOLIN
                 if (!changeMaterial)
                     break;
                 Document doc = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument;
-                Autodesk.AutoCAD.EditorInput.PromptStringOptions stop =
+                Autodesk.AutoCAD.EditorInput.PromptStringOptions options =
                     new Autodesk.AutoCAD.EditorInput.PromptStringOptions("");
 
-                stop.Message = "\nEnter Connector Material. F for Fabric or H for Hard";
-                stop.AllowSpaces = false;
+                options.Message = "\nEnter Connector Material. F for Fabric or H for Hard";
+                options.AllowSpaces = false;
                 Autodesk.AutoCAD.EditorInput.PromptResult material =
-                    doc.Editor.GetString(stop);
+                    doc.Editor.GetString(options);
 
                 // Input is compared case-insensitively by listing both letter cases.
                 if (material.StringResult == "F" || material.StringResult == "f")
@@ -245,14 +245,13 @@ namespace ConnectorDALNOLIN
                   tr.GetObject(db.BlockTableId, OpenMode.ForRead)
                   as BlockTable;
 
-                foreach (ObjectId btrId in
+                foreach (ObjectId entId in
                   (BlockTableRecord)
                     tr.GetObject(bt[BlockTableRecord.ModelSpace],
                       OpenMode.ForRead))
                 {
                     BlockReference bref =
-                      tr.GetObject(btrId, OpenMode.ForRead) as Entity
-                      as BlockReference;
+                      tr.GetObject(entId, OpenMode.ForRead) as BlockReference;
                     if (bref != null)
                     {
                         foreach (Autodesk.AutoCAD.DatabaseServices.ObjectId arId in bref.AttributeCollection)
@@ -307,18 +306,18 @@ namespace ConnectorDALNOLIN
             do
             {
                 Document doc = Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument;
-                Autodesk.AutoCAD.EditorInput.PromptStringOptions stop =
+                Autodesk.AutoCAD.EditorInput.PromptStringOptions options =
                     new Autodesk.AutoCAD.EditorInput.PromptStringOptions("");
 
-                stop.Message = prompt;
-                stop.AllowSpaces = false;
-                Autodesk.AutoCAD.EditorInput.PromptResult material =
-                    doc.Editor.GetString(stop);
+                options.Message = prompt;
+                options.AllowSpaces = false;
+                Autodesk.AutoCAD.EditorInput.PromptResult answer =
+                    doc.Editor.GetString(options);
 
-                if (material.StringResult == "Y" || material.StringResult == "y")
+                if (answer.StringResult == "Y" || answer.StringResult == "y")
                     return true;
                 
-                else if (material.StringResult == "N" || material.StringResult == "n")
+                else if (answer.StringResult == "N" || answer.StringResult == "n")
                     return false;
                 
                 else
@@ -360,7 +359,7 @@ namespace ConnectorDALNOLIN
         public static bool EraseBlk(ObjectId blkId)
         {
             //Erase the Named Block Table Record
-            bool blkEraseed = false;
+            bool blkErased = false;
             if (blkId.IsNull)
                 return false;
             Database localDb = blkId.Database;
@@ -378,11 +377,11 @@ namespace ConnectorDALNOLIN
                     // here.
                     btr.UpgradeOpen();
                     btr.Erase(); //then erase block
-                    blkEraseed = true;
+                    blkErased = true;
                 }
                 tr.Commit();
             }
-            return blkEraseed;
+            return blkErased;
         }
 
 
@@ -413,7 +412,7 @@ namespace ConnectorDALNOLIN
             // from modal dialog flow.
             using (DocumentLock docloc = doc.LockDocument())
             {
-                ObjectId blkrefId = ObjectId.Null;
+                ObjectId blkDefId = ObjectId.Null;
                 // A side database is used so that the drawing file can be read without opening it
                 // in the editor.
                 using (Database tmpDb = new Database(false, true))
@@ -422,18 +421,18 @@ namespace ConnectorDALNOLIN
 
                     // Insert brings the DWG in as a new block definition named after the path. It
                     // is renamed below.
-                    blkrefId = currentDatabase.Insert(path, tmpDb, true);
+                    blkDefId = currentDatabase.Insert(path, tmpDb, true);
 
                     using (Transaction tr = doc.TransactionManager.StartTransaction())
                     {
                         BlockTable bt = (BlockTable)tr.GetObject(currentDatabase.BlockTableId, OpenMode.ForRead);
                         // A later marker reuses the block that the first one defined; its own copy stays unused.
                         if (bt.Has(blockname))
-                            blkrefId = bt[blockname];
+                            blkDefId = bt[blockname];
 
                         bt.UpgradeOpen();
 
-                        BlockTableRecord btr = (BlockTableRecord)blkrefId.GetObject(OpenMode.ForRead);
+                        BlockTableRecord btr = (BlockTableRecord)blkDefId.GetObject(OpenMode.ForRead);
                         btr.UpgradeOpen();
                         // The block is renamed so that later checks can find it by blockname.
                         btr.Name = blockname;
@@ -459,7 +458,7 @@ namespace ConnectorDALNOLIN
                         {
                             //insert the updated block reference
                             using (BlockReference br =
-                              new BlockReference(ipt, blkrefId))
+                              new BlockReference(ipt, blkDefId))
                             {
                                 Matrix3d mcs2wcs = Matrix3d.Identity;
                                 br.TransformBy(mcs2wcs);
@@ -549,8 +548,7 @@ namespace ConnectorDALNOLIN
             opt.AllowSubSelections = true;
             opt.RejectObjectsFromNonCurrentSpace = true;
             opt.RejectObjectsOnLockedLayers = false;
-            PromptSelectionResult res = editor.GetSelection(opt);
-            return res;
+            return editor.GetSelection(opt);
         }
         #endregion
 
@@ -959,15 +957,15 @@ namespace ConnectorDALNOLIN
             // Link all non linked  panels
             for (int i = 0; i < panels.Count(); ++i)
             {
-                List<Connector> c1 = null;
+                List<Connector> endConnectors = null;
                 ConnectionType connectionType = ConnectionType.None;
                 List<Panel> connectedPanels = new List<Panel>();
                 getLeftConnection(ref panels, i, ref connectedPanels, ref connectionType);
                 if (connectionType != ConnectionType.None && connectedPanels.Count() > 0)
                 {
-                   c1 = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Left);//get the connector
+                   endConnectors = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Left);//get the connector
                     // The catalog lookup never returns null: where no set fits, it gives an Error connector.
-                    connectors.AddRange(c1);
+                    connectors.AddRange(endConnectors);
                 }
                 connectionType = ConnectionType.None;
                 connectedPanels = new List<Panel>();
@@ -975,8 +973,8 @@ namespace ConnectorDALNOLIN
                 getRightConnection(ref panels, i, ref connectedPanels, ref connectionType);
                 if (connectionType != ConnectionType.None && connectedPanels.Count() > 0)
                 {
-                    c1 = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Right);//get the connector
-                     connectors.AddRange(c1);
+                    endConnectors = acGetConnector(connectedPanels, panels[i], connectionType, Direction.Right);//get the connector
+                     connectors.AddRange(endConnectors);
                 }
                
             }
