@@ -468,10 +468,7 @@ Partial Public Class frmPanelBuilder
             If strPanelTypeName = "" Then
                 strPanelTypeName = "Untitled"
             End If
-            ' MsgBoxStyle.AbortRetryIgnore (2) Or MsgBoxStyle.OkCancel (1) gives 3, which is
-            ' YesNoCancel, so the box shows Yes, No and Cancel. Yes falls through to the save
-            ' branch below.
-            t = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, "ProjectPanel for Ethospace")
+            t = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Information, "ProjectPanel for Ethospace")
             If strPanelTypeName = "Untitled" Then
                 strPanelTypeName = ""
             End If
