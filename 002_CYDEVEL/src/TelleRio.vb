@@ -318,7 +318,6 @@ Public Class TelleRio
     ''' </summary>
     Private Sub picOption_MouseHover(sender As Object, e As System.EventArgs) Handles picOption.MouseHover
 
-        '--07/31/08 ER_V3.4.0.900 BugT57 
         If boolViewTips = True Then
 
             '--project level has been selected, or an option mouse is over a complete tile
