@@ -112,11 +112,11 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub txtPanelTypeDescription_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles txtPanelTypeDescription.MouseMove
-        SetToolTips(DirectCast(sender, TextBox), txtPanelTypeDescription.Text, "", ToolTipIcon.None)
+        SetToolTips(sender, txtPanelTypeDescription.Text, "", ToolTipIcon.None)
     End Sub
 
     Private Sub txtPanelTypeDescription_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles txtPanelTypeDescription.Leave
-        SetToolTips(DirectCast(sender, Control), "", "", ToolTipIcon.None)
+        SetToolTips(sender, "", "", ToolTipIcon.None)
     End Sub
 
     Private Sub cboTypes_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cboTypes.MouseMove
