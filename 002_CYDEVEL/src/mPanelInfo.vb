@@ -68,29 +68,22 @@ Module mPanelInfo
         Dim Screen As cMIREBEXPanel = cPanel(Index)
         Select Case Screen.Type
             Case cMIREBEXPanel.PanelTypes.E1103
-                Dim TempFullPN As String = Screen.Type.ToString & "." & TheHeight & TheWidth & cPanel(Index).FramePowerOption.ToString
-                Return TempFullPN
+                Return Screen.Type.ToString & "." & TheHeight & TheWidth & cPanel(Index).FramePowerOption.ToString
             Case cMIREBEXPanel.PanelTypes.E1109
                 If cPanel(Index).isBareFrame = True Then
                     ' A bare frame ends in "X" instead of the power option.
-                    Dim TempFullPN As String = Screen.Type.ToString & "." & TheHeight & TheWidth & "X"
-                    Return TempFullPN
+                    Return Screen.Type.ToString & "." & TheHeight & TheWidth & "X"
                 Else
-                    Dim TempFullPN As String = Screen.Type.ToString & "." & TheHeight & TheWidth & cPanel(Index).FramePowerOption.ToString
-                    Return TempFullPN
+                    Return Screen.Type.ToString & "." & TheHeight & TheWidth & cPanel(Index).FramePowerOption.ToString
                 End If
             Case cMIREBEXPanel.PanelTypes.E1112
-                Dim TempFullPN As String = Screen.Type.ToString & "." & TheWidth
-                Return TempFullPN
+                Return Screen.Type.ToString & "." & TheWidth
             Case cMIREBEXPanel.PanelTypes.E1116
-                Dim TempFullPN As String = Screen.Type.ToString & "." & TheHeight & TheWidth & cPanel(Index).FramePowerOption.ToString
-                Return TempFullPN
+                Return Screen.Type.ToString & "." & TheHeight & TheWidth & cPanel(Index).FramePowerOption.ToString
             Case cMIREBEXPanel.PanelTypes.E1118
-                Dim TempFullPN As String = Screen.Type.ToString & "." & TheHeight & TheWidth & Screen.SlidingDoorMaterial.ToString
-                Return TempFullPN
+                Return Screen.Type.ToString & "." & TheHeight & TheWidth & Screen.SlidingDoorMaterial.ToString
             Case cMIREBEXPanel.PanelTypes.E1119  ' fype 14 frames
-                Dim TempFullPN As String = Screen.Type.ToString & "." & TheWidth & Screen.DoorSwing & Screen.DoorLock.ToString & Screen.DoorBevel.ToString
-                Return TempFullPN
+                Return Screen.Type.ToString & "." & TheWidth & Screen.DoorSwing & Screen.DoorLock.ToString & Screen.DoorBevel.ToString
             ' Other types show a message box and return "". Callers receive an empty part number.
             Case Else
                 '--9/27/2007 temp fix
