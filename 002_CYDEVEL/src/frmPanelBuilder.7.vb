@@ -558,7 +558,6 @@ Partial Public Class frmPanelBuilder
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
         Dim idx As Integer
         Dim s As String
-        Dim strTempPTY As String
         ' The timer switches itself off once the builder is closed.
         If PanelBuilderClosed Then
             Timer.Enabled = False
@@ -580,8 +579,7 @@ Partial Public Class frmPanelBuilder
         If PrintPreview Then
             ' In print preview the form reappears once the INI value Print/PrintClosed reads
             ' exactly "True". This tick never hides it.
-            strTempPTY = _comm.INI_Read("Print", "PrintClosed", strPathINI, "")
-            If strTempPTY = "True" Then Me.Visible = True
+            If _comm.INI_Read("Print", "PrintClosed", strPathINI, "") = "True" Then Me.Visible = True
         End If
     End Sub
     Private Sub Menu_Click(ByVal mnuName As String)
@@ -646,9 +644,7 @@ Partial Public Class frmPanelBuilder
                 boolViewStatusBar = Not boolViewStatusBar
                 ViewStatusbar()
             Case "Help"
-                Dim strAbout As String = My.Application.Info.Copyright
-                Dim cCmm As New cPBHEI
-                _comm.ShowSplash(True, cCmm.PanelBuilderBitmap, "Version: " & pbCADVersion, strAbout)
+                _comm.ShowSplash(True, New cPBHEI().PanelBuilderBitmap, "Version: " & pbCADVersion, My.Application.Info.Copyright)
         End Select
     End Sub
 End Class
