@@ -460,7 +460,7 @@ Partial Public Class frmPanelBuilder
     ''' changes. Yes saves and lets the close go ahead.
     ''' </summary>
     Private Function PromptForSaving() As Boolean
-        Dim t As MsgBoxResult
+        Dim answer As MsgBoxResult
 
         If typeChanged Then
             ' "Untitled" is only substituted for the prompt text and is cleared again straight
@@ -468,14 +468,14 @@ Partial Public Class frmPanelBuilder
             If strPanelTypeName = "" Then
                 strPanelTypeName = "Untitled"
             End If
-            t = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Information, "ProjectPanel for Ethospace")
+            answer = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Information, "ProjectPanel for Ethospace")
             If strPanelTypeName = "Untitled" Then
                 strPanelTypeName = ""
             End If
 
-            If t = MsgBoxResult.Cancel Then
+            If answer = MsgBoxResult.Cancel Then
                 Return True
-            ElseIf t = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 typeChanged = False
                 Return False
             Else

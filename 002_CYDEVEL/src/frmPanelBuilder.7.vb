@@ -98,15 +98,15 @@ Partial Public Class frmPanelBuilder
         MultiselectedIndex = Counter
     End Function
     Private Sub UpdatePanelOptionMenu()
-        Dim PascalIdx As Integer
+        Dim tileIndex As Integer
         Dim PanelPartsPlaced As Boolean
         ' Tile indexes run 0 to 27 in every tile loop on this form.
-        For PascalIdx = 0 To 27
-            If cTile(PascalIdx).Placed Then
+        For tileIndex = 0 To 27
+            If cTile(tileIndex).Placed Then
                 PanelPartsPlaced = True
                 Exit For
             End If
-        Next PascalIdx
+        Next tileIndex
         Me.mnuCClearAll.Enabled = PanelPartsPlaced
         Me.mnuClearAll.Enabled = PanelPartsPlaced
         Me.mnuMatch.Enabled = PanelPartsPlaced

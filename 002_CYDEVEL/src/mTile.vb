@@ -307,9 +307,9 @@ Module mTile
         For Ind = 0 To 27
             If (cTile(Ind).Type = TelleRio.TileTypes.OpenSqr_Bk) Or (cTile(Ind).Type = TelleRio.TileTypes.Open_Bk) Then
                 If cTile(Ind).Placed Then
-                    ' A Dim inside a loop body keeps its value from one pass to the next, so Os is
-                    ' set back to False below once it has been used.
-                    Dim Os As Boolean
+                    ' A Dim inside a loop body keeps its value from one pass to the next, so
+                    ' openOnRow is set back to False below once it has been used.
+                    Dim openOnRow As Boolean
                     For ind2 = 0 To 27
                         If ind2 <> Ind Then
                             If cTile(ind2).Placed Then
@@ -318,7 +318,7 @@ Module mTile
                                 If (cTile(ind2).Top > (cTile(Ind).Top - 2)) And (cTile(ind2).Top < (cTile(Ind).Top + 2)) Then
                                     Select Case cTile(ind2).Type
                                         Case TelleRio.TileTypes.Open, TelleRio.TileTypes.Open_Squared
-                                            Os = True
+                                            openOnRow = True
                                             Exit For
                                         Case Else
                                     End Select
@@ -328,10 +328,10 @@ Module mTile
                     Next ind2
                     ' A placed broken-back tile with no Open or Open_Squared tile on its row is
                     ' removed.
-                    If Os = False Then
+                    If openOnRow = False Then
                         ClearTile(Ind)
                     Else
-                        Os = False
+                        openOnRow = False
                     End If
                 End If
             End If
