@@ -606,16 +606,16 @@ Partial Public Class frmPanelBuilder
 
     End Sub
     ''' <summary>
-    ''' Despite the name, taking is the visibility to apply: False hides the markers and True shows
-    ''' them again. Only outside panels 0 to 2 that are visible are touched.
+    ''' Despite the method's name, markersVisible is the visibility to apply: False hides the
+    ''' markers and True shows them again. Only outside panels 0 to 2 that are visible are touched.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub OptionCheckMarkerOff(ByVal markersVisible As Boolean)
         Dim i As Integer
 
 
         For i = 0 To 2
             If Outsidepanel(i).Visible Then
-                outsidePic(i).Visible = taking
+                outsidePic(i).Visible = markersVisible
             End If
 
         Next i

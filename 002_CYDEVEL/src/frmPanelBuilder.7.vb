@@ -52,12 +52,12 @@ Partial Public Class frmPanelBuilder
         End With
     End Sub
     Private Sub OpenPanelTypeSelected()
-        Dim SelectedListIndex As Integer
+        Dim listIndex As Integer
         Dim fname As String
         Dim FullName As String
-        SelectedListIndex = lstTypesList.SelectedIndex
-        If SelectedListIndex >= 0 Then
-            fname = CStr(lstTypesList.Items(SelectedListIndex))
+        listIndex = lstTypesList.SelectedIndex
+        If listIndex >= 0 Then
+            fname = CStr(lstTypesList.Items(listIndex))
             FullName = strTheProjectPath & "\" & fname
             ' When IsFileOpened reports the file, nothing is loaded and no message is shown.
             If IsFileOpened(fname) Then Exit Sub
@@ -69,7 +69,7 @@ Partial Public Class frmPanelBuilder
                 ' One first leaves only the reopened type selected, then MultiExtended restores
                 ' multi-selection.
                 lstTypesList.SelectionMode = Windows.Forms.SelectionMode.One
-                lstTypesList.SelectedIndex = SelectedListIndex
+                lstTypesList.SelectedIndex = listIndex
                 lstTypesList.SelectionMode = Windows.Forms.SelectionMode.MultiExtended
             Else
                 ' On a failed load the type name box is cleared.
@@ -585,8 +585,8 @@ Partial Public Class frmPanelBuilder
     Private Sub Menu_Click(ByVal mnuName As String)
         Select Case mnuName
             Case "Open"
-                Dim ImageDialog As New OpenFileDialog
-                With ImageDialog
+                Dim ptyDialog As New OpenFileDialog
+                With ptyDialog
                     Dim FileWithoutPath As String
                     .DefaultExt = "pty"
                     .Title = "Open PTY File"
