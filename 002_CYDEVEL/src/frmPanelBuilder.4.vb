@@ -460,7 +460,7 @@ Partial Public Class frmPanelBuilder
     ''' changes. Yes saves and lets the close go ahead.
     ''' </summary>
     Private Function PromptForSaving() As Boolean
-        Dim t As MsgBoxResult
+        Dim answer As MsgBoxResult
 
         If typeChanged Then
             ' "Untitled" is only substituted for the prompt text and is cleared again straight
@@ -468,17 +468,14 @@ Partial Public Class frmPanelBuilder
             If strPanelTypeName = "" Then
                 strPanelTypeName = "Untitled"
             End If
-            ' MsgBoxStyle.AbortRetryIgnore (2) Or MsgBoxStyle.OkCancel (1) gives 3, which is
-            ' YesNoCancel, so the box shows Yes, No and Cancel. Yes falls through to the save
-            ' branch below.
-            t = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, "ProjectPanel for Ethospace")
+            answer = MsgBox("Do you want to save changes to " & Chr(34) & strPanelTypeName & Chr(34) & " ?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Information, "ProjectPanel for Ethospace")
             If strPanelTypeName = "Untitled" Then
                 strPanelTypeName = ""
             End If
 
-            If t = MsgBoxResult.Cancel Then
+            If answer = MsgBoxResult.Cancel Then
                 Return True
-            ElseIf t = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 typeChanged = False
                 Return False
             Else
@@ -609,16 +606,16 @@ Partial Public Class frmPanelBuilder
 
     End Sub
     ''' <summary>
-    ''' Despite the name, taking is the visibility to apply: False hides the markers and True shows
-    ''' them again. Only outside panels 0 to 2 that are visible are touched.
+    ''' Despite the method's name, markersVisible is the visibility to apply: False hides the
+    ''' markers and True shows them again. Only outside panels 0 to 2 that are visible are touched.
     ''' </summary>
-    Private Sub OptionCheckMarkerOff(ByVal taking As Boolean)
+    Private Sub OptionCheckMarkerOff(ByVal markersVisible As Boolean)
         Dim i As Integer
 
 
         For i = 0 To 2
             If Outsidepanel(i).Visible Then
-                outsidePic(i).Visible = taking
+                outsidePic(i).Visible = markersVisible
             End If
 
         Next i

@@ -52,12 +52,12 @@ Partial Public Class frmPanelBuilder
         End With
     End Sub
     Private Sub OpenPanelTypeSelected()
-        Dim SelectedListIndex As Integer
+        Dim listIndex As Integer
         Dim fname As String
         Dim FullName As String
-        SelectedListIndex = lstTypesList.SelectedIndex
-        If SelectedListIndex >= 0 Then
-            fname = CStr(lstTypesList.Items(SelectedListIndex))
+        listIndex = lstTypesList.SelectedIndex
+        If listIndex >= 0 Then
+            fname = CStr(lstTypesList.Items(listIndex))
             FullName = strTheProjectPath & "\" & fname
             ' When IsFileOpened reports the file, nothing is loaded and no message is shown.
             If IsFileOpened(fname) Then Exit Sub
@@ -69,7 +69,7 @@ Partial Public Class frmPanelBuilder
                 ' One first leaves only the reopened type selected, then MultiExtended restores
                 ' multi-selection.
                 lstTypesList.SelectionMode = Windows.Forms.SelectionMode.One
-                lstTypesList.SelectedIndex = SelectedListIndex
+                lstTypesList.SelectedIndex = listIndex
                 lstTypesList.SelectionMode = Windows.Forms.SelectionMode.MultiExtended
             Else
                 ' On a failed load the type name box is cleared.
@@ -98,15 +98,15 @@ Partial Public Class frmPanelBuilder
         MultiselectedIndex = Counter
     End Function
     Private Sub UpdatePanelOptionMenu()
-        Dim PascalIdx As Integer
+        Dim tileIndex As Integer
         Dim PanelPartsPlaced As Boolean
         ' Tile indexes run 0 to 27 in every tile loop on this form.
-        For PascalIdx = 0 To 27
-            If cTile(PascalIdx).Placed Then
+        For tileIndex = 0 To 27
+            If cTile(tileIndex).Placed Then
                 PanelPartsPlaced = True
                 Exit For
             End If
-        Next PascalIdx
+        Next tileIndex
         Me.mnuCClearAll.Enabled = PanelPartsPlaced
         Me.mnuClearAll.Enabled = PanelPartsPlaced
         Me.mnuMatch.Enabled = PanelPartsPlaced
@@ -558,7 +558,6 @@ Partial Public Class frmPanelBuilder
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
         Dim idx As Integer
         Dim s As String
-        Dim strTempPTY As String
         ' The timer switches itself off once the builder is closed.
         If PanelBuilderClosed Then
             Timer.Enabled = False
@@ -580,15 +579,14 @@ Partial Public Class frmPanelBuilder
         If PrintPreview Then
             ' In print preview the form reappears once the INI value Print/PrintClosed reads
             ' exactly "True". This tick never hides it.
-            strTempPTY = _comm.INI_Read("Print", "PrintClosed", strPathINI, "")
-            If strTempPTY = "True" Then Me.Visible = True
+            If _comm.INI_Read("Print", "PrintClosed", strPathINI, "") = "True" Then Me.Visible = True
         End If
     End Sub
     Private Sub Menu_Click(ByVal mnuName As String)
         Select Case mnuName
             Case "Open"
-                Dim ImageDialog As New OpenFileDialog
-                With ImageDialog
+                Dim ptyDialog As New OpenFileDialog
+                With ptyDialog
                     Dim FileWithoutPath As String
                     .DefaultExt = "pty"
                     .Title = "Open PTY File"
@@ -646,9 +644,7 @@ Partial Public Class frmPanelBuilder
                 boolViewStatusBar = Not boolViewStatusBar
                 ViewStatusbar()
             Case "Help"
-                Dim strAbout As String = My.Application.Info.Copyright
-                Dim cCmm As New cPBHEI
-                _comm.ShowSplash(True, cCmm.PanelBuilderBitmap, "Version: " & pbCADVersion, strAbout)
+                _comm.ShowSplash(True, New cPBHEI().PanelBuilderBitmap, "Version: " & pbCADVersion, My.Application.Info.Copyright)
         End Select
     End Sub
 End Class
