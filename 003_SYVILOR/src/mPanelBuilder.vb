@@ -2,15 +2,15 @@ Module mPanelBuilder
     Public Function FindPartNumber_Full(ByVal PartNumberToChange As String, ByVal TheWidth As String) As String
         ' This does global replacement of the string xx in partnumbertochange by string thewidth
         ' It then returns the new part number 
-        Dim ssr As String
-        Dim sc As Short
+        Dim partNumber As String
+        Dim placeholderAt As Short
         ' Only the first "xx", in any case, is replaced. Mid overwrites at most two characters and
         ' no more than Len(TheWidth). For example, "ABxx.1" with "36" gives "AB36.1".
-        sc = InStr(LCase(PartNumberToChange), "xx")
-        If sc > 0 Then
-            ssr = PartNumberToChange
-            Mid(ssr, sc, 2) = TheWidth
-            FindPartNumber_Full = ssr
+        placeholderAt = InStr(LCase(PartNumberToChange), "xx")
+        If placeholderAt > 0 Then
+            partNumber = PartNumberToChange
+            Mid(partNumber, placeholderAt, 2) = TheWidth
+            FindPartNumber_Full = partNumber
             Exit Function
         Else
             FindPartNumber_Full = PartNumberToChange
