@@ -39,7 +39,7 @@ Module mPanelBuilder
         Return s
     End Function
 
-    Public Sub ShowPrintPreview(pnlIndex As Integer)
+    Public Sub ShowPrintPreview(typeCount As Integer)
         Dim i As Integer
         Dim bmp As System.Drawing.Bitmap = My.Resources.Surface
         Dim s As String
@@ -48,7 +48,7 @@ Module mPanelBuilder
             s = ""
             st = ""
             'printing landscape
-            For i = 0 To pnlIndex - 1
+            For i = 0 To typeCount - 1
                 If i = 0 Then
                     s = TileColorTextLabel(i)
                     st = TileColorTextLabelTop(i)
@@ -64,7 +64,7 @@ Module mPanelBuilder
                 Dim pp As New PBPrint.cPanelTypePreview
                 If Not pp.LoadPrintPreview(PanelTypeBitmap, st, _
                 s, PreviewPanelType, strFabricLegend, 775, bmp, _
-                Text_Notes, 9, pnlIndex, PreviewPanelTypeDescription, PanelOptionPreview, My.Resources.PPHFT, strPathINI, runInsideProjectSpec, , False) Then
+                Text_Notes, 9, typeCount, PreviewPanelTypeDescription, PanelOptionPreview, My.Resources.PPHFT, strPathINI, runInsideProjectSpec, , False) Then
                     ' A False return from LoadPrintPreview only beeps. Exceptions are caught below
                     ' and shown in a message box rather than rethrown.
                     Beep()
