@@ -8,13 +8,13 @@ Module mReadCatalog
     ''' catalog data to a second temp file, then parses that file onto the panel or tile at Index.
     ''' </summary>
     Public Sub GetCatalogReader(ByVal Index As Integer, ByVal sP As String, ByVal sW As String, Optional ByVal isFrame As Boolean = False, Optional ByVal EditOption As Boolean = False, Optional ByVal topcap As Boolean = False)
-        Dim sTempfilenameX As String = System.IO.Path.GetTempFileName
+        Dim sReplyFile As String = System.IO.Path.GetTempFileName
         ' GetTempFileName already creates the file. Create truncates it so the catalog reader
         ' starts from an empty file.
-        Dim ofs1 As IO.FileStream = New IO.FileStream(sTempfilenameX, IO.FileMode.Create)
+        Dim ofs1 As IO.FileStream = New IO.FileStream(sReplyFile, IO.FileMode.Create)
 
-        Dim sTempFileNameY As String = System.IO.Path.GetTempFileName
-        Dim ofs2 As IO.FileStream = New IO.FileStream(sTempFileNameY, IO.FileMode.Create)
+        Dim sOptionFile As String = System.IO.Path.GetTempFileName
+        Dim ofs2 As IO.FileStream = New IO.FileStream(sOptionFile, IO.FileMode.Create)
 
 
         Dim sPartNumber As String = mPanelBuilder.FindPartNumber_Full(sP, sW)
@@ -38,7 +38,7 @@ Module mReadCatalog
                     ' to the catalog reader.
                     sOptions = sOptions.Replace(" ", Convert.ToChar(160))
                     If sOptions <> Nothing Then
-                        cCatalogReader.WriteOptionToTempFile(sOptions, sTempFileNameY)
+                        cCatalogReader.WriteOptionToTempFile(sOptions, sOptionFile)
                     End If
                 End If
             End If
@@ -56,18 +56,18 @@ Module mReadCatalog
             ' The stored options string must not be Nothing here, or Replace throws.
             sOptions = sOptions.Replace(" ", Convert.ToChar(160))
             If sOptions <> Nothing Then
-                cCatalogReader.WriteOptionToTempFile(sOptions, sTempFileNameY)
+                cCatalogReader.WriteOptionToTempFile(sOptions, sOptionFile)
             End If
 
         End If
 
         'receive options selected as well as part number and read to a Temp file
-        Call cCatalogReader.GetCatalogReader(CatalogCode, sPartNumber, sTempfilenameX, sTempFileNameY, runInsideProjectSpec)
+        Call cCatalogReader.GetCatalogReader(CatalogCode, sPartNumber, sReplyFile, sOptionFile, runInsideProjectSpec)
         ' Lets pending window messages run before the result file is parsed.
         System.Windows.Forms.Application.DoEvents()
         'parse that file
 
-        ReadCatalogTempFile(Index, sTempfilenameX, sTempFileNameY, isFrame, EditOption, topcap)
+        ReadCatalogTempFile(Index, sReplyFile, sOptionFile, isFrame, EditOption, topcap)
 
     End Sub
 
@@ -75,13 +75,13 @@ Module mReadCatalog
     ''' <summary>
     ''' Counts every "PO=" line in the file, across all groups.
     ''' </summary>
-    Public Function OptionCount(ByVal sTempfilenameX As String) As Integer
+    Public Function OptionCount(ByVal sReplyFile As String) As Integer
         ' counts how many options are allowed for the part number selected
 
         Dim buffer As String
         Dim count As Integer
         Dim sTempBuffer As String
-        Dim sr As New System.IO.StreamReader(sTempfilenameX)
+        Dim sr As New System.IO.StreamReader(sReplyFile)
         Do While sr.Peek() <> -1
             buffer = sr.ReadLine()
             ' Each line must be at least three characters long, or Substring throws. There is no
@@ -101,13 +101,13 @@ Module mReadCatalog
     ''' Counts group headers. Only single-digit headers "G0=" to "G9=" are matched, because only the
     ''' first three characters are compared.
     ''' </summary>
-    Public Function GTableCount(ByVal sTempfilenameX As String) As Integer
+    Public Function GTableCount(ByVal sReplyFile As String) As Integer
         ' counts how many option groups are shown
 
         Dim buffer As String
         Dim count As Integer
         Dim sTempBuffer As String
-        Dim sr As New System.IO.StreamReader(sTempfilenameX)
+        Dim sr As New System.IO.StreamReader(sReplyFile)
         Do While sr.Peek() <> -1
             buffer = sr.ReadLine()
             sTempBuffer = Trim(UCase(buffer.Substring(0, 3)))
@@ -126,9 +126,9 @@ Module mReadCatalog
     ''' Parses the catalog temp file into part details and a group-by-option table, then copies them
     ''' onto the top trim, frame or tile chosen by isFrame and topcap.
     ''' </summary>
-    Public Sub ReadCatalogTempFile(ByVal Index As Integer, ByVal sTempfilenameX As String, ByVal sTempFileNameY As String, ByVal isFrame As Boolean, Optional ByVal editOption As Boolean = False, Optional topcap As Boolean = False)
-        Dim iOptions As Integer = OptionCount(sTempfilenameX)
-        Dim iGTables As Integer = GTableCount(sTempfilenameX)
+    Public Sub ReadCatalogTempFile(ByVal Index As Integer, ByVal sReplyFile As String, ByVal sOptionFile As String, ByVal isFrame As Boolean, Optional ByVal editOption As Boolean = False, Optional topcap As Boolean = False)
+        Dim iOptions As Integer = OptionCount(sReplyFile)
+        Dim iGTables As Integer = GTableCount(sReplyFile)
         If iOptions > 0 Then
             ' At least one group is needed so the options can be stored under group 1 while
             ' parsing.
@@ -137,7 +137,7 @@ Module mReadCatalog
             End If
         End If
 
-        Dim sr As New System.IO.StreamReader(sTempfilenameX)
+        Dim sr As New System.IO.StreamReader(sReplyFile)
         If Not editOption Then
             ' An empty temp file with no existing options cancels the selection. Only tiles are
             ' flagged as incomplete here.
@@ -147,14 +147,14 @@ Module mReadCatalog
                     IncompleteOptions(Index, False, False)
                 End If
                 Cancel = True
-                sr.Close() : System.IO.File.Delete(sTempfilenameX) : System.IO.File.Delete(sTempFileNameY)
+                sr.Close() : System.IO.File.Delete(sReplyFile) : System.IO.File.Delete(sOptionFile)
                 Exit Sub
             End If
         Else
             ' When editing, a part with no options leaves the item's stored data unchanged; a part
             ' not found (empty reply) clears it.
             If iOptions = 0 And sr.Peek <> -1 Then
-                sr.Close() : System.IO.File.Delete(sTempfilenameX) : System.IO.File.Delete(sTempFileNameY)
+                sr.Close() : System.IO.File.Delete(sReplyFile) : System.IO.File.Delete(sOptionFile)
                 Exit Sub
             End If
         End If
@@ -241,8 +241,8 @@ Module mReadCatalog
             sr.Close()
             ' Both temp files are deleted whether parsing succeeded or failed, so they must not be
             ' used after this method.
-            System.IO.File.Delete(sTempfilenameX)
-            System.IO.File.Delete(sTempFileNameY)
+            System.IO.File.Delete(sReplyFile)
+            System.IO.File.Delete(sOptionFile)
         End Try
 
 
