@@ -585,9 +585,7 @@ Module mTileInfo
     Function ConvertTileType_Num_TT(TypeNumber As Integer) As CanvasTile.TileTypes
 
         'Find out if the number is defined in TileTypes
-        Dim temp As Boolean = [Enum].IsDefined(GetType(CanvasTile.TileTypes), TypeNumber)
-
-        If temp = False Then
+        If Not [Enum].IsDefined(GetType(CanvasTile.TileTypes), TypeNumber) Then
             ' MsgBox is modal, so a bad number stops the caller until the user dismisses it.
             MsgBox(TypeNumber & " is not defined.")
             Return CanvasTile.TileTypes.NA
