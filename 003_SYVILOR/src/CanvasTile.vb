@@ -540,12 +540,10 @@ Public Class CanvasTile : Inherits DragButton.PBDragButton
                 Dim j As Integer
                 ' The option data lives in the cTile entry for this tile's Index. Group and option
                 ' indexes both start at 1.
-                Dim intGTC As Integer = cTile(Me.Index).GTable_Counter
-                For j = 1 To intGTC
+                For j = 1 To cTile(Me.Index).GTable_Counter
                     ' The count of options in group j bounds the inner loop. Where the count is 0,
                     ' that group adds nothing.
-                    Dim intONcounter As Integer = cTile(Me.Index).TileON_Level(j)
-                    For i = 1 To intONcounter
+                    For i = 1 To cTile(Me.Index).TileON_Level(j)
                         ' ONs and ODs are indexed by group first and then by option, so the name
                         ' and its description come from the same slot.
                         strTT = strTT & oComm.OptionsOnToolTip(TileON_Counter, sifData.ONs(j, i), sifData.ODs(j, i))
