@@ -42,7 +42,7 @@ Partial Public Class frmPanelBuilder
             .frameTopCap = CInt(Val(P("Top Cap")))
             .FrameTopCapType = CInt(Val(P("Top Cap Type")))
             .TopcapCutout = CInt(Val(P("Top Cap Cut out")))
-            If .frameTopCap <> 0 And Not .frameTopCap = cCanvasPanel.FrameTopCaps.Continuous Then
+            If .frameTopCap <> cCanvasPanel.FrameTopCaps.NONE And Not .frameTopCap = cCanvasPanel.FrameTopCaps.Continuous Then
                 .TopTrimOptionComplete = CBool(P("0_trON_Complete"))
                 .TopTrimON_Counter = CInt(Val(P("0_0_trON_Counter")))
                 .TopTrim_Gtable_Counter = CInt(Val(P("0_trGtable_Counter")))

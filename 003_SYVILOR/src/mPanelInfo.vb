@@ -202,9 +202,9 @@ Module mPanelInfo
         End Select
     End Function
     Public Function FindPartNumber_TopTrim(ByVal theWidth As String) As String
-        ' A trim part number is built only when both frameTopCap and FrameTopCapType are nonzero;
+        ' A trim part number is built only when neither frameTopCap nor FrameTopCapType is N;
         ' otherwise the result is "".
-        If cPanel(0).frameTopCap <> 0 And cPanel(0).FrameTopCapType <> 0 Then
+        If cPanel(0).frameTopCap <> cCanvasPanel.FrameTopCaps.N And cPanel(0).FrameTopCapType <> cCanvasPanel.FrameTopCapTypes.N Then
             Dim s As String
             s = "A"
 
