@@ -2,15 +2,15 @@ Module mPanelBuilder
     Public Function FindPartNumber_Full(ByVal PartNumberToChange As String, ByVal TheWidth As String) As String
         ' This does global replacement of the string xx in partnumbertochange by string thewidth
         ' It then returns the new part number 
-        Dim ssr As String
-        Dim sc As Short
+        Dim partNumber As String
+        Dim placeholderAt As Short
         ' Only the first "xx", in any case, is replaced. Mid overwrites at most two characters and
         ' no more than Len(TheWidth). For example, "ABxx.1" with "36" gives "AB36.1".
-        sc = InStr(LCase(PartNumberToChange), "xx")
-        If sc > 0 Then
-            ssr = PartNumberToChange
-            Mid(ssr, sc, 2) = TheWidth
-            FindPartNumber_Full = ssr
+        placeholderAt = InStr(LCase(PartNumberToChange), "xx")
+        If placeholderAt > 0 Then
+            partNumber = PartNumberToChange
+            Mid(partNumber, placeholderAt, 2) = TheWidth
+            FindPartNumber_Full = partNumber
             Exit Function
         Else
             FindPartNumber_Full = PartNumberToChange
@@ -39,7 +39,7 @@ Module mPanelBuilder
         Return s
     End Function
 
-    Public Sub ShowPrintPreview(pnlIndex As Integer)
+    Public Sub ShowPrintPreview(typeCount As Integer)
         Dim i As Integer
         Dim bmp As System.Drawing.Bitmap = My.Resources.Surface
         Dim s As String
@@ -48,7 +48,7 @@ Module mPanelBuilder
             s = ""
             st = ""
             'printing landscape
-            For i = 0 To pnlIndex - 1
+            For i = 0 To typeCount - 1
                 If i = 0 Then
                     s = TileColorTextLabel(i)
                     st = TileColorTextLabelTop(i)
@@ -64,7 +64,7 @@ Module mPanelBuilder
                 Dim pp As New PBPrint.cPanelTypePreview
                 If Not pp.LoadPrintPreview(PanelTypeBitmap, st, _
                 s, PreviewPanelType, strFabricLegend, 775, bmp, _
-                Text_Notes, 9, pnlIndex, PreviewPanelTypeDescription, PanelOptionPreview, My.Resources.PPHFT, strPathINI, runInsideProjectSpec, , False) Then
+                Text_Notes, 9, typeCount, PreviewPanelTypeDescription, PanelOptionPreview, My.Resources.PPHFT, strPathINI, runInsideProjectSpec, , False) Then
                     ' A False return from LoadPrintPreview only beeps. Exceptions are caught below
                     ' and shown in a message box rather than rethrown.
                     Beep()
