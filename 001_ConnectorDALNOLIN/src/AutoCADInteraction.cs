@@ -725,12 +725,12 @@ namespace ConnectorDALNOLIN
                     tr.Commit();
                 }
             }
-            catch
+            catch (System.Exception ex)
             { 
-            
-
+                ed.WriteMessage(ex.Message);
+                return null;
             }
-            // An exception during reading leaves the panels gathered so far. The transaction is
+            // An exception during reading is shown and no panels are returned. The transaction is
             // then disposed without a commit, so any erasures are rolled back.
             return panels;
         }

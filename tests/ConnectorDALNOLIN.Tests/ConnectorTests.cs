@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.IO;
 using System.Linq;
 using Autodesk.AutoCAD.ApplicationServices;
 using Autodesk.AutoCAD.DatabaseServices;
@@ -47,6 +48,13 @@ namespace ConnectorDALNOLIN.Tests
             Connector.material = Material.Hard;
             Insert();
             Assert.Equal(placed.Select(c => c.Replace("-F ", "-H ")), Drawing());
+            // A catalog that cannot be read is reported, and the drawing is left as it was.
+            placed = Drawing();
+            string dbPath = DatabaseInteraction.dbPath;
+            DatabaseInteraction.dbPath = Path.Combine(dbPath, "gone");
+            try { Assert.Contains("connectors.csv", Host.Run(new AutoCADInteraction().InsertDALNOLINConnectors, "all")); }
+            finally { DatabaseInteraction.dbPath = dbPath; }
+            Assert.Equal(placed, Drawing());
         }
 
         [Theory]
