@@ -51,9 +51,8 @@ Partial Public Class frmPanelBuilder
                             End If
                         End If
                     Else
-                        ' When the user declines the overwrite, typeChanged is cleared and nothing
-                        ' is written.
-                        typeChanged = False
+                        ' When the user declines the overwrite, nothing is written and typeChanged
+                        ' stays set.
                         Me.Cursor = Cursors.Default
                         Return False
                     End If

@@ -57,9 +57,7 @@ Partial Public Class frmPanelBuilder
                             Return False
                         End If
                     Else
-                        ' Declining the overwrite clears the changed flag, so the type counts as
-                        ' unchanged even though nothing was written.
-                        mDeclare.typeChanged = False
+                        ' Declining the overwrite writes nothing, and the type stays changed.
                         Me.Cursor = Cursors.Default
                         Return False
                     End If

@@ -101,6 +101,20 @@ Public Class FileTests
         Assert.Equal("", CType(Part("cboTypes"), ComboBox).Text)
     End Sub
 
+    ''' <summary>Cancelling the replace of another saved type writes nothing and leaves the type changed.</summary>
+    <Fact>
+    Public Sub CancellingTheReplaceKeepsTheTypeChanged()
+        StartOn(True, "46A.pty")
+        Field(frm, "boolCatalogView") = False
+        Press(Ctl("Frame46"))
+        Drop("tile_FaceF16", "outsidePanelLeft", 2)
+        CType(Part("cboTypes"), ComboBox).Text = "46A"
+        WhenShown(Function(f) f.Modal, Sub(f) f.DialogResult = DialogResult.Cancel)
+        Press("btSave")
+        Assert.Equal("", File.ReadAllText(Path.Combine(dir, "46A.pty")))
+        Assert.True(CBool(Field(Nothing, "typeChanged")))
+    End Sub
+
     <Fact>
     Public Sub DeleteRemovesTheSelectedTypesFiles()
         StartOn(True, "46A.pty", "54B.pty")
