@@ -132,13 +132,13 @@ Public Class frmBaseFrameOptions
             lstTopCapType.Items.AddRange(New Object() {"Standard", "Architectural"})
             ' A continuous architectural cap is offered only in Painted.
             If cPanel(0).FrameTopCapType = cCanvasPanel.FrameTopCapTypes.A Then
-                lstTopCapType.SelectedIndex = 1
                 lstTopCapMaterial.Items.Add("Painted")
                 lstTopCapMaterial.SelectedIndex = 0
+                lstTopCapType.SelectedIndex = 1
             Else
-                lstTopCapType.SelectedIndex = 0
                 lstTopCapMaterial.Items.AddRange(New Object() {"Painted", "Veneer"})
                 SetMaterialOption()
+                lstTopCapType.SelectedIndex = 0
             End If
             lblMsg.Text = txtContinuousTopTrim
         ElseIf sName = "optTopCapA" Then

@@ -25,6 +25,13 @@ Public Class FrameTests
         Assert.Equal(60, Ctl("OutsidePanel0").Height)
         Click("mnuPanelOptions", Choose("btnOK", "optN"))
         Assert.Equal("FT110.35xxN", Ctl("lblPanelOut0").Text)
+        Dim materials As String() = Nothing
+        Click("mnuPanelOptions", Sub(dlg)
+                                     CType(dlg.Controls.Find("optTopCapC", True).Single(), RadioButton).Checked = True
+                                     materials = CType(dlg.Controls.Find("lstTopCapMaterial", True).Single(), ListBox).Items.Cast(Of String).ToArray()
+                                     dlg.Close()
+                                 End Sub)
+        Assert.Equal({"Painted", "Veneer"}, materials)
 
         Press("Ex_BaseFrame_P_5", Choose("btnCancel"))
         Assert.False(Panels()(0).Visible)
