@@ -318,7 +318,6 @@ Partial Public Class frmPanelBuilder
                 pn.Dispose()
                 ' Any exception ends this paint without a message, so part of the markings may be
                 ' missing.
-                .Dispose()
             End With
         Catch ex As Exception
 
